@@ -1,0 +1,136 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class LineProductionDetailReport
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(LineProductionDetailReport))
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.dtEnd = New System.Windows.Forms.DateTimePicker()
+        Me.btnPrint = New System.Windows.Forms.Button()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.cmbDepartment = New System.Windows.Forms.ComboBox()
+        Me.dtStart = New System.Windows.Forms.DateTimePicker()
+        Me.btnExit = New System.Windows.Forms.Button()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(166, 15)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(16, 13)
+        Me.Label1.TabIndex = 432
+        Me.Label1.Text = "to"
+        '
+        'dtEnd
+        '
+        Me.dtEnd.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtEnd.Location = New System.Drawing.Point(188, 12)
+        Me.dtEnd.Name = "dtEnd"
+        Me.dtEnd.Size = New System.Drawing.Size(107, 20)
+        Me.dtEnd.TabIndex = 431
+        '
+        'btnPrint
+        '
+        Me.btnPrint.Location = New System.Drawing.Point(96, 94)
+        Me.btnPrint.Name = "btnPrint"
+        Me.btnPrint.Size = New System.Drawing.Size(103, 29)
+        Me.btnPrint.TabIndex = 428
+        Me.btnPrint.Text = "Print"
+        Me.btnPrint.UseVisualStyleBackColor = True
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(14, 15)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(33, 13)
+        Me.Label14.TabIndex = 430
+        Me.Label14.Text = "Date:"
+        '
+        'cmbDepartment
+        '
+        Me.cmbDepartment.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.cmbDepartment.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
+        Me.cmbDepartment.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbDepartment.FormattingEnabled = True
+        Me.cmbDepartment.Location = New System.Drawing.Point(104, 48)
+        Me.cmbDepartment.Name = "cmbDepartment"
+        Me.cmbDepartment.Size = New System.Drawing.Size(204, 21)
+        Me.cmbDepartment.TabIndex = 426
+        '
+        'dtStart
+        '
+        Me.dtStart.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtStart.Location = New System.Drawing.Point(53, 12)
+        Me.dtStart.Name = "dtStart"
+        Me.dtStart.Size = New System.Drawing.Size(107, 20)
+        Me.dtStart.TabIndex = 427
+        '
+        'btnExit
+        '
+        Me.btnExit.Location = New System.Drawing.Point(205, 94)
+        Me.btnExit.Name = "btnExit"
+        Me.btnExit.Size = New System.Drawing.Size(103, 29)
+        Me.btnExit.TabIndex = 429
+        Me.btnExit.Text = "Exit"
+        Me.btnExit.UseVisualStyleBackColor = True
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(14, 51)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(65, 13)
+        Me.Label2.TabIndex = 433
+        Me.Label2.Text = "Department:"
+        '
+        'LineProductionDetailReport
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(317, 134)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.dtEnd)
+        Me.Controls.Add(Me.btnPrint)
+        Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.cmbDepartment)
+        Me.Controls.Add(Me.dtStart)
+        Me.Controls.Add(Me.btnExit)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "LineProductionDetailReport"
+        Me.Text = "Line Production Detail Report"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents dtEnd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btnPrint As System.Windows.Forms.Button
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents cmbDepartment As System.Windows.Forms.ComboBox
+    Friend WithEvents dtStart As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btnExit As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class
