@@ -271,12 +271,12 @@ Partial Public Class EDIProcessor
                         ' ISNULL in the query keeps EDIAllowDuplicatePO and ManualControl from
                         ' being DBNull here.
                         If OrderCount = 0 Or (rs("EDIAllowDuplicatePO") And OrderCount > 0) Or (rs("ManualControl") = "A") Then
-                            If IsDate(rs("PODate")) Then
+                            If IsDate(Mid(rs("PODate") & "", 5, 2) & "/" & Mid(rs("PODate") & "", 7, 2) & "/" & Mid(rs("PODate") & "", 1, 4)) Then
                                 PODate = rs("PODate")
                             Else
                                 PODate = Format(Now.Date, "yyyyMMdd")
                             End If
-                            If IsDate(rs("ShipmentDate")) Then
+                            If IsDate(Mid(rs("ShipmentDate") & "", 5, 2) & "/" & Mid(rs("ShipmentDate") & "", 7, 2) & "/" & Mid(rs("ShipmentDate") & "", 1, 4)) Then
                                 ShipDate = rs("ShipmentDate")
                             Else
                                 ShipDate = Format(Now.Date, "yyyyMMdd")
@@ -465,7 +465,7 @@ Partial Public Class EDIProcessor
                                 End If
                             End If
                         End If
-                        SubTotal = SubTotal + (GetValue(rs("Qty")) * GetValue(rs("RetailPrice")))
+                        SubTotal = SubTotal + (GetValue(rs("Qty")) * ItemPrice)
                         Miscellaneous = SubTotal * GetValue(rs("CustomerDiscountPercent")) * -1
                         txtResponse.Text = txtResponse.Text & "Row Number: " & Row & " UPC: " & rs("UPCNumber") & " INSERTED" & vbCrLf
                         LogEDI(txtFileName.Text, "Row Number: " & Row & " UPC: " & rs("UPCNumber") & " INSERTED", "")

@@ -44,7 +44,9 @@ Partial Public Class EDIProcessor
             query = query & "ISNULL(EDI_ADD_CustomerTag.Name,'') AS CustomerTagADD,ISNULL(EDI_HFX_CustomerTag.FlexValue,'') AS CustomerTagHFX,ISNULL(EDI_HTX_CustomerTag.TextValue,'') AS CustomerTagHTX,ISNULL(EDI_DAD_CustomerTag.Name,'')+' - '+ISNULL(EDI_DAD_CustomerTag.AddressCode,'') AS CustomerTagDAD," & vbCrLf
             query = query & "ISNULL(EDIPartners.DocsRequired,'') AS DocsRequired,Orders.Status AS OrderStatus" & vbCrLf
             query = query & "FROM " & vbCrLf
-            query = query & "Orders LEFT JOIN EDI_HDR ON Orders.ID=EDI_HDR.OrderID" & vbCrLf
+            ' EDI_HDR_Max keeps only the newest EDI_HDR per order, as in the 810 and 856, so an 860
+            ' linked to the same order does not repeat every line.
+            query = query & "Orders LEFT JOIN (SELECT MAX(ID) AS MaxID,OrderID FROM EDI_HDR GROUP BY OrderID) EDI_HDR_Max ON Orders.ID=EDI_HDR_Max.OrderID LEFT JOIN EDI_HDR ON EDI_HDR_Max.MaxID=EDI_HDR.ID" & vbCrLf
             query = query & "LEFT JOIN EDI_ADD On EDI_HDR.ID=EDI_ADD.HDRID And EDI_ADD.Entity='SHIPTO'" & vbCrLf
             query = query & "LEFT JOIN Customer ON EDI_HDR.PartnerGroup=Customer.EDIPartnerGroup AND EDI_Add.AddressCode=Customer.EDIAddressCode" & vbCrLf
             query = query & "LEFT JOIN EDI_ADD EDI_ADD_CustomerTag On EDI_HDR.ID=EDI_ADD_CustomerTag.HDRID And EDI_ADD_CustomerTag.Entity='RQ'" & vbCrLf

@@ -182,7 +182,7 @@ ORDER BY Loads.ID,Orders.ID,OrderItems.Row,EDI_HDR.ID,EDI_DET.POLineNumber"
                         WriteLine = WriteLine & "00" & Sep
                     End If
                     ' Shipment, carrier, method and ship date come from the first row of the stop.
-                    WriteLine = WriteLine & Format(Now, "yyyyMMdd") & Sep & Format(Now, "hhmmss") & Sep & dr.Item("VendorNumber") & Sep & dr.Item("ShipmentID") & Sep & dr.Item("SCAC") & Sep & dr.Item("ShipMethod") & Sep & Format(dr.Item("ShipDate"), "yyyyMMdd") & Sep & "" & Sep & "" & Sep
+                    WriteLine = WriteLine & Format(Now, "yyyyMMdd") & Sep & Format(Now, "HHmmss") & Sep & dr.Item("VendorNumber") & Sep & dr.Item("ShipmentID") & Sep & dr.Item("SCAC") & Sep & dr.Item("ShipMethod") & Sep & Format(dr.Item("ShipDate"), "yyyyMMdd") & Sep & "" & Sep & "" & Sep
                     If PartnerGroup856SPLIT = True Then
                         ' "TL" is written only when a trailer or seal number exists. The last
                         ' field repeats the load-stop key.

@@ -91,7 +91,6 @@ Partial Public Class EDIProcessor
             sqlSelectHdrString &= " LEFT JOIN CustomerPriceHistory CPH ON Customer.ID=CPH.CustomerID AND ItemDetail.ItemID=CPH.ItemID AND ItemDetail.Size1ID=CPH.Size1ID AND ItemDetail.Size2ID=CPH.Size2ID AND ItemDetail.ColorID=CPH.ColorID"
             sqlSelectHdrString &= " LEFT JOIN ItemBasePrice ON ItemDetail.AutoID=ItemBasePrice.ItemDetailAutoID AND ItemBasePrice.CustomerID=Customer.ID"
             sqlSelectHdrString &= " WHERE ISNULL(EDI_HDR.DocumentType,'')='860' AND ISNULL(EDI_HDR.OrderID,0)=0 AND ISNULL(EDI_HDR.Completed,0)=0 AND ISNULL(EDI_HDR.ManualControl,'')<>'B' "
-            sqlSelectHdrString &= " or edi_hdr.id=1393"
             ' The header-break logic in the loop depends on this sort. All rows of one EDI_HDR
             ' must arrive together, with its PO lines in order, or totals and report emails would
             ' be split across the same document.
@@ -356,12 +355,12 @@ Partial Public Class EDIProcessor
                             OrderItemCmd.Parameters("@EDICustomerTag").Value = ""
                         End If
 
-                        ' Known items add Qty × ItemDetail.RetailPrice to the subtotal, not the
-                        ' customer price used on the line. The discount is recomputed from the
-                        ' whole running total each time, so it always matches the final subtotal.
+                        ' Known items add Qty × the price used on the line to the subtotal. The
+                        ' discount is recomputed from the whole running total each time, so it
+                        ' always matches the final subtotal.
                         ' For example, a subtotal of 1000 with a stored percent of 0.1 gives -100,
                         ' and a Total of 900.
-                        totalamount = totalamount + (GetValue(dr.Item("Qty")) * GetValue(dr.Item("RetailPrice")))
+                        totalamount = totalamount + (GetValue(dr.Item("Qty")) * defaultprice)
                         discountamt = totalamount * GetValue(dr.Item("CustomerDiscountPercent")) * -1
 
                         txtResponse.Text &= "Row Number: " & orderrow & " UPC: " & dr.Item("UPCNumber") & " INSERTED" & vbCrLf

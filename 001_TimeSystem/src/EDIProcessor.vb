@@ -343,4 +343,35 @@ Partial Public Class EDIProcessor
         End If
     End Sub
 
+    Private Sub btnBrowse1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse1.Click
+        Dim FolderBrowser As New FolderBrowserDialog
+
+        ' Show the FolderBrowserDialog.
+        FolderBrowser.ShowNewFolderButton = True
+        Dim result As DialogResult = FolderBrowser.ShowDialog()
+        If (result = Windows.Forms.DialogResult.OK) Then
+            txtEDIArchiveFolder.Text = FolderBrowser.SelectedPath
+            ' The import joins this text straight to the archived file name, so it must end
+            ' with "\".
+            If Mid(txtEDIArchiveFolder.Text, txtEDIArchiveFolder.Text.Length, 1) <> "\" Then
+                txtEDIArchiveFolder.Text &= "\"
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Saves both folder boxes to the settings the Load handler reads, the Test ones when the
+    ''' configured database name contains "FFITest".
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If InStr(My.Settings.DefaultDBName, "FFITest") = 0 Then
+            My.Settings.EDIArchiveFolder = txtEDIArchiveFolder.Text
+            My.Settings.EDIAckFolder = txtEDIAckFolder.Text
+        Else
+            My.Settings.EDIArchiveFolderTest = txtEDIArchiveFolder.Text
+            My.Settings.EDIAckFolderTest = txtEDIAckFolder.Text
+        End If
+        My.Settings.Save()
+    End Sub
+
 End Class

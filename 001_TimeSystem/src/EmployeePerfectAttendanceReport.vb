@@ -99,6 +99,7 @@ Public Class EmployeePerfectAttendanceReport
         oTR.ProcessReport()
 
         oTR.MdiParent = Me.MdiParent
+        oTR.Show()
 
     End Sub
 

@@ -90,6 +90,7 @@ Public Class EmploymentHistoryReport
         RC.SetReport_ReturnObjectType(ReportProcessQueue.ReportType.Report)
         RC.ProcessReport()
         RC.MdiParent = Me.MdiParent
+        RC.Show()
 
     End Sub
 

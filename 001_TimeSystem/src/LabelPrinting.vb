@@ -582,4 +582,21 @@ Module LabelPrinting
 
     End Sub
 
+    ''' <summary>
+    ''' GS1 (UCC-128) mod-10 check digit of a digit string: from the rightmost digit the weights are
+    ''' 3, 1, 3, 1, ...; the check digit brings the weighted sum up to a multiple of ten. Leading zeros
+    ''' add nothing, so the value may be padded on the left.
+    ''' </summary>
+    Public Function GetUCC128CheckDigit(ByVal digits As String) As String
+        Dim Sum As Integer = 0
+        Dim Weight As Integer = 3
+
+        For i As Integer = digits.Length - 1 To 0 Step -1
+            Sum += Val(digits.Chars(i)) * Weight
+            Weight = 4 - Weight
+        Next
+
+        Return ((10 - (Sum Mod 10)) Mod 10).ToString
+    End Function
+
 End Module

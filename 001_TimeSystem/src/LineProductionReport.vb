@@ -13,7 +13,7 @@ Public Class LineProductionReport
     End Sub
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         Dim LoadReportInstance As New ReportProcessQueue
-        LoadReportInstance.SetReport_Name("LineProductionReportPrint")
+        LoadReportInstance.SetReport_Name("LineProcuctionReportPrint")
         LoadReportInstance.SetReport_Setup(MDI.TimeSystemReportingSetup)
         LoadReportInstance.SetReport_CurrentUser(MDI.CURRENTUSER)
         LoadReportInstance.SetReport_StartDate(dtStart.Value.Date)

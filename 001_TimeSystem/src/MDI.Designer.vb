@@ -44,6 +44,7 @@ Partial Class MDI
         Me.QBToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.QBSyncToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.CyrocExportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CyrocTCPTestToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EDIToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EDIImportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EDINavigatorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -201,7 +202,7 @@ Partial Class MDI
         '
         'QBToolStripMenuItem
         '
-        Me.QBToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.QBSyncToolStripMenuItem1, Me.CyrocExportToolStripMenuItem})
+        Me.QBToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.QBSyncToolStripMenuItem1, Me.CyrocExportToolStripMenuItem, Me.CyrocTCPTestToolStripMenuItem})
         Me.QBToolStripMenuItem.Name = "QBToolStripMenuItem"
         Me.QBToolStripMenuItem.Size = New System.Drawing.Size(71, 20)
         Me.QBToolStripMenuItem.Text = "QB/Cyroc"
@@ -217,6 +218,12 @@ Partial Class MDI
         Me.CyrocExportToolStripMenuItem.Name = "CyrocExportToolStripMenuItem"
         Me.CyrocExportToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
         Me.CyrocExportToolStripMenuItem.Text = "Cyroc Sync"
+        '
+        'CyrocTCPTestToolStripMenuItem
+        '
+        Me.CyrocTCPTestToolStripMenuItem.Name = "CyrocTCPTestToolStripMenuItem"
+        Me.CyrocTCPTestToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
+        Me.CyrocTCPTestToolStripMenuItem.Text = "Cyroc TCP Test"
         '
         'EDIToolStripMenuItem
         '
@@ -545,6 +552,7 @@ Partial Class MDI
     Friend WithEvents LineProductionCostsReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ImportLogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CyrocExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CyrocTCPTestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EDIImportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EDINavigatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EDIPartnerFileEntryEditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

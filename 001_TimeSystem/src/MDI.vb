@@ -408,7 +408,7 @@ Public Class MDI
             rpt.SetReport_Preview(True)
             rpt.SetReport_ReturnObjectType(2)
             rpt.ProcessReport()
-            rpt.MdiParent = Me.MdiParent
+            rpt.MdiParent = Me
             rpt.Show()
         Else
             MessageBox.Show("You do not have permission to view this screen or report.", "Permission Denied", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -590,9 +590,9 @@ Public Class MDI
 
     Private Sub Nebraska850ImportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If ValidatePermission("EDI Import") Then
-            EDI850Import.MdiParent = Me
-            EDI850Import.Show()
-            EDI850Import.WindowState = FormWindowState.Normal
+            EDIProcessor.MdiParent = Me
+            EDIProcessor.Show()
+            EDIProcessor.WindowState = FormWindowState.Normal
         Else
             MessageBox.Show("You do not have permission to view this screen or report.", "Permission Denied", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
@@ -699,7 +699,7 @@ Public Class MDI
         End If
     End Sub
 
-    Private Sub CyrocTCPTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CyrocTCPTestToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CyrocTCPTestToolStripMenuItem.Click
         If ValidatePermission("Time System - Cyroc Export") Then
             CyrocTest.MdiParent = Me
             CyrocTest.Show()

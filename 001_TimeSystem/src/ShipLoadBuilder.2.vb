@@ -7,7 +7,7 @@ Partial Public Class ShipLoadBuilder
     ''' Reissues every shipment and invoice on the load from the form's current values, then
     ''' prints one master BOL listing all the shipments.
     ''' </summary>
-    Private Sub btnUpdateShipmentInvoice_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnUpdateShipmentInvoice_Click(sender As System.Object, e As System.EventArgs) Handles btnUpdateShipmentInvoice.Click
         Dim SQL As String = ""
         Dim Cmd As New SqlCommand
         Dim Cmd2 As New SqlCommand
@@ -352,7 +352,7 @@ Partial Public Class ShipLoadBuilder
 
     End Sub
 
-    Private Sub cmbShipMethod_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
-
+    Private Sub cmbShipMethod_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbShipMethod.SelectedIndexChanged
+        If Not LoadingOrder Then NotSaved = True
     End Sub
 End Class

@@ -1,0 +1,14 @@
+' The Crystal report crptEmployeeFMLADetailReport (in Crystal, a class generated from its .rpt design), for
+' Reporting.EmployeeFMLADetailReportPrint: declares the report objects that function looks up by name.
+Public Class crptEmployeeFMLADetailReport
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportDocument
+
+    Public Sub New()
+        AddText("txtHeader1")
+        AddText("txtHeader2")
+        AddText("txtHeader3")
+        AddText("txtHeader4")
+        AddText("txtDateRange")
+    End Sub
+
+End Class

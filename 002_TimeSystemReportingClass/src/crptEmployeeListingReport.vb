@@ -1,0 +1,13 @@
+' The Crystal report crptEmployeeListingReport (in Crystal, a class generated from its .rpt design), for
+' Reporting.EmployeeListingReportPrint: declares the report objects that function looks up by name.
+Public Class crptEmployeeListingReport
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportDocument
+
+    Public Sub New()
+        AddText("txtHeader1")
+        AddText("txtHeader2")
+        AddText("txtHeader3")
+        AddText("txtHeader4")
+    End Sub
+
+End Class

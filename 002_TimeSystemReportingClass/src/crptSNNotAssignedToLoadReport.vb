@@ -1,0 +1,12 @@
+' The Crystal report crptSNNotAssignedToLoadReport (in Crystal, a class generated from its .rpt design), for
+' Reporting.SNNotAssignedToLoadReportPrint: declares the report objects that function looks up by name.
+Public Class crptSNNotAssignedToLoadReport
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportDocument
+
+    Public Sub New()
+        AddText("txtHeader2")
+        AddText("txtHeader3")
+        AddText("txtHeader4")
+    End Sub
+
+End Class

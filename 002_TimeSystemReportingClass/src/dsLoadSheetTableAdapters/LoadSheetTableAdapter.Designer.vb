@@ -1,0 +1,81 @@
+Option Strict Off
+Option Explicit On
+
+Namespace dsLoadSheetTableAdapters
+
+    '''<summary>
+    '''Fills dsLoadSheet.LoadSheetDataTable: the load and one row per load item, in stop order.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class LoadSheetTableAdapter
+        Inherits Global.System.ComponentModel.Component
+
+        Private _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+
+        Private _clearBeforeFill As Boolean
+
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+
+        Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+                    Me._connection.ConnectionString = Global.TimeSystemReportingClass.My.MySettings.Default.CS
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+            End Set
+        End Property
+
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsLoadSheet.LoadSheetDataTableDataTable, ByVal LoadID As Long) As Integer
+            Dim command As New Global.System.Data.SqlClient.SqlCommand("SELECT Loads.ID AS LoadID,Loads.LoadDate,Loads.ShipDate,Loads.TrackNumber,Loads.SealNumber,Loads.ShipMethod,Loads.TotalCubes,Loads.TotalWeight,Loads.TotalPieces,Loads.PrePaid,
+LoadItems.ID AS LoadItemID,LoadItems.StopNumber,LoadItems.LoadQty,LoadItems.OrderID,OrderItems.Row,OrderItems.ItemName,OrderItems.Size1,OrderItems.Size2,OrderItems.Color,
+OrderItems.ItemID,OrderItems.Size1ID,OrderItems.Size2ID,OrderItems.ColorID,Customer.Name AS CustomerName,
+Orders.ShipTo,Orders.ShipToAddress1,Orders.ShipToAddress2,Orders.ShipToCity,Orders.ShipToState,Orders.ShipToZip,Orders.ShipToPhone1,Orders.ShipToPhone2,Orders.ShipToCell,Orders.ShipToFax,Orders.ShipToEmail,
+Orders.OrderNumber,Orders.OrderDate,Plants.Name AS PlantName,ISNULL(LoadItems.LoadQty,0)*ISNULL(OrderItems.SeatsEach,0) AS TotalSeats,CAST(CAST(Orders.RequestedShipDate AS DATE) AS VARCHAR(10)) AS ScheduleDate2
+FROM Loads
+INNER JOIN LoadItems ON Loads.ID=LoadItems.LoadID
+LEFT JOIN OrderItems ON LoadItems.OrderID=OrderItems.OrderID AND LoadItems.OrderRow=OrderItems.Row
+LEFT JOIN Orders ON LoadItems.OrderID=Orders.ID
+LEFT JOIN Customer ON Orders.CustomerID=Customer.ID
+LEFT JOIN Plants ON Orders.PlantID=Plants.ID
+WHERE Loads.ID=@LoadID
+ORDER BY LoadItems.StopNumber,LoadItems.OrderID,OrderItems.Row", Me.Connection)
+            command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LoadID", Global.System.Data.SqlDbType.BigInt)).Value = LoadID
+            Me.Adapter.SelectCommand = command
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+    End Class
+
+End Namespace

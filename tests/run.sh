@@ -1,0 +1,27 @@
+#!/usr/bin/env bash
+# Builds everything and runs the tests under Mono, with an Xvfb screen for the windows.
+# Ends with the line "N passed, N failed"; exits non-zero when the build or a test fails.
+set -uo pipefail
+cd "$(dirname "$0")/.."
+dotnet build TimeSystem.sln -c Release -nologo -v q -clp:ErrorsOnly || exit 1
+
+display=:$((90 + RANDOM % 100))
+Xvfb "$display" -screen 0 1280x1024x24 >/dev/null 2>&1 &
+xvfb=$!
+trap 'kill $xvfb 2>/dev/null' EXIT
+sleep 1
+export DISPLAY=$display MONO_IOMAP=all
+
+runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48" -name xunit.console.exe | head -1)
+log=$(mktemp)
+mono "$runner" tests/TimeSystem.Tests/bin/Release/net48/TimeSystem.Tests.dll -noshadow -parallel none 2>&1 | tee "$log"
+status=${PIPESTATUS[0]}
+summary=$(grep -E "Total: [0-9]+" "$log" | tail -1)
+total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$summary")
+failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$summary")
+errors=$(sed -E 's/.*Errors: ([0-9]+).*/\1/' <<<"$summary")
+skipped=$(sed -E 's/.*Skipped: ([0-9]+).*/\1/' <<<"$summary")
+rm -f "$log"
+if [ -z "$summary" ]; then echo "0 passed, 1 failed"; exit 1; fi
+echo "$((total - failed - skipped)) passed, $((failed + errors)) failed"
+[ "$status" -eq 0 ] && [ "$failed" -eq 0 ] && [ "$errors" -eq 0 ]
