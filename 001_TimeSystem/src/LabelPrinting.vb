@@ -62,7 +62,7 @@ Module LabelPrinting
                     ZPLData = Replace(ZPLData, "#Orders.ShipToAddress2#", objReader.Item("ShipToAddress2"))
                     ZPLData = Replace(ZPLData, "#Orders.ShipToCity#", objReader.Item("ShipToCity"))
                     ZPLData = Replace(ZPLData, "#Orders.ShipToState#", objReader.Item("ShipToState"))
-                    ZPLData = Replace(ZPLData, "#Orders.ShipTo.Zip#", objReader.Item("ShipToZip"))
+                    ZPLData = Replace(ZPLData, "#Orders.ShipToZip#", objReader.Item("ShipToZip"))
                     ZPLData = Replace(ZPLData, "#OrderItems.Row#", objReader.Item("OrderRow"))
                     ZPLData = Replace(ZPLData, "#OrderItems.ItemName#", objReader.Item("ItemName"))
                     ZPLData = Replace(ZPLData, "#OrderItems.Size1#", objReader.Item("Size1"))

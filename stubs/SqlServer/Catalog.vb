@@ -48,9 +48,11 @@ Friend Class Catalog
     Private Sub Create()
         Console.WriteLine("creating catalog " & Name & " in " & FilePath)
         Using connection = Connect()
-            Dim none As New Dictionary(Of String, Object)
-            Execute(connection, "CREATE TABLE _Procedures (Name TEXT PRIMARY KEY COLLATE NOCASE, Definition TEXT)", none)
+            Using command As New SqliteCommand("CREATE TABLE _Procedures (Name TEXT COLLATE NOCASE PRIMARY KEY, Definition TEXT)", connection)
+                command.ExecuteNonQuery()
+            End Using
             If String.IsNullOrEmpty(SchemaFile) Then Return
+            Dim none As New Dictionary(Of String, Object)
             Dim script = File.ReadAllText(SchemaFile)
             For Each batch In Regex.Split(script, "^\s*GO\s*;?\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
                 For Each result In Execute(connection, batch, none).Where(Function(r) r.ErrorText IsNot Nothing)
@@ -90,9 +92,9 @@ Friend Class Catalog
                     Using reader = command.ExecuteReader()
                         If reader.FieldCount > 0 Then
                             ReadRows(reader, result)
-                        ElseIf {"INSERT", "UPDATE", "DELETE"}.Contains(verb) Then
+                        ElseIf verb = "INSERT" OrElse verb = "UPDATE" OrElse verb = "DELETE" Then
                             result.Count = reader.RecordsAffected
-                            result.Command = {&HC3, &HC5, &HC4}({"INSERT", "UPDATE", "DELETE"}.ToList().IndexOf(verb))
+                            result.Command = If(verb = "INSERT", &HC3, If(verb = "UPDATE", &HC5, &HC4))
                         End If
                     End Using
                 End Using
@@ -186,7 +188,10 @@ Friend Class Catalog
             nameEnd += 2
         End While
         Dim procedure As New Procedure With {.Name = words(nameEnd).Text.Trim("["c, "]"c)}
-        Dim declarations = words.GetRange(nameEnd + 1, asAt - nameEnd - 1).Where(Function(t) Not t.IsSym("(") AndAlso Not t.IsSym(")")).ToList()
+        Dim declarations = words.GetRange(nameEnd + 1, asAt - nameEnd - 1)
+        If declarations.Count > 0 AndAlso declarations(0).IsSym("(") AndAlso TSql.Closing(declarations, 0) = declarations.Count - 1 Then
+            declarations = declarations.GetRange(1, declarations.Count - 2)
+        End If
         For Each declaration In TSql.SplitAtCommas(declarations).Where(Function(d) d.Count > 0)
             Dim equals = declaration.FindIndex(Function(t) t.IsSym("="))
             Dim value As Object = DBNull.Value

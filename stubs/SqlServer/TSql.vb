@@ -55,7 +55,7 @@ Friend Module TSql
                 End While
                 tokens.Add(Token.Blank)
             ElseIf c = "-"c AndAlso CharAt(sql, i + 1) = "-"c Then
-                i = sql.IndexOf(vbLf, i)
+                i = sql.IndexOf(ControlChars.Lf, i)
                 If i < 0 Then i = sql.Length
                 tokens.Add(Token.Blank)
             ElseIf c = "/"c AndAlso CharAt(sql, i + 1) = "*"c Then
@@ -204,6 +204,8 @@ Friend Module TSql
                 ' SQLite keeps no such thing
             ElseIf t.IsWord("@@IDENTITY") Then
                 tokens.Add(New Token(TokenKind.Word, "last_insert_rowid()"))
+            ElseIf t.IsWord("@@ROWCOUNT") Then
+                tokens.Add(New Token(TokenKind.Word, "changes()"))
             ElseIf t.Kind = TokenKind.Word AndAlso t.Text.StartsWith("@") Then
                 If Not parameters.ContainsKey(t.Text) Then Throw New ArgumentException("Must declare the scalar variable """ & t.Text & """.")
                 Dim value = parameters(t.Text)
@@ -224,7 +226,7 @@ Friend Module TSql
         Dim i = 0
         While i < tokens.Count
             Dim t = tokens(i)
-            Dim previous = Words(output).LastOrDefault()
+            Dim previous = Neighbour(output, output.Count, -1)
             If t.IsSym("(") AndAlso Closing(tokens, i) > 0 Then
                 Dim close = Closing(tokens, i)
                 Dim inner = RewriteLevel(tokens.GetRange(i + 1, close - i - 1))
@@ -255,7 +257,7 @@ Friend Module TSql
         ' "+" next to a string joins strings
         For k = 0 To output.Count - 1
             If output(k).IsSym("+") Then
-                Dim left = Words(output.Take(k)).LastOrDefault(), right = Words(output.Skip(k + 1)).FirstOrDefault()
+                Dim left = Neighbour(output, k, -1), right = Neighbour(output, k, 1)
                 If (left IsNot Nothing AndAlso left.IsText) OrElse (right IsNot Nothing AndAlso right.IsText) Then
                     output(k) = New Token(TokenKind.Sym, "||")
                 End If
@@ -263,6 +265,16 @@ Friend Module TSql
         Next
         If limit IsNot Nothing Then output.AddRange({Token.Blank, New Token(TokenKind.Word, "LIMIT " & limit)})
         Return output
+    End Function
+
+    ''' <summary>The nearest token before (direction -1) or after (1) index that is not space.</summary>
+    Private Function Neighbour(tokens As List(Of Token), index As Integer, direction As Integer) As Token
+        Dim k = index + direction
+        While k >= 0 AndAlso k < tokens.Count
+            If tokens(k).Kind <> TokenKind.Space Then Return tokens(k)
+            k += direction
+        End While
+        Return Nothing
     End Function
 
     Private Function IsTextExpression(tokens As List(Of Token)) As Boolean
@@ -433,7 +445,7 @@ Friend Module TSql
     Private Function ColumnDefinition(parts As List(Of Token)) As String
         Dim none As New Dictionary(Of String, Object)
         Dim identity = parts.Any(Function(t) t.IsWord("IDENTITY"))
-        Dim type = parts(1).Text
+        Dim type = parts(1).Text.Trim("["c, "]"c)
         Dim i = 2
         If i < parts.Count AndAlso parts(i).IsSym("(") Then
             Dim close = Closing(parts, i)

@@ -111,6 +111,48 @@ Public Module App
         Throw New InvalidOperationException("The SQL Server stand-in did not start.")
     End Sub
 
+    ''' <summary>
+    ''' Starts the program on a new catalog holding a company, the user "tester" (password "secret")
+    ''' and the given permissions, then logs in through the login screen. Gives the connection string.
+    ''' </summary>
+    Public Function LogIn(ByVal ParamArray permissions() As String) As String
+        Dim cs = StartProgram()
+        Dim userID = Sql(cs, "SELECT ID FROM [User] WHERE UserName = 'tester'")
+        For Each permission In permissions
+            Sql(cs, "INSERT INTO UserPermission (UserID, PermissionName) VALUES (@p0, @p1)", userID, permission)
+        Next
+        OnUi(Sub()
+                 With TimeSystem.My.MyProject.Forms.Login2
+                     .txtUserName.Text = "tester"
+                     .txtPassword.Text = "secret"
+                     .btnLogin.PerformClick()
+                 End With
+             End Sub)
+        Return cs
+    End Function
+
+    ''' <summary>Opens the main window on a new catalog, with the login screen showing; gives the connection string.</summary>
+    Public Function StartProgram() As String
+        Reset()
+        Dim cs = NewCatalog()
+        Sql(cs, "INSERT INTO [User] (UserName, Password, InActive) VALUES ('tester', 'secret', 0)")
+        Sql(cs, "INSERT INTO Company (COMPANYNAME1, COMPANYADDRESS1, COMPANYCITY, COMPANYSTATE, COMPANYZIP, COMPANYPHONE, MINAPPVERSION) " &
+                "VALUES ('Acme Seating', '1 Main St', 'Lincoln', 'NE', '68508', '402-555-0100', 1)")
+        OnUi(Sub()
+                 TimeSystem.My.MySettings.Default("DBCONNECTIONTestLocal") = cs
+                 TimeSystem.My.MySettings.Default.DefaultDBName = cs
+                 TimeSystem.My.MySettings.Default.WorkstationName = "TEST"
+                 TimeSystem.My.MySettings.Default.ClockInOutStation = "False"
+                 TimeSystem.My.MyProject.Forms.MDI.Show()
+             End Sub)
+        Return cs
+    End Function
+
+    ''' <summary>The open screen of the given type, if any.</summary>
+    Public Function Screen(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
     Private Function Command(ByVal cs As String, ByVal sql As String, ByVal args() As Object) As SqlCommand
         Dim cmd As New SqlCommand(sql, New SqlConnection(cs))
         For i = 0 To args.Length - 1

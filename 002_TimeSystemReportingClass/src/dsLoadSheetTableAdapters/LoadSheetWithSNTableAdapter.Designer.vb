@@ -61,7 +61,7 @@ LoadItems.ID AS LoadItemID,LoadItems.StopNumber,LoadItems.LoadQty,LoadItems.Orde
 OrderItems.ItemID,OrderItems.Size1ID,OrderItems.Size2ID,OrderItems.ColorID,Customer.Name AS CustomerName,
 Orders.ShipTo,Orders.ShipToAddress1,Orders.ShipToAddress2,Orders.ShipToCity,Orders.ShipToState,Orders.ShipToZip,Orders.ShipToPhone1,Orders.ShipToPhone2,Orders.ShipToCell,Orders.ShipToFax,Orders.ShipToEmail,
 Orders.OrderNumber,Orders.OrderDate,(SELECT COUNT(*) FROM ItemSN ProdSN WHERE ProdSN.BCScannedOrderID=LoadItems.OrderID AND ProdSN.BCScannedOrderRow=LoadItems.OrderRow) AS ProdQty,
-ItemSN.ID AS SN,LoadItems.WarehouseLocation AS LoadWarehouseLocation,ItemSN.WarehouseLocation,ItemSN.ScannedDate,ItemSN.ScannedLine,
+ItemSN.ID AS SN,Loads.WarehouseLocation AS LoadWarehouseLocation,ItemSN.WarehouseLocation,ItemSN.ScannedDate,ItemSN.ScannedLine,
 ItemSN.LoadSNScanDate,ItemSN.LoadSNScanBy,ItemSN.LoadSNEmployeeBadge AS LoadSNEmployeeBadgee,CAST(CAST(Orders.RequestedShipDate AS DATE) AS VARCHAR(10)) AS ScheduleDate2
 FROM Loads
 INNER JOIN LoadItems ON Loads.ID=LoadItems.LoadID
