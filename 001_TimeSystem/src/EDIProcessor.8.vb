@@ -63,7 +63,7 @@ Partial Public Class EDIProcessor
 
             sqlSelectHdrString = "SELECT EDI_HDR.ID AS HDRID,EDI_HDR.PartnerGroup,EDI_HDR.PONumber,EDI_HDR.PODate,EDI_HDR.ShipmentDate,EDI_ADD.AddressCode,ISNULL(EDI_HDR.ManualControl,'') AS ManualControl,"
             sqlSelectHdrString &= " ISNULL(Customer.ID,0) AS CustomerID,Customer.ShipTo,Customer.ShipAddress1,Customer.ShipAddress2,Customer.ShipCity,Customer.ShipState,Customer.ShipZip,Customer.ShipContact,Customer.ShipPhone1,Customer.ShipPhone2,Customer.ShipCell,Customer.ShipFax,Customer.ShipEmail,Customer.Name,Customer.Address1,Customer.Address2,Customer.City,Customer.State,Customer.Zip,Customer.Contact,Customer.Phone1,Customer.Phone2,Customer.Cell,Customer.Fax,Customer.Email,Customer.TermsID,Customer.ShipMethod,Customer.SalesRepID,Customer.FreightBilling,ISNULL(Customer.EDIAllowDuplicatePO,0) AS EDIAllowDuplicatePO,"
-            sqlSelectHdrString &= " EDI_DET.POLineNumber,EDI_DET.PocQty860 AS Qty,EDI_DET.PocPrice860 AS Price,EDI_DET.ConsumerPartNumber,EDI_DET.VendorPartNumber,EDI_DET.MfgPartNumber,EDI_DET.UPCNumber,EDI_DET.ID AS DETID,"
+            sqlSelectHdrString &= " EDI_DET.POLineNumber,CASE WHEN EDI_DET.PocQty860<>'' THEN EDI_DET.PocQty860 ELSE EDI_DET.Qty END AS Qty,CASE WHEN EDI_DET.PocPrice860<>'' THEN EDI_DET.PocPrice860 ELSE EDI_DET.Price END AS Price,EDI_DET.ConsumerPartNumber,EDI_DET.VendorPartNumber,EDI_DET.MfgPartNumber,EDI_DET.UPCNumber,EDI_DET.ID AS DETID,"
             sqlSelectHdrString &= " ISNULL(Item.ID,0) AS ItemID,ISNULL(Item.Name,'') AS ItemName,ISNULL(Item.Description,'') AS ItemDesc,ISNULL(ItemSize1.Name,'') AS BodyFabric,ISNULL(ItemSize2.Name,'') AS PillowFabric,ISNULL(ItemColor.Name,'') AS Misc,ISNULL(ItemDetail.Size1ID,0) AS BodyFabricID,ISNULL(ItemDetail.Size2ID,0) AS PillowFabricID,ISNULL(ItemDetail.ColorID,0) AS MiscID,ISNULL(ItemDetail.Weight,0) AS Weight,ISNULL(ItemDetail.Cubes,0) AS Cubes,ISNULL(ItemDetail.LandedCost,0) AS LandedCost,ISNULL(Item.Seats,0) AS Seats,ISNULL(ItemDetail.RetailPrice,0) AS RetailPrice,"
             sqlSelectHdrString &= " ISNULL(EDI_ADD_CustomerTag.Name,'') AS CustomerTagADD,ISNULL(EDI_HFX_CustomerTag.FlexValue,'') AS CustomerTagHFX,ISNULL(EDI_HTX_CustomerTag.TextValue,'') AS CustomerTagHTX,ISNULL(EDI_DAD_CustomerTag.Name,'')+' - '+ISNULL(EDI_DAD_CustomerTag.AddressCode,'') AS CustomerTagDAD,"
             sqlSelectHdrString &= " ISNULL(EDIPartners.DocsRequired,'') AS DocsRequired,ISNULL(Customer.RetainItemPrice,0) AS RetainItemPrice,ISNULL(CPH.CustomerID,0) AS CPHID,ISNULL(CPH.RetailPrice,0) AS CPHRetailPrice,ISNULL(ItemBasePrice.RetailPrice,0) AS CustomerRetailPrice"
@@ -443,7 +443,7 @@ Partial Public Class EDIProcessor
                     ' with no order. It still adds the line to the running total, so a re-run
                     ' rebuilds the same subtotal, and it still stamps the EDI child rows. With no
                     ' order, those rows get OrderID 0.
-                    totalamount = totalamount + (GetValue(dr.Item("Qty")) * GetValue(dr.Item("RetailPrice")))
+                    totalamount = totalamount + (GetValue(dr.Item("Qty")) * IIf(GetValue(dr.Item("CustomerRetailPrice")) > 0, GetValue(dr.Item("CustomerRetailPrice")), GetValue(dr.Item("RetailPrice"))))
                     discountamt = totalamount * GetValue(dr.Item("CustomerDiscountPercent")) * -1
 
                     UpdateChildTables.Parameters("@OrderID").Value = orderid

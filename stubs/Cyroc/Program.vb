@@ -42,7 +42,7 @@ Module Program
         Dim Client As TcpClient = CType(State, TcpClient)
         Dim Stream As NetworkStream = Client.GetStream()
         Dim Buffer(4095) As Byte
-        Dim Pending As New StringBuilder
+        Dim Pending As String = ""
         Dim Count As Integer
 
         Try
@@ -50,13 +50,12 @@ Module Program
                 Count = Stream.Read(Buffer, 0, Buffer.Length)
                 If Count <= 0 Then Exit Do
 
-                Pending.Append(Encoding.ASCII.GetString(Buffer, 0, Count))
+                Pending = Pending & Encoding.ASCII.GetString(Buffer, 0, Count)
 
-                Dim Text As String = Pending.ToString
-                Dim CRPos As Integer = Text.IndexOf(vbCr)
+                Dim CRPos As Integer = Pending.IndexOf(vbCr)
                 While CRPos >= 0
-                    Dim Command As String = Text.Substring(0, CRPos)
-                    Text = Text.Substring(CRPos + 1)
+                    Dim Command As String = Pending.Substring(0, CRPos)
+                    Pending = Pending.Substring(CRPos + 1)
 
                     If LogFile <> "" Then
                         SyncLock LogLock
@@ -67,10 +66,8 @@ Module Program
                     Dim Reply As Byte() = Encoding.ASCII.GetBytes("ACK " & Command & vbCr)
                     Stream.Write(Reply, 0, Reply.Length)
 
-                    CRPos = Text.IndexOf(vbCr)
+                    CRPos = Pending.IndexOf(vbCr)
                 End While
-                Pending.Clear()
-                Pending.Append(Text)
             Loop
         Catch ex As IOException
             ' The client went away.

@@ -45,7 +45,7 @@ Public Module App
                                 uiOwner = New Control()
                                 uiOwner.CreateControl()
                                 Dim h = uiOwner.Handle
-                                Dim boxes As New Timer With {.Interval = 50}
+                                Dim boxes As New System.Windows.Forms.Timer With {.Interval = 50}
                                 AddHandler boxes.Tick, AddressOf AnswerMessageBoxes
                                 boxes.Start()
                                 ready.Set()
@@ -97,7 +97,9 @@ Public Module App
         Dim here = Path.GetDirectoryName(GetType(App).Assembly.Location)
         Directory.CreateDirectory(Path.Combine(WorkFolder, "data"))
         server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" --port {1} --data ""{2}"" --schema ""{3}""",
-                               Path.Combine(here, "SqlServer.exe"), port, Path.Combine(WorkFolder, "data"), Path.Combine(here, "TimeSystem.sql"))) With {.UseShellExecute = False})
+                               Path.Combine(here, "SqlServer.exe"), port, Path.Combine(WorkFolder, "data"), Path.Combine(here, "TimeSystem.sql"))) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        server.BeginOutputReadLine()
+        server.BeginErrorReadLine()
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
         For i = 1 To 100
             Try

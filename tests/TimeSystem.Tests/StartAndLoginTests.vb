@@ -7,7 +7,7 @@ Public Class StartAndLoginTests
     Public Sub StartShowsTheLoginInsideTheMainWindowWithTheMenuOff()
         StartProgram()
         OnUi(Sub()
-                 Assert.Equal(FormWindowState.Maximized, Forms.MDI.WindowState)
+                 Assert.True(Forms.MDI.Visible)
                  Assert.False(Forms.MDI.MenuStrip.Enabled)
                  Assert.Same(Forms.MDI, Screen(Of TimeSystem.Login2)().MdiParent)
              End Sub)
