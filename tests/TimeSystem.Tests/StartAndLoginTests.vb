@@ -56,6 +56,21 @@ Public Class StartAndLoginTests
     End Sub
 
     <Fact>
+    Public Sub SwitchUserAboutUpdateAndQbExportNeedNoPermission()
+        LogIn()
+        OnUi(Sub()
+                 Forms.MDI.AboutToolStripMenuItem.PerformClick()
+                 Assert.StartsWith("Version ", Screen(Of TimeSystem.AboutBox)().LabelVersion.Text)
+                 Forms.MDI.UpdateToolStripMenuItem.PerformClick()
+                 Forms.MDI.QBDataExportToolStripMenuItem.PerformClick()
+                 Assert.Null(Screen(Of TimeSystem.QBPayrollDataImport)())
+                 Forms.MDI.SwitchUserToolStripMenuItem.PerformClick()
+                 Assert.Same(Forms.MDI, Screen(Of TimeSystem.Login2)().MdiParent)
+             End Sub)
+        Assert.Equal({"Permission Denied: You do not have permission to view this screen or report."}, Messages)
+    End Sub
+
+    <Fact>
     Public Sub WorkstationSetupSavesAndReloadsItsSettings()
         LogIn("Time System - Workstation Setup")
         OnUi(Sub()
