@@ -100,7 +100,9 @@ Public Module App
                                Path.Combine(here, "SqlServer.exe"), port, Path.Combine(WorkFolder, "data"), Path.Combine(here, "TimeSystem.sql"))) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
         server.BeginOutputReadLine()
         server.BeginErrorReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
+        ' The runner may unload the tests' domain before the process ends: stop the server on either.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf StopServer
+        AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf StopServer
         For i = 1 To 100
             Try
                 Using c As New TcpClient("127.0.0.1", port)
@@ -154,6 +156,10 @@ Public Module App
     Public Function Screen(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
+
+    Private Sub StopServer(ByVal sender As Object, ByVal e As EventArgs)
+        If Not server.HasExited Then server.Kill()
+    End Sub
 
     Private Function Command(ByVal cs As String, ByVal sql As String, ByVal args() As Object) As SqlCommand
         Dim cmd As New SqlCommand(sql, New SqlConnection(cs))
