@@ -140,8 +140,8 @@ Public Module App
         Reset()
         Dim cs = NewCatalog()
         Sql(cs, "INSERT INTO [User] (UserName, Password, InActive) VALUES ('tester', 'secret', 0)")
-        Sql(cs, "INSERT INTO Company (COMPANYNAME1, COMPANYADDRESS1, COMPANYCITY, COMPANYSTATE, COMPANYZIP, COMPANYPHONE, MINAPPVERSION) " &
-                "VALUES ('Acme Seating', '1 Main St', 'Lincoln', 'NE', '68508', '402-555-0100', 1)")
+        Sql(cs, "INSERT INTO Company (COMPANYNAME1, COMPANYADDRESS1, COMPANYCITY, COMPANYSTATE, COMPANYZIP, COMPANYPHONE, MINAPPVERSION, PackingSlipReportFooter, InvoiceReportFooter) " &
+                "VALUES ('Acme Seating', '1 Main St', 'Lincoln', 'NE', '68508', '402-555-0100', 1, 'Thanks for shopping', 'Remit within 30 days')")
         OnUi(Sub()
                  TimeSystem.My.MySettings.Default("DBCONNECTIONTestLocal") = cs
                  TimeSystem.My.MySettings.Default.DefaultDBName = cs

@@ -58,7 +58,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub InvoiceReportPreviewsTheInvoiceWithTheCompanyFooter()
-        SeedShipments(LogInWithFooters("Thanks for shopping", "Remit within 30 days", "Invoice Report"))
+        SeedShipments(LogIn("Invoice Report"))
         OnUi(Sub()
                  Forms.MDI.InvoiceReportToolStripMenuItem.PerformClick()
                  With Screen(Of TimeSystem.InvoiceReport)()
@@ -78,7 +78,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub PackingSlipReportPreviewsTheShipmentWithTheCompanyFooter()
-        SeedShipments(LogInWithFooters("Thanks for shopping", "Remit within 30 days", "Packing Slip Report"))
+        SeedShipments(LogIn("Packing Slip Report"))
         OnUi(Sub()
                  Forms.MDI.PackingSlipReportToolStripMenuItem.PerformClick()
                  With Screen(Of TimeSystem.PackingSlipReport)()
@@ -259,20 +259,5 @@ Public Class ReportTests
         Sql(cs, "INSERT INTO Invoice (OrderID, ShipmentID, Subtotal, Total) VALUES (1, 1, 1000, 1000)")
         Sql(cs, "INSERT INTO Invoice (OrderID, ShipmentID, Subtotal, Total) VALUES (1, 2, 300, 300)")
     End Sub
-
-    ''' <summary>LogIn, with the company's packing slip and invoice footers set before the login loads them.</summary>
-    Private Function LogInWithFooters(ByVal packingSlipFooter As String, ByVal invoiceFooter As String, ByVal permission As String) As String
-        Dim cs = StartProgram()
-        Sql(cs, "UPDATE Company SET PackingSlipReportFooter = @p0, InvoiceReportFooter = @p1", packingSlipFooter, invoiceFooter)
-        Sql(cs, "INSERT INTO UserPermission (UserID, PermissionName) SELECT ID, @p0 FROM [User] WHERE UserName = 'tester'", permission)
-        OnUi(Sub()
-                 With Forms.Login2
-                     .txtUserName.Text = "tester"
-                     .txtPassword.Text = "secret"
-                     .btnLogin.PerformClick()
-                 End With
-             End Sub)
-        Return cs
-    End Function
 
 End Class
