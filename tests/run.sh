@@ -5,12 +5,13 @@ set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build TimeSystem.sln -c Release -nologo -v q -clp:ErrorsOnly || exit 1
 
-display=:$((90 + RANDOM % 100))
-Xvfb "$display" -screen 0 1280x1024x24 >/dev/null 2>&1 &
+# Xvfb picks a free display and writes its number once it is ready.
+displayfile=$(mktemp)
+Xvfb -displayfd 1 -screen 0 1280x1024x24 >"$displayfile" 2>/dev/null &
 xvfb=$!
-trap 'kill $xvfb 2>/dev/null' EXIT
-sleep 1
-export DISPLAY=$display MONO_IOMAP=all
+trap 'kill $xvfb 2>/dev/null; rm -f "$displayfile"' EXIT
+for _ in $(seq 50); do [ -s "$displayfile" ] && break; sleep 0.2; done
+export DISPLAY=:$(head -1 "$displayfile") MONO_IOMAP=all
 
 runner=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48" -name xunit.console.exe | head -1)
 log=$(mktemp)

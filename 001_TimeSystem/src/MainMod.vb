@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 ''' <summary>
 ''' Helpers shared by the screens: the MDI connections, permission checks, combo selection,
 ''' number reading, the company setup and the employees' SSN decrypt.

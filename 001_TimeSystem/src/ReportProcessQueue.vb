@@ -1,5 +1,3 @@
-Imports TimeSystemReportingClass
-
 ''' <summary>
 ''' Runs one report of TimeSystemReportingClass.Reporting. The SetReport_ setters keep the values,
 ''' ProcessReport calls the Reporting function whose name was set and shows a returned report

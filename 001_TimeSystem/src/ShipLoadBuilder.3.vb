@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Partial Public Class ShipLoadBuilder
     Inherits System.Windows.Forms.Form
 

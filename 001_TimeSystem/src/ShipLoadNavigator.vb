@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Lists the loads; opening one shows it in the Load Builder.
 ''' </summary>

@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 ''' <summary>
 ''' Lists the warehouse zones; opening one shows it in Warehouse Zone Entry/Edit.
 ''' </summary>

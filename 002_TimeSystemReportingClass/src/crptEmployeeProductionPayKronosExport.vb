@@ -1,9 +1,6 @@
 ' The Crystal report crptEmployeeProductionPayKronosExport (in Crystal, a class generated from its .rpt design), for
-' Reporting.EmployeeProductionPayKronosReportPrint: declares the report objects that function looks up by name.
+' Reporting.EmployeeProductionPayKronosReportPrint, which looks up none of its report objects.
 Public Class crptEmployeeProductionPayKronosExport
     Inherits CrystalDecisions.CrystalReports.Engine.ReportDocument
-
-    Public Sub New()
-    End Sub
 
 End Class

@@ -1,9 +1,6 @@
 ' The Crystal report crptEmployeeProductionPayKronosExportKronosData (in Crystal, a class generated from its .rpt design), for
-' Reporting.EmployeeProductionPayKronosKronosDataReportPrint: declares the report objects that function looks up by name.
+' Reporting.EmployeeProductionPayKronosKronosDataReportPrint, which looks up none of its report objects.
 Public Class crptEmployeeProductionPayKronosExportKronosData
     Inherits CrystalDecisions.CrystalReports.Engine.ReportDocument
-
-    Public Sub New()
-    End Sub
 
 End Class

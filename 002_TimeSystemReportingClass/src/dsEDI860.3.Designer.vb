@@ -40,28 +40,6 @@ Partial Public Class dsEDI860
     '''</summary>
     Public Class EDI860DataTableRowChangeEvent
         Inherits Global.System.EventArgs
-
-        Private eventRow As EDI860DataTableRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As EDI860DataTableRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As EDI860DataTableRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class EDI860DataTableDataTable

@@ -28,83 +28,16 @@ Partial Public Class dsEmployeeFMLADetail
     Partial Public Class EmployeeFMLADetailDataTableDataTable
         Inherits Global.System.Data.TypedTableBase(Of EmployeeFMLADetailDataTableRow)
         
-        Private columnEmployeeID As Global.System.Data.DataColumn
-        Private columnEmployeeName As Global.System.Data.DataColumn
-        Private columnDepartmentName As Global.System.Data.DataColumn
-        Private columnSupervisorName As Global.System.Data.DataColumn
-        Private columnPunchDate As Global.System.Data.DataColumn
-        Private columnPointName As Global.System.Data.DataColumn
-        Private columnHours As Global.System.Data.DataColumn
-        
         Public Sub New()
             MyBase.New
             Me.TableName = "EmployeeFMLADetailDataTable"
-            Me.InitClass
-        End Sub
-        
-        Public ReadOnly Property EmployeeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeID
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeName
-            End Get
-        End Property
-        
-        Public ReadOnly Property DepartmentNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDepartmentName
-            End Get
-        End Property
-        
-        Public ReadOnly Property SupervisorNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSupervisorName
-            End Get
-        End Property
-        
-        Public ReadOnly Property PunchDateColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPunchDate
-            End Get
-        End Property
-        
-        Public ReadOnly Property PointNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPointName
-            End Get
-        End Property
-        
-        Public ReadOnly Property HoursColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHours
-            End Get
-        End Property
-        
-        Default Public ReadOnly Property Item(ByVal index As Integer) As EmployeeFMLADetailDataTableRow
-            Get
-                Return CType(Me.Rows(index),EmployeeFMLADetailDataTableRow)
-            End Get
-        End Property
-        
-        Private Sub InitClass()
-            Me.columnEmployeeID = New Global.System.Data.DataColumn("EmployeeID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeID)
-            Me.columnEmployeeName = New Global.System.Data.DataColumn("EmployeeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeName)
-            Me.columnDepartmentName = New Global.System.Data.DataColumn("DepartmentName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDepartmentName)
-            Me.columnSupervisorName = New Global.System.Data.DataColumn("SupervisorName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSupervisorName)
-            Me.columnPunchDate = New Global.System.Data.DataColumn("PunchDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPunchDate)
-            Me.columnPointName = New Global.System.Data.DataColumn("PointName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPointName)
-            Me.columnHours = New Global.System.Data.DataColumn("Hours", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHours)
+            MyBase.Columns.Add("EmployeeID", GetType(Long))
+            MyBase.Columns.Add("EmployeeName", GetType(String))
+            MyBase.Columns.Add("DepartmentName", GetType(String))
+            MyBase.Columns.Add("SupervisorName", GetType(String))
+            MyBase.Columns.Add("PunchDate", GetType(Date))
+            MyBase.Columns.Add("PointName", GetType(String))
+            MyBase.Columns.Add("Hours", GetType(Double))
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -122,75 +55,9 @@ Partial Public Class dsEmployeeFMLADetail
     Partial Public Class EmployeeFMLADetailDataTableRow
         Inherits Global.System.Data.DataRow
         
-        Private tableEmployeeFMLADetailDataTable As EmployeeFMLADetailDataTableDataTable
-        
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableEmployeeFMLADetailDataTable = CType(Me.Table,EmployeeFMLADetailDataTableDataTable)
         End Sub
-        
-        Public Property EmployeeID() As Long
-            Get
-                Return CType(Me(Me.tableEmployeeFMLADetailDataTable.EmployeeIDColumn),Long)
-            End Get
-            Set
-                Me(Me.tableEmployeeFMLADetailDataTable.EmployeeIDColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeFMLADetailDataTable.EmployeeNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeFMLADetailDataTable.EmployeeNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property DepartmentName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeFMLADetailDataTable.DepartmentNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeFMLADetailDataTable.DepartmentNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property SupervisorName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeFMLADetailDataTable.SupervisorNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeFMLADetailDataTable.SupervisorNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property PunchDate() As Date
-            Get
-                Return CType(Me(Me.tableEmployeeFMLADetailDataTable.PunchDateColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeeFMLADetailDataTable.PunchDateColumn) = value
-            End Set
-        End Property
-        
-        Public Property PointName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeFMLADetailDataTable.PointNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeFMLADetailDataTable.PointNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property Hours() As Double
-            Get
-                Return CType(Me(Me.tableEmployeeFMLADetailDataTable.HoursColumn),Double)
-            End Get
-            Set
-                Me(Me.tableEmployeeFMLADetailDataTable.HoursColumn) = value
-            End Set
-        End Property
         
     End Class
     

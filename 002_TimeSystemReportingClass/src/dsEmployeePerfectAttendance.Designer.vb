@@ -28,92 +28,17 @@ Partial Public Class dsEmployeePerfectAttendance
     Partial Public Class EmployeePerfectAttendanceDataTableDataTable
         Inherits Global.System.Data.TypedTableBase(Of EmployeePerfectAttendanceDataTableRow)
         
-        Private columnEmployeeID As Global.System.Data.DataColumn
-        Private columnEmployeeName As Global.System.Data.DataColumn
-        Private columnLineName As Global.System.Data.DataColumn
-        Private columnDepartmentName As Global.System.Data.DataColumn
-        Private columnSupervisorName As Global.System.Data.DataColumn
-        Private columnPlantName As Global.System.Data.DataColumn
-        Private columnDaysWorked As Global.System.Data.DataColumn
-        Private columnTotalHours As Global.System.Data.DataColumn
-        
         Public Sub New()
             MyBase.New
             Me.TableName = "EmployeePerfectAttendanceDataTable"
-            Me.InitClass
-        End Sub
-        
-        Public ReadOnly Property EmployeeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeID
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeName
-            End Get
-        End Property
-        
-        Public ReadOnly Property LineNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLineName
-            End Get
-        End Property
-        
-        Public ReadOnly Property DepartmentNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDepartmentName
-            End Get
-        End Property
-        
-        Public ReadOnly Property SupervisorNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSupervisorName
-            End Get
-        End Property
-        
-        Public ReadOnly Property PlantNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPlantName
-            End Get
-        End Property
-        
-        Public ReadOnly Property DaysWorkedColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDaysWorked
-            End Get
-        End Property
-        
-        Public ReadOnly Property TotalHoursColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTotalHours
-            End Get
-        End Property
-        
-        Default Public ReadOnly Property Item(ByVal index As Integer) As EmployeePerfectAttendanceDataTableRow
-            Get
-                Return CType(Me.Rows(index),EmployeePerfectAttendanceDataTableRow)
-            End Get
-        End Property
-        
-        Private Sub InitClass()
-            Me.columnEmployeeID = New Global.System.Data.DataColumn("EmployeeID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeID)
-            Me.columnEmployeeName = New Global.System.Data.DataColumn("EmployeeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeName)
-            Me.columnLineName = New Global.System.Data.DataColumn("LineName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineName)
-            Me.columnDepartmentName = New Global.System.Data.DataColumn("DepartmentName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDepartmentName)
-            Me.columnSupervisorName = New Global.System.Data.DataColumn("SupervisorName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSupervisorName)
-            Me.columnPlantName = New Global.System.Data.DataColumn("PlantName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPlantName)
-            Me.columnDaysWorked = New Global.System.Data.DataColumn("DaysWorked", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDaysWorked)
-            Me.columnTotalHours = New Global.System.Data.DataColumn("TotalHours", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTotalHours)
+            MyBase.Columns.Add("EmployeeID", GetType(Long))
+            MyBase.Columns.Add("EmployeeName", GetType(String))
+            MyBase.Columns.Add("LineName", GetType(String))
+            MyBase.Columns.Add("DepartmentName", GetType(String))
+            MyBase.Columns.Add("SupervisorName", GetType(String))
+            MyBase.Columns.Add("PlantName", GetType(String))
+            MyBase.Columns.Add("DaysWorked", GetType(Long))
+            MyBase.Columns.Add("TotalHours", GetType(Double))
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -131,84 +56,9 @@ Partial Public Class dsEmployeePerfectAttendance
     Partial Public Class EmployeePerfectAttendanceDataTableRow
         Inherits Global.System.Data.DataRow
         
-        Private tableEmployeePerfectAttendanceDataTable As EmployeePerfectAttendanceDataTableDataTable
-        
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableEmployeePerfectAttendanceDataTable = CType(Me.Table,EmployeePerfectAttendanceDataTableDataTable)
         End Sub
-        
-        Public Property EmployeeID() As Long
-            Get
-                Return CType(Me(Me.tableEmployeePerfectAttendanceDataTable.EmployeeIDColumn),Long)
-            End Get
-            Set
-                Me(Me.tableEmployeePerfectAttendanceDataTable.EmployeeIDColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePerfectAttendanceDataTable.EmployeeNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePerfectAttendanceDataTable.EmployeeNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property LineName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePerfectAttendanceDataTable.LineNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePerfectAttendanceDataTable.LineNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property DepartmentName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePerfectAttendanceDataTable.DepartmentNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePerfectAttendanceDataTable.DepartmentNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property SupervisorName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePerfectAttendanceDataTable.SupervisorNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePerfectAttendanceDataTable.SupervisorNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property PlantName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePerfectAttendanceDataTable.PlantNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePerfectAttendanceDataTable.PlantNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property DaysWorked() As Long
-            Get
-                Return CType(Me(Me.tableEmployeePerfectAttendanceDataTable.DaysWorkedColumn),Long)
-            End Get
-            Set
-                Me(Me.tableEmployeePerfectAttendanceDataTable.DaysWorkedColumn) = value
-            End Set
-        End Property
-        
-        Public Property TotalHours() As Double
-            Get
-                Return CType(Me(Me.tableEmployeePerfectAttendanceDataTable.TotalHoursColumn),Double)
-            End Get
-            Set
-                Me(Me.tableEmployeePerfectAttendanceDataTable.TotalHoursColumn) = value
-            End Set
-        End Property
         
     End Class
     

@@ -28,128 +28,21 @@ Partial Public Class dsEmployeePunchDetail
     Partial Public Class EmployeePunchDetailDataTableDataTable
         Inherits Global.System.Data.TypedTableBase(Of EmployeePunchDetailDataTableRow)
         
-        Private columnID As Global.System.Data.DataColumn
-        Private columnEmployeeID As Global.System.Data.DataColumn
-        Private columnEmployeeName As Global.System.Data.DataColumn
-        Private columnLineName As Global.System.Data.DataColumn
-        Private columnDepartmentName As Global.System.Data.DataColumn
-        Private columnSupervisorName As Global.System.Data.DataColumn
-        Private columnPunchDate As Global.System.Data.DataColumn
-        Private columnTimeIn As Global.System.Data.DataColumn
-        Private columnTimeOut As Global.System.Data.DataColumn
-        Private columnHours As Global.System.Data.DataColumn
-        Private columnPointName As Global.System.Data.DataColumn
-        Private columnApproved As Global.System.Data.DataColumn
-        
         Public Sub New()
             MyBase.New
             Me.TableName = "EmployeePunchDetailDataTable"
-            Me.InitClass
-        End Sub
-        
-        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnID
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeID
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeName
-            End Get
-        End Property
-        
-        Public ReadOnly Property LineNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLineName
-            End Get
-        End Property
-        
-        Public ReadOnly Property DepartmentNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDepartmentName
-            End Get
-        End Property
-        
-        Public ReadOnly Property SupervisorNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSupervisorName
-            End Get
-        End Property
-        
-        Public ReadOnly Property PunchDateColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPunchDate
-            End Get
-        End Property
-        
-        Public ReadOnly Property TimeInColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTimeIn
-            End Get
-        End Property
-        
-        Public ReadOnly Property TimeOutColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTimeOut
-            End Get
-        End Property
-        
-        Public ReadOnly Property HoursColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHours
-            End Get
-        End Property
-        
-        Public ReadOnly Property PointNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPointName
-            End Get
-        End Property
-        
-        Public ReadOnly Property ApprovedColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnApproved
-            End Get
-        End Property
-        
-        Default Public ReadOnly Property Item(ByVal index As Integer) As EmployeePunchDetailDataTableRow
-            Get
-                Return CType(Me.Rows(index),EmployeePunchDetailDataTableRow)
-            End Get
-        End Property
-        
-        Private Sub InitClass()
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnID)
-            Me.columnEmployeeID = New Global.System.Data.DataColumn("EmployeeID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeID)
-            Me.columnEmployeeName = New Global.System.Data.DataColumn("EmployeeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeName)
-            Me.columnLineName = New Global.System.Data.DataColumn("LineName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineName)
-            Me.columnDepartmentName = New Global.System.Data.DataColumn("DepartmentName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDepartmentName)
-            Me.columnSupervisorName = New Global.System.Data.DataColumn("SupervisorName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSupervisorName)
-            Me.columnPunchDate = New Global.System.Data.DataColumn("PunchDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPunchDate)
-            Me.columnTimeIn = New Global.System.Data.DataColumn("TimeIn", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTimeIn)
-            Me.columnTimeOut = New Global.System.Data.DataColumn("TimeOut", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTimeOut)
-            Me.columnHours = New Global.System.Data.DataColumn("Hours", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHours)
-            Me.columnPointName = New Global.System.Data.DataColumn("PointName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPointName)
-            Me.columnApproved = New Global.System.Data.DataColumn("Approved", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnApproved)
+            MyBase.Columns.Add("ID", GetType(Long))
+            MyBase.Columns.Add("EmployeeID", GetType(Long))
+            MyBase.Columns.Add("EmployeeName", GetType(String))
+            MyBase.Columns.Add("LineName", GetType(String))
+            MyBase.Columns.Add("DepartmentName", GetType(String))
+            MyBase.Columns.Add("SupervisorName", GetType(String))
+            MyBase.Columns.Add("PunchDate", GetType(Date))
+            MyBase.Columns.Add("TimeIn", GetType(Date))
+            MyBase.Columns.Add("TimeOut", GetType(Date))
+            MyBase.Columns.Add("Hours", GetType(Double))
+            MyBase.Columns.Add("PointName", GetType(String))
+            MyBase.Columns.Add("Approved", GetType(Boolean))
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -167,120 +60,9 @@ Partial Public Class dsEmployeePunchDetail
     Partial Public Class EmployeePunchDetailDataTableRow
         Inherits Global.System.Data.DataRow
         
-        Private tableEmployeePunchDetailDataTable As EmployeePunchDetailDataTableDataTable
-        
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableEmployeePunchDetailDataTable = CType(Me.Table,EmployeePunchDetailDataTableDataTable)
         End Sub
-        
-        Public Property ID() As Long
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.IDColumn),Long)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.IDColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeID() As Long
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.EmployeeIDColumn),Long)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.EmployeeIDColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.EmployeeNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.EmployeeNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property LineName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.LineNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.LineNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property DepartmentName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.DepartmentNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.DepartmentNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property SupervisorName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.SupervisorNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.SupervisorNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property PunchDate() As Date
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.PunchDateColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.PunchDateColumn) = value
-            End Set
-        End Property
-        
-        Public Property TimeIn() As Date
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.TimeInColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.TimeInColumn) = value
-            End Set
-        End Property
-        
-        Public Property TimeOut() As Date
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.TimeOutColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.TimeOutColumn) = value
-            End Set
-        End Property
-        
-        Public Property Hours() As Double
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.HoursColumn),Double)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.HoursColumn) = value
-            End Set
-        End Property
-        
-        Public Property PointName() As String
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.PointNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.PointNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property Approved() As Boolean
-            Get
-                Return CType(Me(Me.tableEmployeePunchDetailDataTable.ApprovedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableEmployeePunchDetailDataTable.ApprovedColumn) = value
-            End Set
-        End Property
         
     End Class
     

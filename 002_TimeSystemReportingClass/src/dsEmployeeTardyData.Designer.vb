@@ -28,101 +28,18 @@ Partial Public Class dsEmployeeTardyData
     Partial Public Class EmployeeTardeeDataDataTableDataTable
         Inherits Global.System.Data.TypedTableBase(Of EmployeeTardeeDataDataTableRow)
         
-        Private columnEmployeeID As Global.System.Data.DataColumn
-        Private columnEmployeeName As Global.System.Data.DataColumn
-        Private columnLineName As Global.System.Data.DataColumn
-        Private columnDepartmentName As Global.System.Data.DataColumn
-        Private columnSupervisorName As Global.System.Data.DataColumn
-        Private columnPunchDate As Global.System.Data.DataColumn
-        Private columnTimeIn As Global.System.Data.DataColumn
-        Private columnPointName As Global.System.Data.DataColumn
-        Private columnPrintedBy As Global.System.Data.DataColumn
-        
         Public Sub New()
             MyBase.New
             Me.TableName = "EmployeeTardeeDataDataTable"
-            Me.InitClass
-        End Sub
-        
-        Public ReadOnly Property EmployeeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeID
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeName
-            End Get
-        End Property
-        
-        Public ReadOnly Property LineNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLineName
-            End Get
-        End Property
-        
-        Public ReadOnly Property DepartmentNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDepartmentName
-            End Get
-        End Property
-        
-        Public ReadOnly Property SupervisorNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSupervisorName
-            End Get
-        End Property
-        
-        Public ReadOnly Property PunchDateColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPunchDate
-            End Get
-        End Property
-        
-        Public ReadOnly Property TimeInColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTimeIn
-            End Get
-        End Property
-        
-        Public ReadOnly Property PointNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPointName
-            End Get
-        End Property
-        
-        Public ReadOnly Property PrintedByColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPrintedBy
-            End Get
-        End Property
-        
-        Default Public ReadOnly Property Item(ByVal index As Integer) As EmployeeTardeeDataDataTableRow
-            Get
-                Return CType(Me.Rows(index),EmployeeTardeeDataDataTableRow)
-            End Get
-        End Property
-        
-        Private Sub InitClass()
-            Me.columnEmployeeID = New Global.System.Data.DataColumn("EmployeeID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeID)
-            Me.columnEmployeeName = New Global.System.Data.DataColumn("EmployeeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeName)
-            Me.columnLineName = New Global.System.Data.DataColumn("LineName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineName)
-            Me.columnDepartmentName = New Global.System.Data.DataColumn("DepartmentName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDepartmentName)
-            Me.columnSupervisorName = New Global.System.Data.DataColumn("SupervisorName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSupervisorName)
-            Me.columnPunchDate = New Global.System.Data.DataColumn("PunchDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPunchDate)
-            Me.columnTimeIn = New Global.System.Data.DataColumn("TimeIn", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTimeIn)
-            Me.columnPointName = New Global.System.Data.DataColumn("PointName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPointName)
-            Me.columnPrintedBy = New Global.System.Data.DataColumn("PrintedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPrintedBy)
+            MyBase.Columns.Add("EmployeeID", GetType(Long))
+            MyBase.Columns.Add("EmployeeName", GetType(String))
+            MyBase.Columns.Add("LineName", GetType(String))
+            MyBase.Columns.Add("DepartmentName", GetType(String))
+            MyBase.Columns.Add("SupervisorName", GetType(String))
+            MyBase.Columns.Add("PunchDate", GetType(Date))
+            MyBase.Columns.Add("TimeIn", GetType(Date))
+            MyBase.Columns.Add("PointName", GetType(String))
+            MyBase.Columns.Add("PrintedBy", GetType(String))
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -140,93 +57,9 @@ Partial Public Class dsEmployeeTardyData
     Partial Public Class EmployeeTardeeDataDataTableRow
         Inherits Global.System.Data.DataRow
         
-        Private tableEmployeeTardeeDataDataTable As EmployeeTardeeDataDataTableDataTable
-        
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableEmployeeTardeeDataDataTable = CType(Me.Table,EmployeeTardeeDataDataTableDataTable)
         End Sub
-        
-        Public Property EmployeeID() As Long
-            Get
-                Return CType(Me(Me.tableEmployeeTardeeDataDataTable.EmployeeIDColumn),Long)
-            End Get
-            Set
-                Me(Me.tableEmployeeTardeeDataDataTable.EmployeeIDColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTardeeDataDataTable.EmployeeNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTardeeDataDataTable.EmployeeNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property LineName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTardeeDataDataTable.LineNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTardeeDataDataTable.LineNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property DepartmentName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTardeeDataDataTable.DepartmentNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTardeeDataDataTable.DepartmentNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property SupervisorName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTardeeDataDataTable.SupervisorNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTardeeDataDataTable.SupervisorNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property PunchDate() As Date
-            Get
-                Return CType(Me(Me.tableEmployeeTardeeDataDataTable.PunchDateColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeeTardeeDataDataTable.PunchDateColumn) = value
-            End Set
-        End Property
-        
-        Public Property TimeIn() As Date
-            Get
-                Return CType(Me(Me.tableEmployeeTardeeDataDataTable.TimeInColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeeTardeeDataDataTable.TimeInColumn) = value
-            End Set
-        End Property
-        
-        Public Property PointName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTardeeDataDataTable.PointNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTardeeDataDataTable.PointNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property PrintedBy() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTardeeDataDataTable.PrintedByColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTardeeDataDataTable.PrintedByColumn) = value
-            End Set
-        End Property
         
     End Class
     

@@ -28,128 +28,21 @@ Partial Public Class dsEmployeeTimeOverride
     Partial Public Class EmployeeTimeOverrideDataTableDataTable
         Inherits Global.System.Data.TypedTableBase(Of EmployeeTimeOverrideDataTableRow)
         
-        Private columnID As Global.System.Data.DataColumn
-        Private columnEmployeeID As Global.System.Data.DataColumn
-        Private columnEmployeeName As Global.System.Data.DataColumn
-        Private columnLineName As Global.System.Data.DataColumn
-        Private columnDepartmentName As Global.System.Data.DataColumn
-        Private columnSupervisorName As Global.System.Data.DataColumn
-        Private columnPunchDate As Global.System.Data.DataColumn
-        Private columnTimeIn As Global.System.Data.DataColumn
-        Private columnTimeOut As Global.System.Data.DataColumn
-        Private columnHours As Global.System.Data.DataColumn
-        Private columnOverrideBy As Global.System.Data.DataColumn
-        Private columnOverrideNote As Global.System.Data.DataColumn
-        
         Public Sub New()
             MyBase.New
             Me.TableName = "EmployeeTimeOverrideDataTable"
-            Me.InitClass
-        End Sub
-        
-        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnID
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeID
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeName
-            End Get
-        End Property
-        
-        Public ReadOnly Property LineNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLineName
-            End Get
-        End Property
-        
-        Public ReadOnly Property DepartmentNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDepartmentName
-            End Get
-        End Property
-        
-        Public ReadOnly Property SupervisorNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSupervisorName
-            End Get
-        End Property
-        
-        Public ReadOnly Property PunchDateColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPunchDate
-            End Get
-        End Property
-        
-        Public ReadOnly Property TimeInColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTimeIn
-            End Get
-        End Property
-        
-        Public ReadOnly Property TimeOutColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTimeOut
-            End Get
-        End Property
-        
-        Public ReadOnly Property HoursColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHours
-            End Get
-        End Property
-        
-        Public ReadOnly Property OverrideByColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnOverrideBy
-            End Get
-        End Property
-        
-        Public ReadOnly Property OverrideNoteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnOverrideNote
-            End Get
-        End Property
-        
-        Default Public ReadOnly Property Item(ByVal index As Integer) As EmployeeTimeOverrideDataTableRow
-            Get
-                Return CType(Me.Rows(index),EmployeeTimeOverrideDataTableRow)
-            End Get
-        End Property
-        
-        Private Sub InitClass()
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnID)
-            Me.columnEmployeeID = New Global.System.Data.DataColumn("EmployeeID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeID)
-            Me.columnEmployeeName = New Global.System.Data.DataColumn("EmployeeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeName)
-            Me.columnLineName = New Global.System.Data.DataColumn("LineName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineName)
-            Me.columnDepartmentName = New Global.System.Data.DataColumn("DepartmentName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDepartmentName)
-            Me.columnSupervisorName = New Global.System.Data.DataColumn("SupervisorName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSupervisorName)
-            Me.columnPunchDate = New Global.System.Data.DataColumn("PunchDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPunchDate)
-            Me.columnTimeIn = New Global.System.Data.DataColumn("TimeIn", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTimeIn)
-            Me.columnTimeOut = New Global.System.Data.DataColumn("TimeOut", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTimeOut)
-            Me.columnHours = New Global.System.Data.DataColumn("Hours", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHours)
-            Me.columnOverrideBy = New Global.System.Data.DataColumn("OverrideBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnOverrideBy)
-            Me.columnOverrideNote = New Global.System.Data.DataColumn("OverrideNote", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnOverrideNote)
+            MyBase.Columns.Add("ID", GetType(Long))
+            MyBase.Columns.Add("EmployeeID", GetType(Long))
+            MyBase.Columns.Add("EmployeeName", GetType(String))
+            MyBase.Columns.Add("LineName", GetType(String))
+            MyBase.Columns.Add("DepartmentName", GetType(String))
+            MyBase.Columns.Add("SupervisorName", GetType(String))
+            MyBase.Columns.Add("PunchDate", GetType(Date))
+            MyBase.Columns.Add("TimeIn", GetType(Date))
+            MyBase.Columns.Add("TimeOut", GetType(Date))
+            MyBase.Columns.Add("Hours", GetType(Double))
+            MyBase.Columns.Add("OverrideBy", GetType(String))
+            MyBase.Columns.Add("OverrideNote", GetType(String))
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -167,120 +60,9 @@ Partial Public Class dsEmployeeTimeOverride
     Partial Public Class EmployeeTimeOverrideDataTableRow
         Inherits Global.System.Data.DataRow
         
-        Private tableEmployeeTimeOverrideDataTable As EmployeeTimeOverrideDataTableDataTable
-        
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableEmployeeTimeOverrideDataTable = CType(Me.Table,EmployeeTimeOverrideDataTableDataTable)
         End Sub
-        
-        Public Property ID() As Long
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.IDColumn),Long)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.IDColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeID() As Long
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.EmployeeIDColumn),Long)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.EmployeeIDColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.EmployeeNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.EmployeeNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property LineName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.LineNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.LineNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property DepartmentName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.DepartmentNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.DepartmentNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property SupervisorName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.SupervisorNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.SupervisorNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property PunchDate() As Date
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.PunchDateColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.PunchDateColumn) = value
-            End Set
-        End Property
-        
-        Public Property TimeIn() As Date
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.TimeInColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.TimeInColumn) = value
-            End Set
-        End Property
-        
-        Public Property TimeOut() As Date
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.TimeOutColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.TimeOutColumn) = value
-            End Set
-        End Property
-        
-        Public Property Hours() As Double
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.HoursColumn),Double)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.HoursColumn) = value
-            End Set
-        End Property
-        
-        Public Property OverrideBy() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.OverrideByColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.OverrideByColumn) = value
-            End Set
-        End Property
-        
-        Public Property OverrideNote() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeOverrideDataTable.OverrideNoteColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeOverrideDataTable.OverrideNoteColumn) = value
-            End Set
-        End Property
         
     End Class
     

@@ -28,119 +28,20 @@ Partial Public Class dsEmployeeTimeSheet
     Partial Public Class EmployeeTimeSheetDataTableDataTable
         Inherits Global.System.Data.TypedTableBase(Of EmployeeTimeSheetDataTableRow)
         
-        Private columnEmployeeID As Global.System.Data.DataColumn
-        Private columnEmployeeName As Global.System.Data.DataColumn
-        Private columnLineName As Global.System.Data.DataColumn
-        Private columnDepartmentName As Global.System.Data.DataColumn
-        Private columnSupervisorName As Global.System.Data.DataColumn
-        Private columnPlantName As Global.System.Data.DataColumn
-        Private columnPunchDate As Global.System.Data.DataColumn
-        Private columnTimeIn As Global.System.Data.DataColumn
-        Private columnTimeOut As Global.System.Data.DataColumn
-        Private columnDayHours As Global.System.Data.DataColumn
-        Private columnPointName As Global.System.Data.DataColumn
-        
         Public Sub New()
             MyBase.New
             Me.TableName = "EmployeeTimeSheetDataTable"
-            Me.InitClass
-        End Sub
-        
-        Public ReadOnly Property EmployeeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeID
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeName
-            End Get
-        End Property
-        
-        Public ReadOnly Property LineNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLineName
-            End Get
-        End Property
-        
-        Public ReadOnly Property DepartmentNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDepartmentName
-            End Get
-        End Property
-        
-        Public ReadOnly Property SupervisorNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSupervisorName
-            End Get
-        End Property
-        
-        Public ReadOnly Property PlantNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPlantName
-            End Get
-        End Property
-        
-        Public ReadOnly Property PunchDateColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPunchDate
-            End Get
-        End Property
-        
-        Public ReadOnly Property TimeInColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTimeIn
-            End Get
-        End Property
-        
-        Public ReadOnly Property TimeOutColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTimeOut
-            End Get
-        End Property
-        
-        Public ReadOnly Property DayHoursColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDayHours
-            End Get
-        End Property
-        
-        Public ReadOnly Property PointNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPointName
-            End Get
-        End Property
-        
-        Default Public ReadOnly Property Item(ByVal index As Integer) As EmployeeTimeSheetDataTableRow
-            Get
-                Return CType(Me.Rows(index),EmployeeTimeSheetDataTableRow)
-            End Get
-        End Property
-        
-        Private Sub InitClass()
-            Me.columnEmployeeID = New Global.System.Data.DataColumn("EmployeeID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeID)
-            Me.columnEmployeeName = New Global.System.Data.DataColumn("EmployeeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeName)
-            Me.columnLineName = New Global.System.Data.DataColumn("LineName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineName)
-            Me.columnDepartmentName = New Global.System.Data.DataColumn("DepartmentName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDepartmentName)
-            Me.columnSupervisorName = New Global.System.Data.DataColumn("SupervisorName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSupervisorName)
-            Me.columnPlantName = New Global.System.Data.DataColumn("PlantName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPlantName)
-            Me.columnPunchDate = New Global.System.Data.DataColumn("PunchDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPunchDate)
-            Me.columnTimeIn = New Global.System.Data.DataColumn("TimeIn", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTimeIn)
-            Me.columnTimeOut = New Global.System.Data.DataColumn("TimeOut", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTimeOut)
-            Me.columnDayHours = New Global.System.Data.DataColumn("DayHours", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDayHours)
-            Me.columnPointName = New Global.System.Data.DataColumn("PointName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPointName)
+            MyBase.Columns.Add("EmployeeID", GetType(Long))
+            MyBase.Columns.Add("EmployeeName", GetType(String))
+            MyBase.Columns.Add("LineName", GetType(String))
+            MyBase.Columns.Add("DepartmentName", GetType(String))
+            MyBase.Columns.Add("SupervisorName", GetType(String))
+            MyBase.Columns.Add("PlantName", GetType(String))
+            MyBase.Columns.Add("PunchDate", GetType(Date))
+            MyBase.Columns.Add("TimeIn", GetType(Date))
+            MyBase.Columns.Add("TimeOut", GetType(Date))
+            MyBase.Columns.Add("DayHours", GetType(Double))
+            MyBase.Columns.Add("PointName", GetType(String))
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -158,111 +59,9 @@ Partial Public Class dsEmployeeTimeSheet
     Partial Public Class EmployeeTimeSheetDataTableRow
         Inherits Global.System.Data.DataRow
         
-        Private tableEmployeeTimeSheetDataTable As EmployeeTimeSheetDataTableDataTable
-        
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableEmployeeTimeSheetDataTable = CType(Me.Table,EmployeeTimeSheetDataTableDataTable)
         End Sub
-        
-        Public Property EmployeeID() As Long
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.EmployeeIDColumn),Long)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.EmployeeIDColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.EmployeeNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.EmployeeNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property LineName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.LineNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.LineNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property DepartmentName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.DepartmentNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.DepartmentNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property SupervisorName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.SupervisorNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.SupervisorNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property PlantName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.PlantNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.PlantNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property PunchDate() As Date
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.PunchDateColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.PunchDateColumn) = value
-            End Set
-        End Property
-        
-        Public Property TimeIn() As Date
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.TimeInColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.TimeInColumn) = value
-            End Set
-        End Property
-        
-        Public Property TimeOut() As Date
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.TimeOutColumn),Date)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.TimeOutColumn) = value
-            End Set
-        End Property
-        
-        Public Property DayHours() As Double
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.DayHoursColumn),Double)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.DayHoursColumn) = value
-            End Set
-        End Property
-        
-        Public Property PointName() As String
-            Get
-                Return CType(Me(Me.tableEmployeeTimeSheetDataTable.PointNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableEmployeeTimeSheetDataTable.PointNameColumn) = value
-            End Set
-        End Property
         
     End Class
     

@@ -28,92 +28,17 @@ Partial Public Class dsLineProductionDetailReport
     Partial Public Class LineProductionDetailReportDataTableDataTable
         Inherits Global.System.Data.TypedTableBase(Of LineProductionDetailReportDataTableRow)
         
-        Private columnLineName As Global.System.Data.DataColumn
-        Private columnProductionDate As Global.System.Data.DataColumn
-        Private columnEmployeeID As Global.System.Data.DataColumn
-        Private columnEmployeeName As Global.System.Data.DataColumn
-        Private columnDepartmentName As Global.System.Data.DataColumn
-        Private columnPlantName As Global.System.Data.DataColumn
-        Private columnDayHours As Global.System.Data.DataColumn
-        Private columnProductionAmount As Global.System.Data.DataColumn
-        
         Public Sub New()
             MyBase.New
             Me.TableName = "LineProductionDetailReportDataTable"
-            Me.InitClass
-        End Sub
-        
-        Public ReadOnly Property LineNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLineName
-            End Get
-        End Property
-        
-        Public ReadOnly Property ProductionDateColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnProductionDate
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeID
-            End Get
-        End Property
-        
-        Public ReadOnly Property EmployeeNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEmployeeName
-            End Get
-        End Property
-        
-        Public ReadOnly Property DepartmentNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDepartmentName
-            End Get
-        End Property
-        
-        Public ReadOnly Property PlantNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPlantName
-            End Get
-        End Property
-        
-        Public ReadOnly Property DayHoursColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDayHours
-            End Get
-        End Property
-        
-        Public ReadOnly Property ProductionAmountColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnProductionAmount
-            End Get
-        End Property
-        
-        Default Public ReadOnly Property Item(ByVal index As Integer) As LineProductionDetailReportDataTableRow
-            Get
-                Return CType(Me.Rows(index),LineProductionDetailReportDataTableRow)
-            End Get
-        End Property
-        
-        Private Sub InitClass()
-            Me.columnLineName = New Global.System.Data.DataColumn("LineName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineName)
-            Me.columnProductionDate = New Global.System.Data.DataColumn("ProductionDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnProductionDate)
-            Me.columnEmployeeID = New Global.System.Data.DataColumn("EmployeeID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeID)
-            Me.columnEmployeeName = New Global.System.Data.DataColumn("EmployeeName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEmployeeName)
-            Me.columnDepartmentName = New Global.System.Data.DataColumn("DepartmentName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDepartmentName)
-            Me.columnPlantName = New Global.System.Data.DataColumn("PlantName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPlantName)
-            Me.columnDayHours = New Global.System.Data.DataColumn("DayHours", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDayHours)
-            Me.columnProductionAmount = New Global.System.Data.DataColumn("ProductionAmount", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnProductionAmount)
+            MyBase.Columns.Add("LineName", GetType(String))
+            MyBase.Columns.Add("ProductionDate", GetType(Date))
+            MyBase.Columns.Add("EmployeeID", GetType(Long))
+            MyBase.Columns.Add("EmployeeName", GetType(String))
+            MyBase.Columns.Add("DepartmentName", GetType(String))
+            MyBase.Columns.Add("PlantName", GetType(String))
+            MyBase.Columns.Add("DayHours", GetType(Double))
+            MyBase.Columns.Add("ProductionAmount", GetType(Double))
         End Sub
         
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -131,84 +56,9 @@ Partial Public Class dsLineProductionDetailReport
     Partial Public Class LineProductionDetailReportDataTableRow
         Inherits Global.System.Data.DataRow
         
-        Private tableLineProductionDetailReportDataTable As LineProductionDetailReportDataTableDataTable
-        
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me.tableLineProductionDetailReportDataTable = CType(Me.Table,LineProductionDetailReportDataTableDataTable)
         End Sub
-        
-        Public Property LineName() As String
-            Get
-                Return CType(Me(Me.tableLineProductionDetailReportDataTable.LineNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableLineProductionDetailReportDataTable.LineNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property ProductionDate() As Date
-            Get
-                Return CType(Me(Me.tableLineProductionDetailReportDataTable.ProductionDateColumn),Date)
-            End Get
-            Set
-                Me(Me.tableLineProductionDetailReportDataTable.ProductionDateColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeID() As Long
-            Get
-                Return CType(Me(Me.tableLineProductionDetailReportDataTable.EmployeeIDColumn),Long)
-            End Get
-            Set
-                Me(Me.tableLineProductionDetailReportDataTable.EmployeeIDColumn) = value
-            End Set
-        End Property
-        
-        Public Property EmployeeName() As String
-            Get
-                Return CType(Me(Me.tableLineProductionDetailReportDataTable.EmployeeNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableLineProductionDetailReportDataTable.EmployeeNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property DepartmentName() As String
-            Get
-                Return CType(Me(Me.tableLineProductionDetailReportDataTable.DepartmentNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableLineProductionDetailReportDataTable.DepartmentNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property PlantName() As String
-            Get
-                Return CType(Me(Me.tableLineProductionDetailReportDataTable.PlantNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableLineProductionDetailReportDataTable.PlantNameColumn) = value
-            End Set
-        End Property
-        
-        Public Property DayHours() As Double
-            Get
-                Return CType(Me(Me.tableLineProductionDetailReportDataTable.DayHoursColumn),Double)
-            End Get
-            Set
-                Me(Me.tableLineProductionDetailReportDataTable.DayHoursColumn) = value
-            End Set
-        End Property
-        
-        Public Property ProductionAmount() As Double
-            Get
-                Return CType(Me(Me.tableLineProductionDetailReportDataTable.ProductionAmountColumn),Double)
-            End Get
-            Set
-                Me(Me.tableLineProductionDetailReportDataTable.ProductionAmountColumn) = value
-            End Set
-        End Property
         
     End Class
     

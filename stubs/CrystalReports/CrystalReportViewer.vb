@@ -23,11 +23,7 @@ Namespace CrystalDecisions.Windows.Forms
             End Get
             Set(value As Object)
                 _reportSource = value
-                If TypeOf value Is ReportDocument Then
-                    Text = DirectCast(value, ReportDocument).RenderText()
-                Else
-                    Text = Convert.ToString(value)
-                End If
+                Text = DirectCast(value, ReportDocument).RenderText()
             End Set
         End Property
 

@@ -8,12 +8,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
     Public Class ReportDocument
         Inherits System.ComponentModel.Component
 
-        Private _dataSource As Object
+        Private _dataSource As DataSet
 
         Public ReadOnly Property ReportDefinition As New ReportDefinition
 
-        ''' <summary>Binds the report to a DataSet (every table) or a DataTable.</summary>
-        Public Sub SetDataSource(dataSet As Object)
+        ''' <summary>Binds the report to a DataSet (every table).</summary>
+        Public Sub SetDataSource(dataSet As DataSet)
             _dataSource = dataSet
         End Sub
 
@@ -26,16 +26,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
             ReportDefinition.ReportObjects.Add(New FieldObject With {.Name = name})
         End Sub
 
-        Protected Sub AddSection(name As String)
-            ReportDefinition.ReportObjects.Add(New AreaSection With {.Name = name})
-        End Sub
-
         ''' <summary>
         ''' The report as text: its name, the text of its text objects that are not suppressed, then
         ''' each table of the data source (name, column names, one line per row). A suppressed field
         ''' object hides its column (the field's name without its trailing number).
         ''' </summary>
-        Public Function RenderText() As String
+        Friend Function RenderText() As String
             Dim sb As New StringBuilder
             sb.Append(Me.GetType().Name).Append(vbCrLf)
             Dim hidden As New List(Of String)
@@ -46,25 +42,15 @@ Namespace CrystalDecisions.CrystalReports.Engine
                     hidden.Add(o.Name.TrimEnd("0123456789".ToCharArray()))
                 End If
             Next
-            Dim tables As New List(Of DataTable)
-            If TypeOf _dataSource Is DataSet Then
-                For Each t As DataTable In DirectCast(_dataSource, DataSet).Tables
-                    tables.Add(t)
-                Next
-            ElseIf TypeOf _dataSource Is DataTable Then
-                tables.Add(DirectCast(_dataSource, DataTable))
-            End If
-            For Each t As DataTable In tables
+            For Each t As DataTable In _dataSource.Tables
                 Dim cols As New List(Of DataColumn)
                 For Each c As DataColumn In t.Columns
-                    If Not hidden.Contains(c.ColumnName, StringComparer.OrdinalIgnoreCase) Then cols.Add(c)
+                    If Not hidden.Contains(c.ColumnName) Then cols.Add(c)
                 Next
                 sb.Append(vbCrLf).Append(t.TableName).Append(vbCrLf)
                 sb.Append(String.Join(" | ", cols.Select(Function(c) c.ColumnName))).Append(vbCrLf)
                 For Each r As DataRow In t.Rows
-                    If r.RowState <> DataRowState.Deleted Then
-                        sb.Append(String.Join(" | ", cols.Select(Function(c) Convert.ToString(r(c))))).Append(vbCrLf)
-                    End If
+                    sb.Append(String.Join(" | ", cols.Select(Function(c) Convert.ToString(r(c))))).Append(vbCrLf)
                 Next
             Next
             Return sb.ToString()
@@ -84,23 +70,14 @@ Namespace CrystalDecisions.CrystalReports.Engine
         End Sub
 
         ''' <summary>The first installed printer, or "Default" when there is none.</summary>
-        Public Shared Function DefaultPrinterName() As String
-            Try
-                If PrinterSettings.InstalledPrinters.Count > 0 Then Return PrinterSettings.InstalledPrinters(0)
-            Catch ex As Exception
-            End Try
+        Private Shared Function DefaultPrinterName() As String
+            If PrinterSettings.InstalledPrinters.Count > 0 Then Return PrinterSettings.InstalledPrinters(0)
             Return "Default"
         End Function
 
-        ''' <summary>The report in the given format: a PDF for PortableDocFormat, else its text.</summary>
+        ''' <summary>The report as a PDF (PortableDocFormat, the one format asked for).</summary>
         Public Function ExportToStream(formatType As ExportFormatType) As Stream
-            Dim bytes As Byte()
-            If formatType = ExportFormatType.PortableDocFormat Then
-                bytes = TextToPdf(RenderText())
-            Else
-                bytes = Encoding.UTF8.GetBytes(RenderText())
-            End If
-            Return New MemoryStream(bytes)
+            Return New MemoryStream(TextToPdf(RenderText()))
         End Function
 
         ''' <summary>Unloads the report: it lets go of its data source.</summary>

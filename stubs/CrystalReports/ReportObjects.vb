@@ -32,10 +32,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
     Public Class ReportObjects
         Inherits System.Collections.ObjectModel.KeyedCollection(Of String, ReportObject)
 
-        Public Sub New()
-            MyBase.New(StringComparer.OrdinalIgnoreCase)
-        End Sub
-
         Protected Overrides Function GetKeyForItem(item As ReportObject) As String
             Return item.Name
         End Function

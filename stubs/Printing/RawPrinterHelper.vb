@@ -14,11 +14,7 @@ Public Class RawPrinterHelper
     Public Shared Property SpoolFolder As String
         Get
             If _spoolFolder Is Nothing Then
-                Dim configured As String = Nothing
-                Try
-                    configured = ConfigurationManager.AppSettings("SpoolFolder")
-                Catch ex As ConfigurationErrorsException
-                End Try
+                Dim configured As String = ConfigurationManager.AppSettings("SpoolFolder")
                 If String.IsNullOrEmpty(configured) Then
                     configured = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "spool")
                 End If

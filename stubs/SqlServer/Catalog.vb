@@ -22,8 +22,7 @@ Friend Class Catalog
 
     Private Sub New(name As String)
         Me.Name = name
-        Dim safe = String.Concat(name.Select(Function(c) If(Char.IsLetterOrDigit(c) OrElse c = "_"c OrElse c = "-"c, c, "_"c)))
-        FilePath = Path.Combine(DataFolder, safe & ".sqlite")
+        FilePath = Path.Combine(DataFolder, name & ".sqlite")
     End Sub
 
     ''' <summary>The catalog of that name, made from the schema script the first time.</summary>
@@ -51,7 +50,6 @@ Friend Class Catalog
             Using command As New SqliteCommand("CREATE TABLE _Procedures (Name TEXT COLLATE NOCASE PRIMARY KEY, Definition TEXT)", connection)
                 command.ExecuteNonQuery()
             End Using
-            If String.IsNullOrEmpty(SchemaFile) Then Return
             Dim none As New Dictionary(Of String, Object)
             Dim script = File.ReadAllText(SchemaFile)
             For Each batch In Regex.Split(script, "^\s*GO\s*;?\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
@@ -71,20 +69,17 @@ Friend Class Catalog
     ''' <summary>Runs a batch statement by statement, up to the first that fails.</summary>
     Public Shared Function Execute(connection As SqliteConnection, tokens As List(Of Token), parameters As IDictionary(Of String, Object)) As List(Of StatementResult)
         Dim results As New List(Of StatementResult)
-        Dim head = TSql.Words(tokens).Take(4).Select(Function(t) t.Name).ToList()
-        If head.Count >= 2 AndAlso (head(0) = "CREATE" OrElse head(0) = "ALTER") AndAlso head.Skip(1).Take(3).Any(Function(w) w = "PROC" OrElse w = "PROCEDURE") Then
+        Dim head = TSql.Words(tokens).Take(2).Select(Function(t) t.Name).ToList()
+        If head.SequenceEqual({"CREATE", "PROCEDURE"}) Then
             Return {SaveProcedure(connection, tokens)}.ToList()
         End If
         For Each statement In TSql.SplitStatements(tokens)
-            Dim words = TSql.Words(statement)
-            Dim verb = words(0).Name
-            If {"SET", "USE", "PRINT"}.Contains(verb) Then Continue For
+            Dim verb = TSql.Words(statement)(0).Name
             Dim result As New StatementResult
             results.Add(result)
             Try
                 Dim used As New Dictionary(Of String, Object)
-                Dim text = If(verb = "CREATE" AndAlso words.Take(4).Any(Function(t) t.IsWord("TABLE", "INDEX")),
-                              TSql.CreateStatement(statement), TSql.Rewrite(statement, parameters, used))
+                Dim text = If(verb = "CREATE", TSql.CreateStatement(statement), TSql.Rewrite(statement, parameters, used))
                 Using command As New SqliteCommand(text, connection)
                     For Each parameter In used
                         command.Parameters.Add(New SqliteParameter(parameter.Key, parameter.Value))
@@ -99,29 +94,18 @@ Friend Class Catalog
                     End Using
                 End Using
             Catch ex As Exception
-                result.ErrorText = ErrorMessage(ex)
+                result.ErrorText = ex.Message
                 Exit For
             End Try
         Next
         Return results
     End Function
 
-    ''' <summary>SQLite's message on one line, without Mono.Data.Sqlite's "SQLite error" heading.</summary>
-    Private Shared Function ErrorMessage(ex As Exception) As String
-        Dim lines = ex.Message.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).ToList()
-        If lines.Count > 1 AndAlso lines(0) = "SQLite error" Then lines.RemoveAt(0)
-        Return String.Join(": ", lines)
-    End Function
-
     Private Shared Sub ReadRows(reader As SqliteDataReader, result As StatementResult)
         Dim count = reader.FieldCount
         Dim declared(count - 1) As String
         For i = 0 To count - 1
-            Try
-                declared(i) = reader.GetDataTypeName(i)
-            Catch
-                declared(i) = ""
-            End Try
+            declared(i) = reader.GetDataTypeName(i)
         Next
         While reader.Read()
             Dim row(count - 1) As Object
@@ -151,65 +135,30 @@ Friend Class Catalog
         Return New StatementResult
     End Function
 
-    ''' <summary>Runs a stored procedure kept by CREATE PROCEDURE, its parameters bound by name;
-    ''' parameters not given take their declared defaults.</summary>
+    ''' <summary>Runs a stored procedure kept by CREATE PROCEDURE, its parameters bound by name.</summary>
     Public Shared Function CallProcedure(connection As SqliteConnection, name As String, arguments As IDictionary(Of String, Object)) As List(Of StatementResult)
-        Dim bare = name.Split("."c).Last().Trim("["c, "]"c)
         Dim definition As Object
         Using command As New SqliteCommand("SELECT Definition FROM _Procedures WHERE Name = @Name", connection)
-            command.Parameters.Add(New SqliteParameter("@Name", bare))
+            command.Parameters.Add(New SqliteParameter("@Name", name.Split("."c).Last()))
             definition = command.ExecuteScalar()
         End Using
-        If definition Is Nothing OrElse IsDBNull(definition) Then
-            Return {New StatementResult With {.ErrorText = "Could not find stored procedure '" & name & "'."}}.ToList()
-        End If
-        Dim procedure = ParseProcedure(TSql.Tokenize(CStr(definition)))
-        Dim values As New Dictionary(Of String, Object)(procedure.Defaults, StringComparer.OrdinalIgnoreCase)
-        For Each argument In arguments
-            values(argument.Key) = argument.Value
-        Next
-        Return Execute(connection, procedure.Body, values)
+        Return Execute(connection, ParseProcedure(TSql.Tokenize(CStr(definition))).Body, arguments)
     End Function
 
     Private Class Procedure
         Public Name As String
-        Public Defaults As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         Public Body As List(Of Token)
     End Class
 
-    ''' <summary>CREATE PROCEDURE [dbo.]Name [(] @a TYPE [= default], ... [)] AS [BEGIN] body [END]</summary>
+    ''' <summary>CREATE PROCEDURE [dbo.]Name @a TYPE, ... AS statement</summary>
     Private Shared Function ParseProcedure(tokens As List(Of Token)) As Procedure
         Dim words = TSql.Words(tokens)
-        Dim start = words.FindIndex(Function(t) t.IsWord("PROC", "PROCEDURE")) + 1
-        Dim asAt = words.FindIndex(start, Function(t) t.IsWord("AS"))
-        If start = 0 OrElse asAt < 0 Then Throw New FormatException("CREATE PROCEDURE needs a name and AS")
-        Dim nameEnd = start
-        While nameEnd + 1 < asAt AndAlso words(nameEnd + 1).IsSym(".")
+        Dim nameEnd = 2
+        While words(nameEnd + 1).IsSym(".")
             nameEnd += 2
         End While
-        Dim procedure As New Procedure With {.Name = words(nameEnd).Text.Trim("["c, "]"c)}
-        Dim declarations = words.GetRange(nameEnd + 1, asAt - nameEnd - 1)
-        If declarations.Count > 0 AndAlso declarations(0).IsSym("(") AndAlso TSql.Closing(declarations, 0) = declarations.Count - 1 Then
-            declarations = declarations.GetRange(1, declarations.Count - 2)
-        End If
-        For Each declaration In TSql.SplitAtCommas(declarations).Where(Function(d) d.Count > 0)
-            Dim equals = declaration.FindIndex(Function(t) t.IsSym("="))
-            Dim value As Object = DBNull.Value
-            If equals > 0 AndAlso equals + 1 < declaration.Count Then
-                Dim literal = declaration(equals + 1)
-                If literal.Kind = TokenKind.Str Then value = literal.Text.Substring(1, literal.Text.Length - 2).Replace("''", "'")
-                If literal.Kind = TokenKind.Num Then value = Val(literal.Text)
-                If literal.IsSym("-") AndAlso equals + 2 < declaration.Count Then value = -Val(declaration(equals + 2).Text)
-            End If
-            procedure.Defaults(declaration(0).Text) = value
-        Next
-        Dim body = tokens.Skip(tokens.IndexOf(words(asAt)) + 1).ToList()
-        Dim bodyWords = TSql.Words(body)
-        If bodyWords.Count >= 2 AndAlso bodyWords.First().IsWord("BEGIN") AndAlso bodyWords.Last().IsWord("END") Then
-            body = body.Skip(body.IndexOf(bodyWords.First()) + 1).Take(body.IndexOf(bodyWords.Last()) - body.IndexOf(bodyWords.First()) - 1).ToList()
-        End If
-        procedure.Body = body
-        Return procedure
+        Dim asAt = words.FindIndex(Function(t) t.IsWord("AS"))
+        Return New Procedure With {.Name = words(nameEnd).Text, .Body = tokens.Skip(tokens.IndexOf(words(asAt)) + 1).ToList()}
     End Function
 
 End Class
@@ -220,7 +169,6 @@ Friend Enum ColumnKind
     Int
     Bit
     Float
-    Money ' DECIMAL, NUMERIC and MONEY: sent as DECIMAL
     DateTime
     Text
     Binary
@@ -232,26 +180,17 @@ Friend Class ResultColumn
     Public ReadOnly Name As String
     Public ReadOnly Kind As ColumnKind
     Public ReadOnly Size As Integer = 8 ' bytes of an INT
-    Public ReadOnly Scale As Integer ' digits after the point of a DECIMAL
     Public ReadOnly IsLong As Boolean ' sent as (N)VARCHAR(MAX) / VARBINARY(MAX)
 
     Public Sub New(name As String, declared As String, rows As List(Of Object()), index As Integer)
         Me.Name = name
-        Dim m = Regex.Match(If(declared, ""), "^\s*(\w+)\s*(?:\(\s*(\d+)\s*(?:,\s*(\d+)\s*)?\))?")
-        Dim type = m.Groups(1).Value.ToUpperInvariant()
-        Select Case type
+        Select Case Regex.Match(declared, "^\w*").Value.ToUpperInvariant()
             Case "INTEGER", "BIGINT" : Kind = ColumnKind.Int
             Case "INT" : Kind = ColumnKind.Int : Size = 4
-            Case "SMALLINT" : Kind = ColumnKind.Int : Size = 2
-            Case "TINYINT" : Kind = ColumnKind.Int : Size = 1
-            Case "BIT", "BOOLEAN" : Kind = ColumnKind.Bit
-            Case "FLOAT", "REAL", "DOUBLE" : Kind = ColumnKind.Float
-            Case "DECIMAL", "NUMERIC"
-                Kind = ColumnKind.Money
-                If m.Groups(3).Success Then Scale = Math.Min(38, CInt(m.Groups(3).Value))
-            Case "MONEY", "SMALLMONEY" : Kind = ColumnKind.Money : Scale = 4
-            Case "DATE", "DATETIME", "DATETIME2", "SMALLDATETIME" : Kind = ColumnKind.DateTime
-            Case "VARBINARY", "BINARY", "IMAGE", "BLOB" : Kind = ColumnKind.Binary
+            Case "BIT" : Kind = ColumnKind.Bit
+            Case "FLOAT" : Kind = ColumnKind.Float
+            Case "DATETIME" : Kind = ColumnKind.DateTime
+            Case "VARBINARY" : Kind = ColumnKind.Binary
             Case "" : Kind = KindOfValues(rows.Select(Function(r) r(index)).Where(Function(v) Not IsDBNull(v)).ToList())
             Case Else : Kind = ColumnKind.Text
         End Select
@@ -264,55 +203,31 @@ Friend Class ResultColumn
 
     Private Shared Function KindOfValues(values As List(Of Object)) As ColumnKind
         If values.Count = 0 Then Return ColumnKind.Text
-        If values.All(Function(v) TypeOf v Is Long OrElse TypeOf v Is Integer OrElse TypeOf v Is Boolean) Then Return ColumnKind.Int
-        If values.All(Function(v) TypeOf v Is Long OrElse TypeOf v Is Double OrElse TypeOf v Is Decimal) Then Return ColumnKind.Float
-        If values.All(Function(v) TypeOf v Is DateTime OrElse (TypeOf v Is String AndAlso TSql.NormalizeDate(CStr(v)) IsNot Nothing)) Then Return ColumnKind.DateTime
-        If values.All(Function(v) TypeOf v Is Byte()) Then Return ColumnKind.Binary
+        If values.All(Function(v) TypeOf v Is Long) Then Return ColumnKind.Int
+        If values.All(Function(v) TypeOf v Is Long OrElse TypeOf v Is Double) Then Return ColumnKind.Float
+        If values.All(Function(v) TypeOf v Is String AndAlso TSql.NormalizeDate(CStr(v)) IsNot Nothing) Then Return ColumnKind.DateTime
         Return ColumnKind.Text
     End Function
 
-    ''' <summary>The value as this column's type sends it; DBNull where it does not convert.</summary>
+    ''' <summary>The value as this column's type sends it.</summary>
     Private Function ValueOf(value As Object) As Object
-        If value Is Nothing OrElse IsDBNull(value) Then Return DBNull.Value
+        If IsDBNull(value) Then Return DBNull.Value
         Dim invariant = CultureInfo.InvariantCulture
-        Try
-            Select Case Kind
-                Case ColumnKind.Int
-                    Dim number = Convert.ToInt64(value, invariant)
-                    Select Case Size
-                        Case 1 : Return CByte(number)
-                        Case 2 : Return CShort(number)
-                        Case 4 : Return CInt(number)
-                    End Select
-                    Return number
-                Case ColumnKind.Bit
-                    If TypeOf value Is String Then
-                        Dim number As Double
-                        If Double.TryParse(CStr(value), NumberStyles.Float, invariant, number) Then Return number <> 0
-                        Return Boolean.Parse(CStr(value))
-                    End If
-                    Return Convert.ToBoolean(value, invariant)
-                Case ColumnKind.Float
-                    Return Convert.ToDouble(value, invariant)
-                Case ColumnKind.Money
-                    Return Math.Round(Convert.ToDecimal(value, invariant), Scale, MidpointRounding.AwayFromZero)
-                Case ColumnKind.DateTime
-                    Dim text = If(TypeOf value Is DateTime, Nothing, TSql.NormalizeDate(CStr(value)))
-                    Dim moment = If(text Is Nothing, CDate(value), DateTime.ParseExact(text, "yyyy-MM-dd HH:mm:ss", invariant))
-                    Return If(moment.Year < 1753, DBNull.Value, CObj(moment)) ' before DATETIME's range
-                Case ColumnKind.Binary
-                    If TypeOf value Is Byte() Then Return value
-                    Return Encoding.UTF8.GetBytes(Convert.ToString(value, invariant))
-                Case Else
-                    If TypeOf value Is DateTime Then Return TSql.FormatDate(CDate(value))
-                    If TypeOf value Is Double Then Return CDbl(value).ToString("R", invariant)
-                    If TypeOf value Is Boolean Then Return If(CBool(value), "1", "0")
-                    If TypeOf value Is Byte() Then Return Encoding.UTF8.GetString(CType(value, Byte()))
-                    Return Convert.ToString(value, invariant)
-            End Select
-        Catch
-            Return DBNull.Value
-        End Try
+        Select Case Kind
+            Case ColumnKind.Int
+                Return Convert.ToInt64(value, invariant)
+            Case ColumnKind.Bit
+                Return Convert.ToBoolean(value, invariant)
+            Case ColumnKind.Float
+                Return Convert.ToDouble(value, invariant)
+            Case ColumnKind.DateTime
+                If TypeOf value Is DateTime Then Return value
+                Return DateTime.ParseExact(TSql.NormalizeDate(CStr(value)), "yyyy-MM-dd HH:mm:ss", invariant)
+            Case ColumnKind.Binary
+                Return value
+            Case Else
+                Return Convert.ToString(value, invariant)
+        End Select
     End Function
 End Class
 
@@ -326,7 +241,7 @@ Friend Class EncryptByPassPhrase
 
     Public Overrides Function Invoke(args As Object()) As Object
         If IsDBNull(args(0)) OrElse IsDBNull(args(1)) Then Return DBNull.Value
-        Dim plain = If(TypeOf args(1) Is Byte(), CType(args(1), Byte()), Encoding.UTF8.GetBytes(Convert.ToString(args(1), CultureInfo.InvariantCulture)))
+        Dim plain = Encoding.UTF8.GetBytes(Convert.ToString(args(1), CultureInfo.InvariantCulture))
         Return PassPhrase.Check(args(0)).Concat(PassPhrase.Mix(args(0), plain)).ToArray()
     End Function
 End Class
@@ -339,7 +254,7 @@ Friend Class DecryptByPassPhrase
     Public Overrides Function Invoke(args As Object()) As Object
         If IsDBNull(args(0)) OrElse Not TypeOf args(1) Is Byte() Then Return DBNull.Value
         Dim blob = CType(args(1), Byte())
-        If blob.Length < 4 OrElse Not blob.Take(4).SequenceEqual(PassPhrase.Check(args(0))) Then Return DBNull.Value
+        If Not blob.Take(4).SequenceEqual(PassPhrase.Check(args(0))) Then Return DBNull.Value
         Return Encoding.UTF8.GetString(PassPhrase.Mix(args(0), blob.Skip(4).ToArray()))
     End Function
 End Class

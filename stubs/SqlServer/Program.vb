@@ -9,22 +9,18 @@
 
 Module Program
 
-    Function Main(args As String()) As Integer
-        Dim port = 1433, dataFolder = "data", schema As String = Nothing
-        For i = 0 To args.Length - 1 Step 2
-            Dim value = If(i + 1 < args.Length, args(i + 1), Nothing)
+    Sub Main(args As String())
+        Dim port = 0, dataFolder = "", schema = ""
+        For i = 0 To args.Length - 2 Step 2
             Select Case args(i)
-                Case "--port" : port = CInt(value)
-                Case "--data" : dataFolder = value
-                Case "--schema" : schema = value
-                Case Else
-                    Console.Error.WriteLine("usage: SqlServer.exe --port N --data DIR --schema FILE")
-                    Return 2
+                Case "--port" : port = CInt(args(i + 1))
+                Case "--data" : dataFolder = args(i + 1)
+                Case "--schema" : schema = args(i + 1)
             End Select
         Next
         Directory.CreateDirectory(dataFolder)
         Catalog.DataFolder = Path.GetFullPath(dataFolder)
-        If schema IsNot Nothing Then Catalog.SchemaFile = Path.GetFullPath(schema)
+        Catalog.SchemaFile = Path.GetFullPath(schema)
         SqliteFunction.RegisterFunction(GetType(EncryptByPassPhrase))
         SqliteFunction.RegisterFunction(GetType(DecryptByPassPhrase))
 
@@ -39,6 +35,6 @@ Module Program
             Dim worker As New Thread(AddressOf session.Run) With {.IsBackground = True}
             worker.Start()
         Loop
-    End Function
+    End Sub
 
 End Module

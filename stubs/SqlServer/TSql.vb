@@ -25,7 +25,7 @@ Friend Class Token
     Public ReadOnly Property Name As String
         Get
             If Kind <> TokenKind.Word Then Return ""
-            Return Text.Trim("["c, "]"c, """"c).ToUpperInvariant()
+            Return Text.Trim("["c, "]"c).ToUpperInvariant()
         End Get
     End Property
 
@@ -58,12 +58,8 @@ Friend Module TSql
                 i = sql.IndexOf(ControlChars.Lf, i)
                 If i < 0 Then i = sql.Length
                 tokens.Add(Token.Blank)
-            ElseIf c = "/"c AndAlso CharAt(sql, i + 1) = "*"c Then
-                i = sql.IndexOf("*/", i + 2, StringComparison.Ordinal)
-                i = If(i < 0, sql.Length, i + 2)
-                tokens.Add(Token.Blank)
-            ElseIf c = "'"c OrElse ((c = "N"c OrElse c = "n"c) AndAlso CharAt(sql, i + 1) = "'"c) Then
-                i += If(c = "'"c, 1, 2)
+            ElseIf c = "'"c Then
+                i += 1
                 Dim value As New StringBuilder
                 While i < sql.Length
                     If sql(i) = "'"c Then
@@ -74,23 +70,22 @@ Friend Module TSql
                     i += 1
                 End While
                 tokens.Add(Literal(If(NormalizeDate(value.ToString()), value.ToString())))
-            ElseIf c = "["c OrElse c = """"c Then
-                i = sql.IndexOf(If(c = "["c, "]"c, """"c), i + 1)
+            ElseIf c = "["c Then
+                i = sql.IndexOf("]"c, i + 1)
                 i = If(i < 0, sql.Length, i + 1)
                 tokens.Add(New Token(TokenKind.Word, sql.Substring(start, i - start)))
-            ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "@"c OrElse c = "#"c Then
-                While i < sql.Length AndAlso (Char.IsLetterOrDigit(sql(i)) OrElse "_@#$".IndexOf(sql(i)) >= 0)
+            ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "@"c Then
+                While i < sql.Length AndAlso (Char.IsLetterOrDigit(sql(i)) OrElse "_@".IndexOf(sql(i)) >= 0)
                     i += 1
                 End While
                 tokens.Add(New Token(TokenKind.Word, sql.Substring(start, i - start)))
-            ElseIf Char.IsDigit(c) OrElse (c = "."c AndAlso Char.IsDigit(CharAt(sql, i + 1))) Then
+            ElseIf Char.IsDigit(c) Then
                 While i < sql.Length AndAlso (Char.IsLetterOrDigit(sql(i)) OrElse sql(i) = "."c)
                     i += 1
                 End While
                 tokens.Add(New Token(TokenKind.Num, sql.Substring(start, i - start)))
             Else
-                Dim pair = If(i + 1 < sql.Length, sql.Substring(i, 2), "")
-                i += If({"<>", "<=", ">=", "!=", "||"}.Contains(pair), 2, 1)
+                i += 1
                 tokens.Add(New Token(TokenKind.Sym, sql.Substring(start, i - start)))
             End If
         End While
@@ -156,8 +151,8 @@ Friend Module TSql
 
     ' ---- Dates ----
 
-    Private ReadOnly UsDate As New Regex("^(\d{1,2})/(\d{1,2})/(\d{4})(?: +(\d{1,2}):(\d{2})(?::(\d{2}))?(?:\.\d+)? *([AaPp][Mm])?)?$")
-    Private ReadOnly IsoDate As New Regex("^(\d{4})-(\d{2})-(\d{2})(?:[ T](\d{2}):(\d{2})(?::(\d{2}))?(?:\.\d+)?)?$")
+    Private ReadOnly UsDate As New Regex("^(\d{1,2})/(\d{1,2})/(\d{4})(?: +(\d{1,2}):(\d{2})(?::(\d{2}))? *([AaPp][Mm])?)?$")
+    Private ReadOnly IsoDate As New Regex("^(\d{4})-(\d{2})-(\d{2})(?: (\d{2}):(\d{2})(?::(\d{2}))?)?$")
 
     ''' <summary>Date text ("1/31/2024", "1/31/2024 3:05:00 PM", "2024-01-31") as the stored ISO
     ''' form "2024-01-31 15:05:00"; Nothing when the text is not a date.</summary>
@@ -191,31 +186,15 @@ Friend Module TSql
     Public Function Rewrite(statement As List(Of Token), parameters As IDictionary(Of String, Object),
                             used As IDictionary(Of String, Object)) As String
         Dim tokens As New List(Of Token)
-        Dim i = 0
-        While i < statement.Count
-            Dim t = statement(i)
-            Dim after = Words(statement.Skip(i + 1).Take(6))
-            If t.IsWord("DBO") AndAlso after.Count > 0 AndAlso after(0).IsSym(".") Then
-                i = statement.IndexOf(after(0), i) ' [dbo].X is X
-            ElseIf t.IsWord("WITH") AndAlso after.Count >= 3 AndAlso after(0).IsSym("(") AndAlso
-                   after(1).IsWord("NOLOCK") AndAlso after(2).IsSym(")") Then
-                i = statement.IndexOf(after(2), i)
-            ElseIf t.IsWord("CLUSTERED", "NONCLUSTERED") Then
-                ' SQLite keeps no such thing
-            ElseIf t.IsWord("@@IDENTITY") Then
-                tokens.Add(New Token(TokenKind.Word, "last_insert_rowid()"))
-            ElseIf t.IsWord("@@ROWCOUNT") Then
-                tokens.Add(New Token(TokenKind.Word, "changes()"))
-            ElseIf t.Kind = TokenKind.Word AndAlso t.Text.StartsWith("@") Then
-                If Not parameters.ContainsKey(t.Text) Then Throw New ArgumentException("Must declare the scalar variable """ & t.Text & """.")
+        For Each t In statement
+            If t.Kind = TokenKind.Word AndAlso t.Text.StartsWith("@") Then
                 Dim value = parameters(t.Text)
                 used(t.Text) = value
                 tokens.Add(New Token(TokenKind.Word, t.Text, TypeOf value Is String))
             Else
                 tokens.Add(t)
             End If
-            i += 1
-        End While
+        Next
         Return Join(RewriteLevel(tokens))
     End Function
 
@@ -237,18 +216,9 @@ Friend Module TSql
                     output.Add(New Token(TokenKind.Group, "(" & Join(inner) & ")", IsTextExpression(inner)))
                 End If
                 i = close
-            ElseIf t.IsWord("TOP") AndAlso previous IsNot Nothing AndAlso previous.IsWord("SELECT", "DISTINCT", "ALL") Then
-                Dim n = i + 1
-                While n < tokens.Count AndAlso tokens(n).Kind = TokenKind.Space
-                    n += 1
-                End While
-                If n < tokens.Count AndAlso tokens(n).IsSym("(") AndAlso Closing(tokens, n) > 0 Then
-                    limit = Join(RewriteLevel(tokens.GetRange(n + 1, Closing(tokens, n) - n - 1)))
-                    i = Closing(tokens, n)
-                ElseIf n < tokens.Count Then
-                    limit = tokens(n).Text
-                    i = n
-                End If
+            ElseIf t.IsWord("TOP") AndAlso previous IsNot Nothing AndAlso previous.IsWord("SELECT") Then
+                i += 2 ' the space, then the number
+                limit = tokens(i).Text
             Else
                 output.Add(t)
             End If
@@ -290,36 +260,18 @@ Friend Module TSql
         Select Case If(args.Count = 1 AndAlso a(0) = "", name.Name & "()", name.Name)
             Case "ISNULL"
                 Return Expression("IFNULL(" & String.Join(", ", a) & ")", anyText)
-            Case "COALESCE"
-                Return Expression("COALESCE(" & String.Join(", ", a) & ")", anyText)
-            Case "GETDATE()", "SYSDATETIME()"
+            Case "GETDATE()"
                 Return Expression("datetime('now','localtime')")
             Case "SCOPE_IDENTITY()"
                 Return Expression("last_insert_rowid()")
-            Case "LEN"
-                Return Expression("length(rtrim(" & a(0) & "))")
-            Case "LEFT"
-                Return Expression("substr(" & a(0) & ", 1, " & a(1) & ")", True)
-            Case "RIGHT"
-                Return Expression("substr(" & a(0) & ", -(" & a(1) & "))", True)
             Case "CHARINDEX"
                 Return Expression("instr(" & a(1) & ", " & a(0) & ")")
-            Case "SUBSTRING", "UPPER", "LOWER", "LTRIM", "RTRIM", "REPLACE"
-                Return Expression(name.Text & "(" & String.Join(", ", a) & ")", True)
             Case "CAST"
                 Dim parts = args(0)
                 Dim asAt = parts.FindLastIndex(Function(t) t.IsWord("AS"))
-                If asAt > 0 Then Return ConvertTo(Join(parts.Take(asAt)), Join(parts.Skip(asAt + 1)))
+                Return ConvertTo(Join(parts.Take(asAt)), Join(parts.Skip(asAt + 1)))
             Case "CONVERT"
-                If args.Count >= 2 Then Return ConvertTo(a(1), a(0))
-            Case "YEAR", "MONTH", "DAY"
-                Return DatePart(name.Name, a(0))
-            Case "DATEPART"
-                Return DatePart(Words(args(0))(0).Name, a(1))
-            Case "DATEADD"
-                Return DateAdd(Words(args(0))(0).Name, a(1), a(2))
-            Case "DATEDIFF"
-                Return DateDiff(Words(args(0))(0).Name, a(1), a(2))
+                Return ConvertTo(a(1), a(0))
         End Select
         Return Expression(name.Text & "(" & Join(inner) & ")")
     End Function
@@ -328,155 +280,35 @@ Friend Module TSql
         Return New Token(TokenKind.Group, text, isText)
     End Function
 
-    ''' <summary>CAST(value AS type) and CONVERT(type, value) by the T-SQL type's kind.</summary>
+    ''' <summary>CAST(value AS type) and CONVERT(type, value): a date, text, or as SQLite casts.</summary>
     Private Function ConvertTo(value As String, type As String) As Token
-        Dim m = Regex.Match(type, "^\[?(\w+)\]?\s*(?:\(\s*(\w+)\s*(?:,\s*(\d+)\s*)?\))?")
-        Select Case m.Groups(1).Value.ToUpperInvariant()
+        Select Case Regex.Match(type, "^\w+").Value.ToUpperInvariant()
             Case "DATE"
                 Return Expression("datetime(date(" & value & "))")
-            Case "DATETIME", "SMALLDATETIME", "DATETIME2"
-                Return Expression("datetime(" & value & ")")
-            Case "CHAR", "VARCHAR", "NCHAR", "NVARCHAR", "TEXT", "NTEXT", "SYSNAME"
+            Case "VARCHAR"
                 Return Expression("CAST(" & value & " AS TEXT)", True)
-            Case "INT", "BIGINT", "SMALLINT", "TINYINT", "BIT"
-                Return Expression("CAST(" & value & " AS INTEGER)")
-            Case "FLOAT", "REAL"
-                Return Expression("CAST(" & value & " AS REAL)")
-            Case "DECIMAL", "NUMERIC"
-                Return Expression("round(CAST(" & value & " AS REAL), " & Val(m.Groups(3).Value) & ")")
-            Case "MONEY", "SMALLMONEY"
-                Return Expression("round(CAST(" & value & " AS REAL), 4)")
         End Select
         Return Expression("CAST(" & value & " AS " & type & ")")
     End Function
 
-    Private Function DatePart(part As String, value As String) As Token
-        Dim format As String
-        Select Case part
-            Case "YEAR", "YY", "YYYY" : format = "%Y"
-            Case "MONTH", "MM", "M" : format = "%m"
-            Case "DAY", "DD", "D" : format = "%d"
-            Case "HOUR", "HH" : format = "%H"
-            Case "MINUTE", "MI", "N" : format = "%M"
-            Case "SECOND", "SS", "S" : format = "%S"
-            Case "DAYOFYEAR", "DY", "Y" : format = "%j"
-            Case "WEEKDAY", "DW", "W" : Return Expression("(CAST(strftime('%w', " & value & ") AS INTEGER) + 1)")
-            Case Else : Throw New NotSupportedException("DATEPART " & part & " is not supported")
-        End Select
-        Return Expression("CAST(strftime('" & format & "', " & value & ") AS INTEGER)")
-    End Function
-
-    Private Function DateAdd(part As String, number As String, value As String) As Token
-        Dim unit As String, factor = ""
-        Select Case part
-            Case "YEAR", "YY", "YYYY" : unit = "years"
-            Case "QUARTER", "QQ", "Q" : unit = "months" : factor = "*3"
-            Case "MONTH", "MM", "M" : unit = "months"
-            Case "DAY", "DD", "D", "DAYOFYEAR", "DY", "Y", "WEEKDAY", "DW" : unit = "days"
-            Case "WEEK", "WK", "WW" : unit = "days" : factor = "*7"
-            Case "HOUR", "HH" : unit = "hours"
-            Case "MINUTE", "MI", "N" : unit = "minutes"
-            Case "SECOND", "SS", "S" : unit = "seconds"
-            Case Else : Throw New NotSupportedException("DATEADD " & part & " is not supported")
-        End Select
-        Return Expression("datetime(" & value & ", ((" & number & ")" & factor & ") || ' " & unit & "')")
-    End Function
-
-    ''' <summary>DATEDIFF counts the boundaries crossed, as T-SQL does.</summary>
-    Private Function DateDiff(part As String, first As String, last As String) As Token
-        Dim yearDiff = "(CAST(strftime('%Y', " & last & ") AS INTEGER) - CAST(strftime('%Y', " & first & ") AS INTEGER))"
-        Dim format As String, factor As Integer
-        Select Case part
-            Case "YEAR", "YY", "YYYY"
-                Return Expression(yearDiff)
-            Case "MONTH", "MM", "M"
-                Return Expression("(" & yearDiff & " * 12 + CAST(strftime('%m', " & last & ") AS INTEGER) - CAST(strftime('%m', " & first & ") AS INTEGER))")
-            Case "DAY", "DD", "D" : format = "%Y-%m-%d" : factor = 1
-            Case "HOUR", "HH" : format = "%Y-%m-%d %H:00:00" : factor = 24
-            Case "MINUTE", "MI", "N" : format = "%Y-%m-%d %H:%M:00" : factor = 1440
-            Case "SECOND", "SS", "S" : format = "%Y-%m-%d %H:%M:%S" : factor = 86400
-            Case Else : Throw New NotSupportedException("DATEDIFF " & part & " is not supported")
-        End Select
-        Return Expression("CAST(round((julianday(strftime('" & format & "', " & last & ")) - julianday(strftime('" &
-                          format & "', " & first & "))) * " & factor & ") AS INTEGER)")
-    End Function
-
     ' ---- Data definition ----
 
-    ''' <summary>CREATE TABLE or CREATE INDEX as SQLite takes it: IDENTITY becomes an auto-numbered
-    ''' key, text columns compare without regard to case (as SQL Server's usual collation does), and
-    ''' storage clauses (ON [PRIMARY], WITH (...), CLUSTERED) are dropped.</summary>
+    ''' <summary>CREATE TABLE as SQLite takes it: IDENTITY becomes an auto-numbered key, and text
+    ''' columns compare without regard to case (as SQL Server's usual collation does).</summary>
     Public Function CreateStatement(statement As List(Of Token)) As String
-        Dim none As New Dictionary(Of String, Object)
         Dim open = statement.FindIndex(Function(t) t.IsSym("("))
-        Dim close = If(open < 0, -1, Closing(statement, open))
-        If close < 0 Then Return Rewrite(statement, none, none)
-        Dim head = Rewrite(statement.Take(open).ToList(), none, none)
-        Dim inner = statement.GetRange(open + 1, close - open - 1)
-        If Not Words(statement).Take(3).Any(Function(t) t.IsWord("TABLE")) Then
-            Return head & " (" & Rewrite(inner, none, none) & ")"
-        End If
-        Dim items = SplitAtCommas(inner)
-        Dim hasIdentity = inner.Any(Function(t) t.IsWord("IDENTITY"))
-        Dim columns As New List(Of String)
-        For Each item In items
-            Dim parts = Words(item)
-            If parts.Count = 0 Then Continue For
-            If parts(0).IsWord("CONSTRAINT", "PRIMARY", "UNIQUE", "FOREIGN", "CHECK", "INDEX") Then
-                If hasIdentity AndAlso parts.Any(Function(t) t.IsWord("PRIMARY")) Then Continue For
-                columns.Add(Rewrite(Spaced(parts.Take(StorageClause(parts))), none, none))
-            Else
-                columns.Add(ColumnDefinition(parts))
-            End If
-        Next
-        Return head & " (" & String.Join(", ", columns) & ")"
+        Dim inner = statement.GetRange(open + 1, Closing(statement, open) - open - 1)
+        Dim columns = SplitAtCommas(inner).Select(Function(item) ColumnDefinition(Words(item)))
+        Return Join(statement.Take(open)) & " (" & String.Join(", ", columns) & ")"
     End Function
 
-    ''' <summary>Where "WITH (...)" or "ON [PRIMARY]" begins after a closing parenthesis.</summary>
-    Private Function StorageClause(parts As List(Of Token)) As Integer
-        For k = 1 To parts.Count - 1
-            Dim following = If(k + 1 < parts.Count, parts(k + 1), Token.Blank)
-            If parts(k - 1).IsSym(")") AndAlso ((parts(k).IsWord("WITH") AndAlso following.IsSym("(")) OrElse
-               (parts(k).IsWord("ON") AndAlso Not following.IsWord("DELETE", "UPDATE", "CONFLICT"))) Then Return k
-        Next
-        Return parts.Count
-    End Function
-
+    ''' <summary>Name TYPE, Name TYPE(size), Name TYPE(MAX) or Name BIGINT IDENTITY(1,1) PRIMARY KEY.</summary>
     Private Function ColumnDefinition(parts As List(Of Token)) As String
-        Dim none As New Dictionary(Of String, Object)
-        Dim identity = parts.Any(Function(t) t.IsWord("IDENTITY"))
-        Dim type = parts(1).Text.Trim("["c, "]"c)
-        Dim i = 2
-        If i < parts.Count AndAlso parts(i).IsSym("(") Then
-            Dim close = Closing(parts, i)
-            If close < 0 Then close = parts.Count - 1
-            Dim size = Join(Spaced(parts.GetRange(i, close - i + 1)))
-            If Not size.ToUpperInvariant().Contains("MAX") Then type &= size.Replace(" ", "")
-            i = close + 1
-        End If
-        Dim rest As New List(Of Token)
-        While i < parts.Count
-            Dim t = parts(i)
-            If t.IsWord("IDENTITY") Then
-                If i + 1 < parts.Count AndAlso parts(i + 1).IsSym("(") Then i = Math.Max(i, Closing(parts, i + 1))
-            ElseIf t.IsWord("NOT") AndAlso i + 1 < parts.Count AndAlso parts(i + 1).IsWord("FOR") Then
-                i += 2 ' NOT FOR REPLICATION
-            ElseIf t.IsWord("PRIMARY") AndAlso identity Then
-                i += 1 ' KEY: the identity column is the key already
-            ElseIf t.IsWord("COLLATE") Then
-                i += 1
-            ElseIf Not t.IsWord("CLUSTERED", "NONCLUSTERED", "ROWGUIDCOL", "SPARSE") Then
-                rest.Add(t)
-            End If
-            i += 1
-        End While
-        Dim definition = parts(0).Text & " " & If(identity, "INTEGER PRIMARY KEY AUTOINCREMENT", type)
-        If Not identity AndAlso Regex.IsMatch(type, "CHAR|TEXT|SYSNAME", RegexOptions.IgnoreCase) Then definition &= " COLLATE NOCASE"
-        Return (definition & " " & Rewrite(Spaced(rest), none, none)).Trim()
-    End Function
-
-    Private Function Spaced(tokens As IEnumerable(Of Token)) As List(Of Token)
-        Return tokens.SelectMany(Function(t) {Token.Blank, t}).ToList()
+        If parts.Any(Function(t) t.IsWord("IDENTITY")) Then Return parts(0).Text & " INTEGER PRIMARY KEY AUTOINCREMENT"
+        Dim type = parts(1).Text
+        If parts.Count > 2 AndAlso Not parts(3).IsWord("MAX") Then type &= "(" & parts(3).Text & ")"
+        If Regex.IsMatch(type, "CHAR", RegexOptions.IgnoreCase) Then type &= " COLLATE NOCASE"
+        Return parts(0).Text & " " & type
     End Function
 
 End Module

@@ -16,12 +16,7 @@ Friend Class PayloadReader
         End Get
     End Property
 
-    Public Function Peek() As Integer
-        Return Data(Position)
-    End Function
-
     Public Function Bytes(count As Integer) As Byte()
-        If count < 0 OrElse count > Remaining Then Throw New InvalidDataException("TDS message ends too soon")
         Dim part(count - 1) As Byte
         Array.Copy(Data, Position, part, 0, count)
         Position += count
@@ -132,11 +127,11 @@ Friend Class TokenWriter
 End Class
 
 Friend Class TdsSession
-    Private Const DoneMore = &H1, DoneError = &H2, DoneCount = &H10, DoneAttention = &H20
+    Private Const DoneMore = &H1, DoneError = &H2, DoneCount = &H10
     Private Const TokenDone = &HFD, TokenDoneProc = &HFE, TokenDoneInProc = &HFF
     ''' <summary>Latin1_General_CI_AS, the usual server collation.</summary>
     Private Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
-    Private Shared ReadOnly Ansi As Encoding = AnsiEncoding()
+    Private Shared ReadOnly Ansi As Encoding = Encoding.GetEncoding(1252)
 
     Private ReadOnly Client As TcpClient
     Private ReadOnly Stream As NetworkStream
@@ -150,14 +145,6 @@ Friend Class TdsSession
         Stream = client.GetStream()
     End Sub
 
-    Private Shared Function AnsiEncoding() As Encoding
-        Try
-            Return Encoding.GetEncoding(1252)
-        Catch
-            Return Encoding.GetEncoding(28591)
-        End Try
-    End Function
-
     Public Sub Run()
         Try
             Dim type As Integer, payload As Byte() = Nothing
@@ -169,7 +156,6 @@ Friend Class TdsSession
                         Case &H10 : Login(payload, reply)
                         Case &H1 : SqlBatch(payload, reply)
                         Case &H3 : Rpc(payload, reply)
-                        Case &H6 : reply.Done(TokenDone, DoneAttention, 0, 0)
                         Case Else : Throw New NotSupportedException("TDS messages of type " & type & " are not supported")
                     End Select
                 Catch ex As Exception When Not TypeOf ex Is IOException
@@ -254,21 +240,13 @@ Friend Class TdsSession
 
     Private Sub Login(payload As Byte(), reply As TokenWriter)
         Dim r As New PayloadReader(payload) With {.Position = 8}
-        Dim requested = r.I32()
-        If requested >= 512 AndAlso requested <= 32767 Then PacketSize = requested
+        PacketSize = r.I32()
         r.Position = 68 ' offset and length of the database name
         Dim offset = r.U16(), length = r.U16()
         r.Position = offset
         Dim name = r.Unicode(length)
-        If name = "" Then name = "master"
-        Try
-            Database = Catalog.Open(name)
-            Connection = Database.Connect()
-        Catch ex As Exception
-            ErrorToken(reply, "Cannot open database """ & name & """ requested by the login. " & ex.Message, 4060, 11)
-            reply.Done(TokenDone, DoneError, 0, 0)
-            Return
-        End Try
+        Database = Catalog.Open(name)
+        Connection = Database.Connect()
         EnvChange(reply, 1, name, "master")
         Dim collationChange As New TokenWriter
         collationChange.U8(7)
@@ -297,7 +275,6 @@ Friend Class TdsSession
     ' ---- Requests ----
 
     Private Function Locked(work As Func(Of List(Of StatementResult))) As List(Of StatementResult)
-        If Connection Is Nothing Then Throw New InvalidOperationException("Log in before sending requests.")
         SyncLock Database.Gate
             Return work()
         End SyncLock
@@ -317,20 +294,19 @@ Friend Class TdsSession
         Dim r As New PayloadReader(payload)
         r.Position = r.I32()
         Dim nameLength = r.U16()
-        Dim procedureId = If(nameLength = &HFFFF, r.U16(), 0)
-        Dim procedureName = If(nameLength = &HFFFF, "", r.Unicode(nameLength))
+        Dim executeSql = nameLength = &HFFFF ' then a procedure id follows: sp_executesql's, 10
+        Dim procedureName = If(executeSql, "", r.Unicode(nameLength))
+        If executeSql Then r.U16()
         r.U16() ' option flags
         Dim names As New List(Of String), values As New List(Of Object)
-        While r.Remaining > 0 AndAlso r.Peek() < &H80 ' &H80 and up would start another RPC of a batch
+        While r.Remaining > 0
             names.Add(r.BVarChar())
             r.U8() ' status flags
             values.Add(ReadValue(r))
         End While
-        Dim executeSql = procedureId = 10 OrElse procedureName.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase)
-        If Not executeSql AndAlso procedureName = "" Then Throw New NotSupportedException("procedure id " & procedureId & " is not supported")
         Dim parameters As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         For i = If(executeSql, 2, 0) To names.Count - 1
-            parameters(If(names(i).StartsWith("@"), names(i), "@" & names(i))) = values(i)
+            parameters(names(i)) = values(i)
         Next
         Dim results = Locked(Function() If(executeSql, Catalog.Execute(Connection, CStr(values(0)), parameters),
                                                        Catalog.CallProcedure(Connection, procedureName, parameters)))
@@ -345,32 +321,26 @@ Friend Class TdsSession
     Private Shared Function ReadValue(r As PayloadReader) As Object
         Dim type = r.U8()
         Select Case type
-            Case &H26, &H68, &H6D, &H6E, &H6F, &H24 ' INTN, BITN, FLTN, MONEYN, DATETIMN, GUID
+            Case &H26, &H68, &H6D, &H6E, &H6F ' INTN, BITN, FLTN, MONEYN, DATETIMN
                 r.U8() ' maximum length
                 Dim length = r.U8()
                 If length = 0 Then Return DBNull.Value
                 Dim data = r.Bytes(length)
                 Select Case type
                     Case &H26
-                        If length = 1 Then Return CLng(data(0))
-                        If length = 2 Then Return CLng(BitConverter.ToInt16(data, 0))
                         If length = 4 Then Return CLng(BitConverter.ToInt32(data, 0))
                         Return BitConverter.ToInt64(data, 0)
                     Case &H68
                         Return If(data(0) <> 0, 1L, 0L)
                     Case &H6D
-                        Return If(length = 4, CDbl(BitConverter.ToSingle(data, 0)), BitConverter.ToDouble(data, 0))
+                        Return BitConverter.ToDouble(data, 0)
                     Case &H6E ' MONEY: high four bytes first, in ten-thousandths
-                        If length = 4 Then Return BitConverter.ToInt32(data, 0) / 10000.0
                         Return ((CLng(BitConverter.ToInt32(data, 0)) << 32) Or BitConverter.ToUInt32(data, 4)) / 10000.0
-                    Case &H6F
-                        Dim origin As New DateTime(1900, 1, 1)
-                        If length = 4 Then Return TSql.FormatDate(origin.AddDays(BitConverter.ToUInt16(data, 0)).AddMinutes(BitConverter.ToUInt16(data, 2)))
-                        Return TSql.FormatDate(origin.AddDays(BitConverter.ToInt32(data, 0)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(data, 4) / 0.3)))
                     Case Else
-                        Return New Guid(data).ToString()
+                        Dim origin As New DateTime(1900, 1, 1)
+                        Return TSql.FormatDate(origin.AddDays(BitConverter.ToInt32(data, 0)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(data, 4) / 0.3)))
                 End Select
-            Case &H6A, &H6C ' DECIMALN, NUMERICN
+            Case &H6A ' DECIMALN
                 r.U8()
                 r.U8()
                 Dim scale = r.U8()
@@ -381,24 +351,18 @@ Friend Class TdsSession
                 Array.Copy(r.Bytes(length - 1), magnitude, length - 1)
                 Return CDbl(New Decimal(BitConverter.ToInt32(magnitude, 0), BitConverter.ToInt32(magnitude, 4),
                                         BitConverter.ToInt32(magnitude, 8), Not positive, CByte(scale)))
-            Case &H28, &H2A ' DATEN, DATETIME2N: time of day (DATETIME2 only), then days since 0001-01-01
-                Dim scale = If(type = &H2A, r.U8(), 7)
+            Case &H28 ' DATEN: days since 0001-01-01 in three bytes
                 Dim length = r.U8()
                 If length = 0 Then Return DBNull.Value
                 Dim data = r.Bytes(length)
-                Dim time = 0L
-                For i = length - 4 To 0 Step -1
-                    time = time * 256 + data(i)
-                Next
-                Dim days = data(length - 3) Or (CInt(data(length - 2)) << 8) Or (CInt(data(length - 1)) << 16)
-                Return TSql.FormatDate(New DateTime(1, 1, 1).AddDays(days).AddTicks(time * CLng(10 ^ (7 - scale))))
-            Case &HA7, &HAF, &HE7, &HEF, &HA5, &HAD ' VARCHAR, CHAR, NVARCHAR, NCHAR, VARBINARY, BINARY
+                Return TSql.FormatDate(New DateTime(1, 1, 1).AddDays(data(0) Or (CInt(data(1)) << 8) Or (CInt(data(2)) << 16)))
+            Case &HA7, &HE7, &HA5 ' VARCHAR, NVARCHAR, VARBINARY
                 Dim maximum = r.U16()
-                If type <> &HA5 AndAlso type <> &HAD Then r.Bytes(5) ' collation
+                If type <> &HA5 Then r.Bytes(5) ' collation
                 Return Decode(type, If(maximum = &HFFFF, r.Plp(), r.Chunk16()))
-            Case &H23, &H63, &H22 ' TEXT, NTEXT, IMAGE
+            Case &H23 ' TEXT
                 r.I32()
-                If type <> &H22 Then r.Bytes(5)
+                r.Bytes(5)
                 Dim length = r.I32()
                 Return Decode(type, If(length < 0, Nothing, r.Bytes(length)))
         End Select
@@ -407,8 +371,8 @@ Friend Class TdsSession
 
     Private Shared Function Decode(type As Integer, data As Byte()) As Object
         If data Is Nothing Then Return DBNull.Value
-        If type = &HA5 OrElse type = &HAD OrElse type = &H22 Then Return data
-        Dim text = If(type = &HE7 OrElse type = &HEF OrElse type = &H63, Encoding.Unicode, Ansi).GetString(data)
+        If type = &HA5 Then Return data
+        Dim text = If(type = &HE7, Encoding.Unicode, Ansi).GetString(data)
         Return If(TSql.NormalizeDate(text), text)
     End Function
 
@@ -438,7 +402,6 @@ Friend Class TdsSession
                 Case ColumnKind.Int : reply.U8(&H26) : reply.U8(column.Size)
                 Case ColumnKind.Bit : reply.U8(&H68) : reply.U8(1)
                 Case ColumnKind.Float : reply.U8(&H6D) : reply.U8(8)
-                Case ColumnKind.Money : reply.U8(&H6A) : reply.U8(17) : reply.U8(38) : reply.U8(column.Scale)
                 Case ColumnKind.DateTime : reply.U8(&H6F) : reply.U8(8)
                 Case ColumnKind.Text : reply.U8(&HE7) : reply.U16(If(column.IsLong, &HFFFF, 8000)) : reply.Raw(Collation)
                 Case ColumnKind.Binary : reply.U8(&HA5) : reply.U16(If(column.IsLong, &HFFFF, 8000))
@@ -475,28 +438,13 @@ Friend Class TdsSession
         Select Case column.Kind
             Case ColumnKind.Int
                 reply.U8(column.Size)
-                Select Case column.Size
-                    Case 1 : reply.U8(CByte(value))
-                    Case 2 : reply.U16(CShort(value))
-                    Case 4 : reply.I32(CInt(value))
-                    Case Else : reply.I64(CLng(value))
-                End Select
+                If column.Size = 4 Then reply.I32(CInt(value)) Else reply.I64(CLng(value))
             Case ColumnKind.Bit
                 reply.U8(1)
                 reply.U8(If(CBool(value), 1, 0))
             Case ColumnKind.Float
                 reply.U8(8)
                 reply.F64(CDbl(value))
-            Case ColumnKind.Money ' sign, then the value times 10^scale as a 128-bit whole number
-                Dim amount = CDec(value)
-                Dim whole = Math.Abs(amount)
-                For i = 1 To column.Scale
-                    whole *= 10D
-                Next
-                Dim bits = Decimal.GetBits(Decimal.Truncate(whole))
-                reply.U8(17)
-                reply.U8(If(amount < 0, 0, 1))
-                reply.I32(bits(0)) : reply.I32(bits(1)) : reply.I32(bits(2)) : reply.I32(0)
             Case ColumnKind.DateTime ' days since 1900-01-01, then 300ths of a second
                 Dim moment = CDate(value)
                 Dim ticks = CInt(Math.Round(moment.TimeOfDay.TotalMilliseconds * 0.3))
@@ -506,11 +454,11 @@ Friend Class TdsSession
         End Select
     End Sub
 
-    Private Shared Sub ErrorToken(reply As TokenWriter, message As String, Optional number As Integer = 50000, Optional severity As Integer = 16)
+    Private Shared Sub ErrorToken(reply As TokenWriter, message As String)
         Dim body As New TokenWriter
-        body.I32(number)
+        body.I32(50000) ' number
         body.U8(1) ' state
-        body.U8(severity)
+        body.U8(16) ' severity
         body.UsVarChar(message)
         body.BVarChar("SqlServer")
         body.BVarChar("")

@@ -250,11 +250,11 @@ Public Class EdiTests
             "UPDATE OrderItems SET Shipped = Quantity WHERE OrderID = 1 AND Row IN (1, 2)",
             "INSERT INTO ShipMethod (Name, SCAC) VALUES ('Truck', 'ABCD')",
             "INSERT INTO Loads (LoadDate, ShipDate, EDIASNCode) VALUES ('2025-02-01', '2025-02-01', 'P')",
-            "INSERT INTO Shipment (LoadID, OrderID, CustomerID, ShipDate, ShipMethod, FOB, TrailerNumber, SealNumber) VALUES (1, 1, 1, '2025-02-01', 'Truck', 'Origin', 'TR1', 'SL1')",
+            "INSERT INTO Shipment (LoadID, OrderID, ShipDate, ShipMethod, FOB, TrailerNumber, SealNumber) VALUES (1, 1, '2025-02-01', 'Truck', 'Origin', 'TR1', 'SL1')",
             "INSERT INTO ShipmentItems (ShipmentID, OrderID, Row, Qty, ItemID) VALUES (1, 1, 1, 2, 1), (1, 1, 2, 1, 2)",
             "INSERT INTO LoadItems (LoadID, OrderID, OrderRow, LoadQty, StopNumber) VALUES (1, 1, 1, 2, '1'), (1, 1, 2, 1, '1')",
-            "INSERT INTO Invoice (OrderID, ShipmentID, LoadID, CustomerID, InvoiceDate, DueDate, TermsName, TermDueDays, TermDiscountDays, TermDiscount, Freight, Miscellaneous, Tax, MinOrderFee, CCFee, Surcharge, MaterialSurcharge, Subtotal, Total, EDI_Invoice_Code) " &
-            "VALUES (1, 1, 1, 1, '2025-02-02', '2025-03-04', 'Net 30', 30, 10, 2, 25, 5, 0, 0, 0, 0, 0, 245, 265, 'P')"}
+            "INSERT INTO Invoice (OrderID, ShipmentID, LoadID, InvoiceDate, DueDate, TermsName, TermDueDays, TermDiscountDays, TermDiscount, Freight, Miscellaneous, Tax, MinOrderFee, CCFee, Surcharge, MaterialSurcharge, Subtotal, Total, EDI_Invoice_Code) " &
+            "VALUES (1, 1, 1, '2025-02-02', '2025-03-04', 'Net 30', 30, 10, 2, 25, 5, 0, 0, 0, 0, 0, 245, 265, 'P')"}
             Sql(cs, statement)
         Next
     End Sub

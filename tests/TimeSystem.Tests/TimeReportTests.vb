@@ -28,8 +28,8 @@ Public Class TimeReportTests
             "INSERT INTO LineEmployees (Name, JobTitle, DepartmentID, LineID, SupervisorID, PlantID, InActive, BaseRatePerHour, ProductionPayPercent, ProductionEmployee) VALUES ('Al Able', 'Sewer', 1, 1, 2, 1, 0, 10, 0.5, 1)",
             "INSERT INTO LineEmployees (Name, JobTitle, DepartmentID, LineID, SupervisorID, PlantID, InActive, BaseRatePerHour, ProductionPayPercent, ProductionEmployee) VALUES ('Bo Baker', 'Cutter', 2, 2, 1, 1, 0, 12, 1, 1)",
             "INSERT INTO LineEmployees (Name, DepartmentID, SupervisorID, InActive) VALUES ('Cy Gone', 1, 2, 1)",
-            "INSERT INTO PointItems (Name, Points, Tardy, FMLA) VALUES ('Tardy', 0.5, 1, 0)",
-            "INSERT INTO PointItems (Name, Points, Tardy, FMLA) VALUES ('FMLA Leave', 0, 0, 1)",
+            "INSERT INTO PointItems (Name, Tardy, FMLA) VALUES ('Tardy', 1, 0)",
+            "INSERT INTO PointItems (Name, Tardy, FMLA) VALUES ('FMLA Leave', 0, 1)",
             "INSERT INTO TimeSystemData (EmployeeID, PunchDate, TimeIn, TimeOut, TotalTime, Approved, TimeOverride, OverrideBy, OverrideNote) VALUES (3, '2024-03-04', '2024-03-04 07:00', '2024-03-04 15:30', 480, 1, 1, 'jsmith', 'forgot to punch')",
             "INSERT INTO TimeSystemData (EmployeeID, PunchDate, TimeIn, TimeOut, TotalTime, Approved) VALUES (3, '2024-03-05', '2024-03-05 07:00', '2024-03-05 15:00', 480, 0)",
             "INSERT INTO TimeSystemData (EmployeeID, PunchDate, TimeIn, TimeOut, TotalTime, DayPointID, Approved) VALUES (4, '2024-03-04', '2024-03-04 07:30', '2024-03-04 14:30', 420, 1, 1)",
@@ -198,8 +198,8 @@ Public Class TimeReportTests
         Sql(cs, "INSERT INTO LineProduction (LineID, ProductionDate, Amount) VALUES (1, '2024-04-01', 999)")
         Sql(cs, "INSERT INTO tmpProductionPay (EmployeeID, ProductionDate, Amount, UserName) VALUES (3, '2024-03-04', 777, 'tester')")
         Sql(cs, "INSERT INTO tmpProductionPay (EmployeeID, ProductionDate, Amount, UserName) VALUES (3, '2024-03-04', 555, 'other')")
-        Sql(cs, "INSERT INTO TimeSystemData_Kronos (EmployeeID, PunchDate, TimeIn, TimeOut, TotalTime) VALUES (3, '2024-03-04', '2024-03-04 07:00', '2024-03-04 15:00', 480)")
-        Sql(cs, "INSERT INTO TimeSystemData_Kronos (EmployeeID, PunchDate, TimeIn, TimeOut, TotalTime) VALUES (4, '2024-03-05', '2024-03-05 07:00', '2024-03-05 15:00', 480)")
+        Sql(cs, "INSERT INTO TimeSystemData_Kronos (EmployeeID, PunchDate, TotalTime) VALUES (3, '2024-03-04', 480)")
+        Sql(cs, "INSERT INTO TimeSystemData_Kronos (EmployeeID, PunchDate, TotalTime) VALUES (4, '2024-03-05', 480)")
     End Sub
 
     <Fact>

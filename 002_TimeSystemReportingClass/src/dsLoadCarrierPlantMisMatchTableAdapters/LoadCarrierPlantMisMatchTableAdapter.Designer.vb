@@ -17,13 +17,6 @@ Namespace dsLoadCarrierPlantMisMatchTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _clearBeforeFill As Boolean
-
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-
         Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Get
                 If (Me._adapter Is Nothing) Then
@@ -33,7 +26,7 @@ Namespace dsLoadCarrierPlantMisMatchTableAdapters
             End Get
         End Property
 
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me._connection = New Global.System.Data.SqlClient.SqlConnection()
@@ -41,18 +34,6 @@ Namespace dsLoadCarrierPlantMisMatchTableAdapters
                 End If
                 Return Me._connection
             End Get
-            Set
-                Me._connection = value
-            End Set
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
         End Property
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsLoadCarrierPlantMisMatch.LoadCarrierPlantMisMatchDataTableDataTable) As Integer
@@ -67,9 +48,7 @@ LEFT JOIN Plants OrderPlants ON Orders.PlantID=OrderPlants.ID
 WHERE ISNULL(Loads.ShipMethod,'')<>ISNULL(Orders.ShipMethod,'') OR ISNULL(Loads.PlantID,0)<>ISNULL(Orders.PlantID,0)
 ORDER BY Loads.ID,Orders.ID", Me.Connection)
             Me.Adapter.SelectCommand = command
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
+            dataTable.Clear
             Return Me.Adapter.Fill(dataTable)
         End Function
     End Class

@@ -17,13 +17,6 @@ Namespace dsLoadSheetTableAdapters
 
         Private _connection As Global.System.Data.SqlClient.SqlConnection
 
-        Private _clearBeforeFill As Boolean
-
-        Public Sub New()
-            MyBase.New
-            Me.ClearBeforeFill = true
-        End Sub
-
         Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
             Get
                 If (Me._adapter Is Nothing) Then
@@ -33,7 +26,7 @@ Namespace dsLoadSheetTableAdapters
             End Get
         End Property
 
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Friend ReadOnly Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me._connection = New Global.System.Data.SqlClient.SqlConnection()
@@ -41,18 +34,6 @@ Namespace dsLoadSheetTableAdapters
                 End If
                 Return Me._connection
             End Get
-            Set
-                Me._connection = value
-            End Set
-        End Property
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set
-                Me._clearBeforeFill = value
-            End Set
         End Property
 
         Public Overloads Overridable Function Fill(ByVal dataTable As dsLoadSheet.LoadSheetDataTableDataTable, ByVal LoadID As Long) As Integer
@@ -71,9 +52,7 @@ WHERE Loads.ID=@LoadID
 ORDER BY LoadItems.StopNumber,LoadItems.OrderID,OrderItems.Row", Me.Connection)
             command.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@LoadID", Global.System.Data.SqlDbType.BigInt)).Value = LoadID
             Me.Adapter.SelectCommand = command
-            If (Me.ClearBeforeFill = true) Then
-                dataTable.Clear
-            End If
+            dataTable.Clear
             Return Me.Adapter.Fill(dataTable)
         End Function
     End Class
