@@ -17,7 +17,7 @@ Public Module App
     Private server As Process
     Private port As Integer
     Private catalogs As Integer
-    Public ReadOnly WorkFolder As String = Path.Combine(Path.GetTempPath(), "timesystem-tests-" & Process.GetCurrentProcess().Id)
+    Public ReadOnly WorkFolder As String = Path.Combine(Path.GetTempPath(), "timesystem-tests-" & Guid.NewGuid().ToString("N"))
 
     ''' <summary>"Caption: text" of every message box shown since the last Reset.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -159,6 +159,8 @@ Public Module App
 
     Private Sub StopServer(ByVal sender As Object, ByVal e As EventArgs)
         If Not server.HasExited Then server.Kill()
+        server.WaitForExit()
+        If Directory.Exists(WorkFolder) Then Directory.Delete(WorkFolder, True)
     End Sub
 
     Private Function Command(ByVal cs As String, ByVal sql As String, ByVal args() As Object) As SqlCommand
