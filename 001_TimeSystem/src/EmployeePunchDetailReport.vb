@@ -3,6 +3,9 @@
 ''' </summary>
 Public Class EmployeePunchDetailReport
 
+    ''' <summary>The ReportProcessQueue report that Print previews.</summary>
+    Protected ReportName As String = "EmployeePunchDetailReportPrint"
+
 #Region "Form Setup"
 
     Private Sub LoadDepartments()
@@ -123,7 +126,7 @@ Public Class EmployeePunchDetailReport
 
                 Dim report As New ReportProcessQueue
 
-                report.SetReport_Name("EmployeePunchDetailReportPrint")
+                report.SetReport_Name(ReportName)
 
                 report.SetReport_Setup(MDI.TimeSystemReportingSetup)
 
