@@ -277,6 +277,8 @@ Module LabelPrinting
             For i As Long = 1 To Qty
                 CustomerSNID = 0
                 RFI_SN = ""
+                CustomerSNGenerated = False
+                RFISerialGenerated = False
                 If SNNext > 0 Then
                     ' The range is read again from CustomerGroupField before every carton. The
                     ' SNNext passed in only decides whether a customer range is in use; after that

@@ -3,7 +3,7 @@ Module ProductionPayMod
     ''' <summary>
     ''' Refills the current user's rows of tmpProductionPay, which the production pay, Kronos export
     ''' and line production detail reports read by UserName: each line's production in the period is
-    ''' credited, per day, to every employee of that line.
+    ''' credited, per day, to each employee of that line with approved time on that day.
     ''' </summary>
     Public Sub BuildProductionPayData(ByVal StartDate As Date, ByVal EndDate As Date)
         Dim cmd As New SqlClient.SqlCommand
@@ -25,7 +25,9 @@ Module ProductionPayMod
             cmd.CommandText = "INSERT INTO tmpProductionPay (EmployeeID,ProductionDate,Amount,UserName) " & _
                 "SELECT LineEmployees.ID,LineProduction.ProductionDate,LineProduction.Amount,@UserName " & _
                 "FROM LineProduction INNER JOIN LineEmployees ON LineProduction.LineID=LineEmployees.LineID " & _
-                "WHERE CAST(LineProduction.ProductionDate AS DATE) BETWEEN CAST(@StartDate AS DATE) AND CAST(@EndDate AS DATE)"
+                "WHERE CAST(LineProduction.ProductionDate AS DATE) BETWEEN CAST(@StartDate AS DATE) AND CAST(@EndDate AS DATE) " & _
+                "AND EXISTS (SELECT TimeSystemData.ID FROM TimeSystemData WHERE TimeSystemData.EmployeeID=LineEmployees.ID AND TimeSystemData.Approved=1 " & _
+                "AND TimeSystemData.TotalTime>0 AND CAST(TimeSystemData.PunchDate AS DATE)=CAST(LineProduction.ProductionDate AS DATE))"
             cmd.ExecuteNonQuery()
 
             Cursor.Current = Cursors.Default

@@ -38,6 +38,7 @@ Public Class ReportProcessQueue
     Private mShowApprovedOnly As Boolean
     Private mActiveOnly As Boolean
     Private mPrintQty As Short = 1
+    Private mLoadID As String = ""
 
     Public Sub SetReport_Name(ByVal ReportName As String)
         mReportName = ReportName
@@ -111,6 +112,10 @@ Public Class ReportProcessQueue
         mPrintQty = PrintQty
     End Sub
 
+    Public Sub SetReport_LoadID(ByVal LoadID As String)
+        mLoadID = LoadID
+    End Sub
+
     ''' <summary>
     ''' Calls the Reporting function named by SetReport_Name with the kept values, in that
     ''' function's parameter order. A report document that comes back is shown in the viewer.
@@ -157,6 +162,10 @@ Public Class ReportProcessQueue
                 Result = Reporting.LineProductionDetailReportPrint(mSetup, mReturnObjectType, mStartDate, mEndDate, mCurrentUser, mDepartmentID, mDepartmentName, mPreview)
             Case "LoadCarrierPlantMisMatchReportPrint"
                 Result = Reporting.LoadCarrierPlantMisMatchReportPrint(mSetup, mReturnObjectType, mPreview)
+            Case "LoadSheetReportPrint"
+                Result = Reporting.LoadSheetReportPrint(mSetup, mReturnObjectType, mLoadID, mPreview)
+            Case "LoadSheetWithSNReportPrint"
+                Result = Reporting.LoadSheetWithSNReportPrint(mSetup, mReturnObjectType, mLoadID, mPreview)
             Case "PackingSlipReportPrint"
                 Result = Reporting.PackingSlipReportPrint(mSetup, mReturnObjectType, mShipmentID, mReportFooter, mPrintQty, mPreview)
             Case "SNNotAssignedToLoadReportPrint"

@@ -95,6 +95,32 @@ Partial Public Class ShipLoadBuilder
         End If
     End Sub
 
+    Private Sub btnSave_Click(sender As System.Object, e As System.EventArgs) Handles btnSave.Click
+        SaveLoad(True)
+    End Sub
+
+    ' Closing asks about unsaved changes in FormClosing.
+    Private Sub btnExit_Click(sender As System.Object, e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Prints the load sheet of the load shown, with its serial numbers from Print LS w/SN, straight
+    ''' to the printer. Print Labels scans the sheet's load barcode.
+    ''' </summary>
+    Private Sub btnPrintLoadSheet_Click(sender As System.Object, e As System.EventArgs) Handles btnPrintLoadSheet.Click, btnPrintLSWithSN.Click
+        If txtLoadID.Text <> "" Then
+            Dim PrintLoadSheet As New ReportProcessQueue
+            PrintLoadSheet.SetReport_Name(If(sender Is btnPrintLSWithSN, "LoadSheetWithSNReportPrint", "LoadSheetReportPrint"))
+            PrintLoadSheet.SetReport_Setup(MDI.TimeSystemReportingSetup)
+            PrintLoadSheet.SetReport_CurrentUser(MDI.CURRENTUSER)
+            PrintLoadSheet.SetReport_LoadID(txtLoadID.Text)
+            PrintLoadSheet.SetReport_Preview(False)
+            PrintLoadSheet.SetReport_ReturnObjectType(0)
+            PrintLoadSheet.ProcessReport()
+        End If
+    End Sub
+
     ''' <summary>
     ''' Fills the form with load ID from Loads and its lines from LoadItems. Update Shipment/Invoice
     ''' is shown and enabled only when the load already has shipments.

@@ -52,6 +52,7 @@ Public Class WarehouseZoneNavigator
         WarehouseZoneEntryEdit.MdiParent = Me.MdiParent
         WarehouseZoneEntryEdit.Show()
         WarehouseZoneEntryEdit.WindowState = FormWindowState.Normal
+        LoadItemInCombo(WarehouseZoneEntryEdit.cmbItem, dgItems.CurrentRow.Cells(0).Value, True)
         WarehouseZoneEntryEdit.LoadItem(dgItems.CurrentRow.Cells(0).Value.ToString)
         WarehouseZoneEntryEdit.BringToFront()
     End Sub

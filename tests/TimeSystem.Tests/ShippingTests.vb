@@ -124,18 +124,34 @@ Public Class ShippingTests
                  Assert.Equal(48, builder.cmbApptTime.Items.Count)
                  Assert.Equal(Today.AddMonths(-1), builder.dtOrderStart.Value.Date)
                  builder.cmbShipMethod.SelectedIndex = 1
-                 builder.txtMemo.Text = "new load"
                  Answers.Enqueue("Cancel")
-                 builder.Close()
+                 builder.btnExit.PerformClick()
                  Assert.False(builder.IsDisposed)
+                 builder.btnSave.PerformClick()
+                 builder.txtMemo.Text = "new load"
+                 builder.cmbShipMethod.SelectedIndex = 0
                  Answers.Enqueue("Yes")
-                 builder.Close()
+                 builder.btnExit.PerformClick()
                  Assert.Null(Screen(Of TimeSystem.ShipLoadBuilder)())
              End Sub)
-        Assert.Equal({"Save Load: The load has changes that have not been saved. Do you want to save them?",
-                      "Save Load: The load has changes that have not been saved. Do you want to save them?",
-                      "Load Saved: Load 3 has been saved."}, Messages)
-        Assert.Equal("UPS|1|tester", Rows(cs, "SELECT ShipMethod, LocationID, EnteredBy FROM Loads WHERE Memo = 'new load'").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "|" & r(1).ToString() & "|" & r(2).ToString()).Single())
+        Dim question = "Save Load: The load has changes that have not been saved. Do you want to save them?"
+        Assert.Equal({question, "Load Saved: Load 3 has been saved.", question, "Load Saved: Load 3 has been saved."}, Messages)
+        Assert.Equal("FedEx|1|tester", Rows(cs, "SELECT ShipMethod, LocationID, EnteredBy FROM Loads WHERE Memo = 'new load'").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "|" & r(1).ToString() & "|" & r(2).ToString()).Single())
+    End Sub
+
+    <Fact>
+    Public Sub PrintLoadSheetSendsTheLoadsLinesToThePrinter()
+        SeedLoads("Load Navigator")
+        RawPrinterHelper.SpoolFolder = Path.Combine(WorkFolder, "spool-ls-" & Guid.NewGuid().ToString("N"))
+        OnUi(Sub()
+                 Forms.MDI.LoadNavigatorToolStripMenuItem.PerformClick()
+                 OpenLoad(1)
+                 Screen(Of TimeSystem.ShipLoadBuilder)().btnPrintLoadSheet.PerformClick()
+             End Sub)
+        Assert.Empty(Messages)
+        Dim job = Directory.GetFiles(RawPrinterHelper.SpoolFolder, "*.prn", SearchOption.AllDirectories).Select(AddressOf File.ReadAllText).Single()
+        Assert.StartsWith("crptLoadSheetReport", job)
+        Assert.Contains(" | 3 | 1 | 1 | Sofa | S1 | S2 | Red | ", job)
     End Sub
 
     ''' <summary>
@@ -236,11 +252,12 @@ Public Class ShippingTests
     End Sub
 
     <Fact>
-    Public Sub SerialNumbersComeFromTheCustomerRangeUntilItRunsOut()
+    Public Sub SerialNumbersComeFromTheCustomerRangeThenFromTheRFCodes()
         Dim cs = SeedOrder()
-        ' Last used 99, range ends at 101: the order's 3 cartons get 100 and 101; the third gets none.
+        ' Last used 99, range ends at 101: the order's 4 cartons get 100, 101 and the one RF code; the fourth gets none.
         Sql(cs, "UPDATE CustomerGroupField SET SNStart = 100, SNEnd = 101, SNNext = 99")
-        Sql(cs, "UPDATE OrderItems SET Quantity = 3")
+        Sql(cs, "UPDATE OrderItems SET Quantity = 4")
+        Sql(cs, "INSERT INTO EDI_RFI (OrderID, Row, RFCode) VALUES (1, 1, 'RF1')")
         OnUi(Sub()
                  With OpenPrintLabels()
                      .chkShippingLabels.Checked = False
@@ -249,9 +266,10 @@ Public Class ShippingTests
                  End With
              End Sub)
         Assert.Empty(Messages)
-        Assert.Equal({"100|1", "101|2"}, Rows(cs, "SELECT CustomerSN, CartonNumber FROM CustomerSNLabel ORDER BY ID").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "|" & r(1).ToString()))
+        Assert.Equal({"100|1", "101|2", "RF1|3"}, Rows(cs, "SELECT CustomerSN, CartonNumber FROM CustomerSNLabel ORDER BY ID").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "|" & r(1).ToString()))
         Assert.Equal("101", Sql(cs, "SELECT SNNext FROM CustomerGroupField").ToString())
-        Assert.Equal({"^XA^FD100|1/3|75099|UPS^XZ^XA^FD101|2/3|75099|UPS^XZ"}, Spooled("ZebraSerial"))
+        Assert.Equal("3", Sql(cs, "SELECT SerialLabelID FROM EDI_RFI").ToString())
+        Assert.Equal({"^XA^FD100|1/4|75099|UPS^XZ^XA^FD101|2/4|75099|UPS^XZ^XA^FDRF1|3/4|75099|UPS^XZ"}, Spooled("ZebraSerial"))
     End Sub
 
     <Fact>
@@ -370,7 +388,7 @@ Public Class ShippingTests
                  End With
                  With Screen(Of TimeSystem.WarehouseZoneEntryEdit)()
                      Assert.Same(Forms.MDI, .MdiParent)
-                     Assert.Equal({"1", "Zone B", "Back", "Mixed", "Plant A"}, {.txtID.Text, .txtName.Text, .txtDescription.Text, .cmbType.Text, .cmbPlant.Text})
+                     Assert.Equal({"1", "Zone B", "Back", "Mixed", "Plant A", "Zone B"}, {.txtID.Text, .txtName.Text, .txtDescription.Text, .cmbType.Text, .cmbPlant.Text, .cmbItem.Text})
                  End With
              End Sub)
         Assert.Empty(Messages)

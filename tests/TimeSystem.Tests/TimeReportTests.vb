@@ -218,9 +218,9 @@ Public Class TimeReportTests
                  End Sub)
             reports.Add(Preview())
         Next
-        ' Every employee of a line is credited with the line's production of each day in the period,
-        ' for the current user only: the user's earlier rows go, other users' rows stay.
-        Assert.Equal(300.0, Sql(cs, "SELECT SUM(Amount) FROM tmpProductionPay WHERE UserName = 'tester' AND EmployeeID = @p0", AlID))
+        ' An employee of a line is credited with the line's production of each day in the period that
+        ' he has approved time, for the current user only: the user's earlier rows go, other users' rows stay.
+        Assert.Equal(200.0, Sql(cs, "SELECT SUM(Amount) FROM tmpProductionPay WHERE UserName = 'tester' AND EmployeeID = @p0", AlID))
         Assert.Equal(30.0, Sql(cs, "SELECT SUM(Amount) FROM tmpProductionPay WHERE UserName = 'tester' AND EmployeeID = @p0", BoID))
         Assert.Equal(555.0, Sql(cs, "SELECT SUM(Amount) FROM tmpProductionPay WHERE UserName = 'other'"))
         ' Detail: one row per approved employee day (Al's unapproved 5th is left out), pay = production x percent.
@@ -240,6 +240,7 @@ Public Class TimeReportTests
     Public Sub KronosExportGivesEachEmployeeDaysProductionPayFromThePayDataOrTheKronosPunches()
         Dim cs = Seed()
         SeedProduction(cs)
+        Sql(cs, "INSERT INTO LineProduction (LineID, ProductionDate, Amount) VALUES (2, '2024-03-05', 40)")
         Dim reports As New List(Of String)
         For Each useKronos In {False, True}
             OnUi(Sub()
@@ -251,10 +252,11 @@ Public Class TimeReportTests
                  End Sub)
             reports.Add(Preview())
         Next
-        ' From the pay data: every credited day with pay (Sue and Tom take no percent, so they are left out).
-        Assert.Equal({CStr(AlID), CStr(AlID), CStr(BoID)}, Column(reports(0), "EmployeeProductionPayKronosExportDataTable", "Employee_ID"))
-        Assert.Equal({"100", "50", "30"}, Column(reports(0), "EmployeeProductionPayKronosExportDataTable", "Value"))
-        ' From the Kronos punches: Bo's Kronos day (the 5th) had no production, so only Al's 4th is left.
+        ' From the pay data: only days worked and approved are paid (not Al's unapproved 5th, nor the
+        ' 5th that Bo was absent; Sue and Tom, who have no time, get no row).
+        Assert.Equal({CStr(AlID), CStr(BoID)}, Column(reports(0), "EmployeeProductionPayKronosExportDataTable", "Employee_ID"))
+        Assert.Equal({"100", "30"}, Column(reports(0), "EmployeeProductionPayKronosExportDataTable", "Value"))
+        ' From the Kronos punches: Bo's Kronos day (the 5th) has no pay data, so only Al's 4th is left.
         Assert.Equal({CStr(AlID)}, Column(reports(1), "KronosExportDataTable", "Employee_ID"))
         Assert.Equal({"100"}, Column(reports(1), "KronosExportDataTable", "Value"))
         Assert.Empty(Messages)
