@@ -12,14 +12,16 @@ Public Class CyrocTest
     End Sub
 
     Private Sub btnDisconnect_Click(sender As System.Object, e As System.EventArgs) Handles btnDisconnect.Click
-        ' mTC is Nothing until Connect has been clicked, so every button here needs a prior
-        ' connect.
+        ' mTC is Nothing until Connect has been clicked, so the buttons here do nothing before
+        ' a connect.
+        If mTC Is Nothing Then Exit Sub
         mTC.Disconnect()
         txtResponse.Text = txtResponse.Text & Now() & " Disconnected" & vbCrLf
 
     End Sub
 
     Private Sub btnSend_Click(sender As System.Object, e As System.EventArgs) Handles btnSend.Click
+        If mTC Is Nothing Then Exit Sub
         mTC.SendData(txtSend.Text)
         txtResponse.Text = txtResponse.Text & Now() & " Sent: " & txtSend.Text & vbCrLf
     End Sub
@@ -37,6 +39,7 @@ Public Class CyrocTest
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        If mTC Is Nothing Then Exit Sub
         Dim msg As String
         msg = "SENDAP" & vbTab & "STRING"
         mTC.SendData(msg)
@@ -44,6 +47,7 @@ Public Class CyrocTest
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        If mTC Is Nothing Then Exit Sub
         Dim msg As String
         msg = ""
         Dim count As Double
@@ -59,6 +63,7 @@ Public Class CyrocTest
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        If mTC Is Nothing Then Exit Sub
         Dim msg As String
         msg = ""
         Dim count As Double
@@ -73,6 +78,7 @@ Public Class CyrocTest
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        If mTC Is Nothing Then Exit Sub
         Dim msg As String
         msg = ""
         Dim count As Double
