@@ -18,6 +18,7 @@ Partial Public Class EDIProcessor
         Dim TotalUnits As Long = 0
         Dim TotalPrice As Double = 0
         Dim tempstr As String = ""
+        Dim AckedOrderIDs As New List(Of Long)
 
         Dim delimiter As String = "|"
 
@@ -81,14 +82,12 @@ Partial Public Class EDIProcessor
                 ' the previous order is complete. CurrentOrderID 0 means no order has been read
                 ' yet.
                 If CurrentOrderID <> dr("OrderID") Then
-                    'We are reading a complete new order, so let's write out the control data and update the current order in the updatecmd statement to successful
+                    'We are reading a complete new order, so let's write out the control data and record the current order to be set to successful once the file is written
                     If CurrentOrderID <> 0 Then
-                        'Enter the SUM segment of the record to be written out, we also set the flag in the updatecmd to successful
+                        'Enter the SUM segment of the record to be written out, we also record the order to be set to successful after the file is written
                         tempstr = tempstr & "SUM" & delimiter & PrevPartnerGroup & delimiter & PrevPONumber & delimiter & TotalLines & delimiter & TotalUnits & delimiter & TotalPrice & "~" & vbCrLf
 
-                        updatecmd.Parameters("@OrderID").Value = CurrentOrderID
-                        updatecmd.Parameters("@EDIAckCode").Value = "S"
-                        updatecmd.ExecuteNonQuery()
+                        AckedOrderIDs.Add(CurrentOrderID)
 
                         TotalLines = 0
                         TotalUnits = 0
@@ -145,8 +144,10 @@ Partial Public Class EDIProcessor
                 PrevPONumber = dr("PONumber")
                 TotalLines = TotalLines + 1
                 ' For example, 3 open units at 10.50 add 3 to TotalUnits and 31.50 to TotalPrice.
-                TotalUnits = TotalUnits + (GetValue(dr("Quantity")) - GetValue(dr("Shipped")))
-                TotalPrice = TotalPrice + ((GetValue(dr("Quantity")) - GetValue(dr("Shipped"))) * GetValue(dr("PriceEach")))
+                If dr("OrderStatus") <> "Void" Then
+                    TotalUnits = TotalUnits + (GetValue(dr("Quantity")) - GetValue(dr("Shipped")))
+                    TotalPrice = TotalPrice + ((GetValue(dr("Quantity")) - GetValue(dr("Shipped"))) * GetValue(dr("PriceEach")))
+                End If
                 CurrentOrderID = dr("OrderID")
             End While
 
@@ -155,24 +156,27 @@ Partial Public Class EDIProcessor
             ' This closes the last order, which has no following row to trigger its SUM. When no
             ' rows are read, nothing is written or updated.
             If CurrentOrderID <> 0 Then
-                'Enter the SUM segment of the record to be written out, we also set the flag in the updatecmd to successful
+                'Enter the SUM segment of the record to be written out, we also record the order to be set to successful after the file is written
                 tempstr = tempstr & "SUM" & delimiter & PrevPartnerGroup & delimiter & PrevPONumber & delimiter & TotalLines & delimiter & TotalUnits & delimiter & TotalPrice & "~" & vbCrLf
 
-                updatecmd.Parameters("@OrderID").Value = CurrentOrderID
-                updatecmd.Parameters("@EDIAckCode").Value = "S"
-                updatecmd.ExecuteNonQuery()
+                AckedOrderIDs.Add(CurrentOrderID)
             End If
 
             ' No file is touched when there was nothing to acknowledge.
             If tempstr <> "" Then
                 Dim utf8 As New System.Text.UTF8Encoding(False) 'Passing False ensures no BOM Characters
-                ' The file name is appended straight to the folder text, so that text must end
-                ' with a backslash. The browse button adds one. True opens the file in append
-                ' mode, so each run adds to the existing file.
-                Using sw As New StreamWriter(txtEDIAckFolder.Text & "855data.txt", True, utf8)
+                ' Path.Combine adds a path separator between the folder and the name when needed.
+                ' True opens the file in append mode, so each run adds to the existing file.
+                Using sw As New StreamWriter(Path.Combine(txtEDIAckFolder.Text, "855data.txt"), True, utf8)
                     sw.Write(tempstr)
                 End Using
             End If
+
+            For Each AckedID As Long In AckedOrderIDs
+                updatecmd.Parameters("@OrderID").Value = AckedID
+                updatecmd.Parameters("@EDIAckCode").Value = "S"
+                updatecmd.ExecuteNonQuery()
+            Next
 
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
