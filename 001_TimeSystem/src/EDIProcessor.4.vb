@@ -28,6 +28,7 @@ Partial Public Class EDIProcessor
         Dim Surcharge As Double = 0.0
         Dim MaterialSurcharge As Double = 0.0
         Dim SACLine As String = ""
+        Dim SentInvoices As New List(Of Long)
         ' "|" separates fields and "~" ends each record, followed by a line break.
         Dim Delimiter As String = "|"
 
@@ -39,7 +40,7 @@ Partial Public Class EDIProcessor
             cm2.Connection = MDI.DBConn2
             ' The update and the DFX lookup share DBConn2 because dr1 stays open on DBConn the
             ' whole time. DBConn2 never holds two open readers, since dr2 is closed before the
-            ' next row, and so before the next break update.
+            ' next row, and so before the updates after the file is written.
             cm3.Connection = MDI.DBConn2
             OpenDBConnection()
             OpenDBConnection2()
@@ -137,12 +138,10 @@ Partial Public Class EDIProcessor
 
                         SACLine = SACLine & "SUM" & Delimiter & PartnerGroup & Delimiter & PONumber & Delimiter & Total & Delimiter & Qty & Delimiter & ShipQtyTotal & "~" & vbCrLf
 
-                        ' The invoice is marked S at its break, while its records are still only
+                        ' The invoice is only listed at its break, while its records are still
                         ' held in SACLine. The file is written once, after every invoice has been
-                        ' processed.
-                        cm2.Parameters("@InvoiceID").Value = InvoiceID
-                        cm2.Parameters("@EDI_Invoice_Code").Value = "S"
-                        cm2.ExecuteNonQuery()
+                        ' processed, and the listed invoices are marked S after that.
+                        SentInvoices.Add(InvoiceID)
 
                         ' The totals are cleared before the new invoice's first row adds to Qty
                         ' and ShipQtyTotal.
@@ -173,7 +172,7 @@ Partial Public Class EDIProcessor
                         SACLine &= "CC" & Delimiter
                     ElseIf dr1("FreightBilling") = "Prepaid" Then
                         SACLine &= "PP" & Delimiter
-                    ElseIf dr1("PartnerGroup") = "FFI_BIGLOTS" Then
+                    ElseIf dr1("PartnerGroup").ToString() = "FFI_BIGLOTS" Then
                         SACLine &= "CC" & Delimiter
                     Else
                         SACLine &= "TP" & Delimiter
@@ -208,14 +207,14 @@ Partial Public Class EDIProcessor
                 Do While dr2.Read
                     SACLine += "DFX" & Delimiter & dr1("PartnerGroup") & Delimiter & dr1("PONumber") & Delimiter & dr1("POLineNumber") & Delimiter & dr2("Label") & Delimiter & dr2("FlexValue") & "~" & vbCrLf
                 Loop
-                ' dr2 has to be closed here before cm3 runs again for the next row or cm2 runs at
-                ' the next break, both on DBConn2.
+                ' dr2 has to be closed here before cm3 runs again for the next row or cm2 runs
+                ' after the file is written, both on DBConn2.
                 dr2.Close()
 
                 ' These are kept because the closing SAC and SUM records are built after the
                 ' reader has already moved to the next invoice's row.
-                PartnerGroup = dr1("PartnerGroup")
-                PONumber = dr1("PONumber")
+                PartnerGroup = dr1("PartnerGroup").ToString()
+                PONumber = dr1("PONumber").ToString()
                 ' Qty counts detail rows, not units. Three rows with ShipQty 2, 1 and 4 give Qty 3
                 ' and ShipQtyTotal 7 in the SUM record.
                 Qty = Qty + 1
@@ -279,9 +278,7 @@ Partial Public Class EDIProcessor
 
                 SACLine = SACLine & "SUM" & Delimiter & PartnerGroup & Delimiter & PONumber & Delimiter & Total & Delimiter & Qty & Delimiter & ShipQtyTotal & "~" & vbCrLf
 
-                cm2.Parameters("@InvoiceID").Value = InvoiceID
-                cm2.Parameters("@EDI_Invoice_Code").Value = "S"
-                cm2.ExecuteNonQuery()
+                SentInvoices.Add(InvoiceID)
 
             End If
 
@@ -290,12 +287,16 @@ Partial Public Class EDIProcessor
                 ' The False argument leaves out the byte order mark, so the file starts directly
                 ' with its first record.
                 Dim encoding As New System.Text.UTF8Encoding(False)
-                ' The folder text is joined to the file name as is, so it has to end with a path
-                ' separator. The file is opened for append, so each run adds to the existing
-                ' 810data.txt.
-                Using sw As New System.IO.StreamWriter(txtEDIAckFolder.Text & "810data.txt", True, encoding)
+                ' Path.Combine adds a path separator between the folder and the name when needed.
+                ' The file is opened for append, so each run adds to the existing 810data.txt.
+                Using sw As New System.IO.StreamWriter(System.IO.Path.Combine(txtEDIAckFolder.Text, "810data.txt"), True, encoding)
                     sw.Write(SACLine)
                 End Using
+                For Each SentID As Long In SentInvoices
+                    cm2.Parameters("@InvoiceID").Value = SentID
+                    cm2.Parameters("@EDI_Invoice_Code").Value = "S"
+                    cm2.ExecuteNonQuery()
+                Next
             End If
 
         Catch ex As Exception
