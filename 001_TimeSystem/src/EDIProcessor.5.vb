@@ -36,7 +36,7 @@ Partial Public Class EDIProcessor
         ' rows.
         Dim ImportedRecords As Long = 0
 
-        Dim objStreamReader As StreamReader
+        Dim objStreamReader As StreamReader = Nothing
         Dim strLine As String
         Dim LineInfo() As String
         Dim RecordType As String = "Success"
@@ -593,23 +593,33 @@ Partial Public Class EDIProcessor
             ' If the archive folder does not exist, the file is neither copied nor deleted and
             ' stays where it was.
             If Directory.Exists(txtEDIArchiveFolder.Text) = True Then
-                ' The folder text is joined directly to the name, so it must end with a path
-                ' separator. Replace strips every ".txt" from the name, and ".txt" is always added
+                ' Path.Combine adds a path separator between the folder and the name when needed.
+                ' Replace strips every ".txt" from the name, and ".txt" is always added
                 ' back. The date and time parts are not zero-padded: PO123.txt imported at 9:07:04
-                ' becomes PO123_<year>-<month>-<day>_9-7-4.txt. Now is read separately for each
-                ' part, so the parts can come from either side of a second boundary. Overwrite is
-                ' True, so a second import of the same name within one second replaces the earlier
-                ' archive copy.
-                ImportFile.CopyTo(txtEDIArchiveFolder.Text & Replace(ImportFileName, ".txt", "") & "_" & Now.Year & "-" & Now.Month & "-" & Now.Day & "_" & Now.Hour & "-" & Now.Minute & "-" & Now.Second & ".txt", True)
+                ' becomes PO123_<year>-<month>-<day>_9-7-4.txt. Now is read once, so all parts
+                ' come from the same moment. If that name is already taken, a counter is appended
+                ' so the earlier archive copy is kept.
+                Dim ArchiveTime As DateTime = Now
+                Dim ArchiveName As String = Path.Combine(txtEDIArchiveFolder.Text, Replace(ImportFileName, ".txt", "") & "_" & ArchiveTime.Year & "-" & ArchiveTime.Month & "-" & ArchiveTime.Day & "_" & ArchiveTime.Hour & "-" & ArchiveTime.Minute & "-" & ArchiveTime.Second)
+                Dim ArchivePath As String = ArchiveName & ".txt"
+                Dim ArchiveCopy As Integer = 0
+                Do While File.Exists(ArchivePath)
+                    ArchiveCopy = ArchiveCopy + 1
+                    ArchivePath = ArchiveName & "_" & ArchiveCopy & ".txt"
+                Loop
+                ImportFile.CopyTo(ArchivePath, False)
                 ' The delete runs only after the copy returns. A failed copy jumps to the Catch
                 ' and leaves the original file in place.
                 ImportFile.Delete()
             End If
         Catch ex As Exception
             ' Shows the full exception text. Rows inserted before the failure stay, and the reader
-            ' is not disposed on this path.
+            ' is disposed in Finally.
             MessageBox.Show(ex.ToString)
         Finally
+            If objStreamReader IsNot Nothing Then
+                objStreamReader.Dispose()
+            End If
             ' Runs on success and on failure, so the shared connection is always closed after an
             ' import attempt.
             CloseDBConnection2()
