@@ -69,6 +69,14 @@ Public Class EmploymentHistoryReport
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        If chkDepartment.Checked And cmbDepartment.SelectedIndex < 0 Then
+            MsgBox("No Department Selected.", MsgBoxStyle.OkOnly, "Required Information")
+            Exit Sub
+        End If
+        If chkSupervisor.Checked And cmbSupervisor.SelectedIndex < 0 Then
+            MsgBox("No Supervisor Selected.", MsgBoxStyle.OkOnly, "Required Information")
+            Exit Sub
+        End If
         Dim RC As New ReportProcessQueue
         RC.SetReport_Name("EmploymentHistoryReportPrint")
         RC.SetReport_Setup(MDI.TimeSystemReportingSetup)

@@ -157,11 +157,22 @@ Public Class TimeReportTests
                      .chkEmployee.Checked = True
                      .btnPrint.PerformClick()
                  End With
+                 Forms.MDI.EmployeePerfectAttendanceReportToolStripMenuItem.PerformClick()
+                 With Screen(Of TimeSystem.EmployeePerfectAttendanceReport)()
+                     .chkDepartment.Checked = True
+                     .btnPrint.PerformClick()
+                 End With
+                 Forms.MDI.EmploymentHistoryReportToolStripMenuItem.PerformClick()
+                 With Screen(Of TimeSystem.EmploymentHistoryReport)()
+                     .chkSupervisor.Checked = True
+                     .btnPrint.PerformClick()
+                 End With
                  Assert.Empty(Application.OpenForms.OfType(Of TimeSystem.ReportProcessQueue)())
              End Sub)
         Assert.Equal({"Required Information: No Department Selected.", "Required Information: No Supervisor Selected.",
                       "Required Information: No Employee Selected.", "Required Information: No Employee Selected.",
-                      "Required Information: No Department Selected.", "Required Information: No Employee Selected."}, Messages)
+                      "Required Information: No Department Selected.", "Required Information: No Employee Selected.",
+                      "Required Information: No Department Selected.", "Required Information: No Supervisor Selected."}, Messages)
         ' The production pay screen checks before it rebuilds the production pay data.
         Assert.Equal(0, Sql(cs, "SELECT COUNT(*) FROM tmpProductionPay"))
     End Sub
