@@ -52,6 +52,7 @@ Public Class MyTCPClient
 
     Public Sub Disconnect()
 
+        mControlTimer.Stop()
         Try
             mSocket.Close()
         Catch ex As Exception
@@ -83,21 +84,24 @@ Public Class MyTCPClient
         'Enter the listening loop.
         If Connected Then
             ' make sure data is in the socket
-            If mStream.DataAvailable Then
-                ' read the incoming data
-                Dim Data(mSocket.ReceiveBufferSize - 1) As Byte        ' data holder
-                Dim numBytesRead As Integer                            ' count of data read
-                numBytesRead = mStream.Read(Data, 0, mSocket.ReceiveBufferSize)
+            Try
+                If mStream.DataAvailable Then
+                    ' read the incoming data
+                    Dim Data(mSocket.ReceiveBufferSize - 1) As Byte        ' data holder
+                    Dim numBytesRead As Integer                            ' count of data read
+                    numBytesRead = mStream.Read(Data, 0, mSocket.ReceiveBufferSize)
 
-                ' convert to string
-                Dim strRead As String
-                ' Trim runs per chunk, so whitespace at chunk edges, including a trailing CR, is
-                ' dropped.
-                strRead = Encoding.ASCII.GetString(Data, 0, numBytesRead).Trim
+                    ' convert to string
+                    Dim strRead As String
+                    ' Chunks are kept as received, including whitespace and the trailing CR.
+                    strRead = Encoding.ASCII.GetString(Data, 0, numBytesRead)
 
-                mReadString = mReadString & strRead
-                mDataReady = True
-            End If
+                    mReadString = mReadString & strRead
+                    mDataReady = True
+                End If
+            Catch ex As Exception
+                mConnected = False
+            End Try
         End If
 
         ' re-enable timer
