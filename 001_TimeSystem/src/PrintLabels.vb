@@ -105,7 +105,9 @@ Public Class PrintLabels
                 ' before the first "$" is kept. Example: "LS4512$7" becomes "4512".
                 If Mid(WorkLoadID, 1, 2) = "LS" Then
                     WorkLoadID = Replace(WorkLoadID, "LS", "")
-                    WorkLoadID = Mid(WorkLoadID, 1, InStr(WorkLoadID, "$") - 1)
+                    If InStr(WorkLoadID, "$") > 0 Then
+                        WorkLoadID = Mid(WorkLoadID, 1, InStr(WorkLoadID, "$") - 1)
+                    End If
                 End If
 
                 LabelGridOK = LoadLabelGrid(0, WorkLoadID)
