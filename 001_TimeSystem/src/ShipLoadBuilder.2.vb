@@ -18,6 +18,7 @@ Partial Public Class ShipLoadBuilder
         Dim InvoiceID As Int64 = 0
         Dim Revision As Int64 = 0
         Dim ShipmentList As String = ""
+        Dim OldLocationID As String = ""
 
         Dim Subtotal As Double = 0
         Dim Tax As Double = 0
@@ -61,10 +62,10 @@ Partial Public Class ShipLoadBuilder
                 'Get Revision
                 SQL = "Select ISNULL(MAX(Revision),-1) FROM LoadCompleteLog WHERE LoadID=@LoadID"
                 Cmd.CommandText = SQL
-                ' MAX(Revision) is read as it is, or -1 when the load has no log rows; for
-                ' example, logged revisions 0, 1 and 2 give 2. This same value is written to
+                ' The next revision is MAX(Revision) plus one, or 0 when the load has no log rows;
+                ' for example, logged revisions 0, 1 and 2 give 3. This same value is written to
                 ' the log and stamped on every shipment and invoice below.
-                Revision = GetValue(Cmd.ExecuteScalar)
+                Revision = GetValue(Cmd.ExecuteScalar) + 1
 
                 'Update load
                 SQL = "INSERT INTO LoadCompleteLog (LoadID,Action,ActionDate,ActionBy,Revision) VALUES (@LoadID,'Update',GETDATE(),@ActionBy,@Revision);"
@@ -188,6 +189,9 @@ Partial Public Class ShipLoadBuilder
                     Cmd2.Parameters("@MinOrderFee").Value = MinOrderFee
                     Cmd2.Parameters("@CCFee").Value = CCFee
                     Cmd2.Parameters("@SMSeats").Value = SMSeats
+                    Cmd2.CommandText = "SELECT TOP 1 LocationID FROM Shipment WHERE LoadID=@LoadID AND OrderID=@OrderID ORDER BY ID DESC"
+                    OldLocationID = Convert.ToString(Cmd2.ExecuteScalar)
+                    Cmd2.CommandText = SQL
                     ShipmentID = Cmd2.ExecuteScalar
 
                     'Add ShipmentIDs to Master BOL
@@ -206,9 +210,9 @@ Partial Public Class ShipLoadBuilder
                     Reader2 = Cmd2.ExecuteReader
                     Do While Reader2.Read
                         ' Each stored Qty is negated, so a line of 5 returns 5 units to stock.
-                        ' The location used is the one now selected, because the UPDATE above
-                        ' has already replaced the shipment's LocationID.
-                        AdjustInventory(CType(cmbShipFromLocation.SelectedItem, ListItem).ID.ToString, ShipmentID, Reader2("ItemID"), Reader2("Size1ID"), Reader2("Size2ID"), Reader2("ColorID"), (GetValue(Reader2("Qty"))) * -1)
+                        ' The location used is the shipment's LocationID as read before the
+                        ' UPDATE above replaced it.
+                        AdjustInventory(OldLocationID, ShipmentID, Reader2("ItemID"), Reader2("Size1ID"), Reader2("Size2ID"), Reader2("ColorID"), (GetValue(Reader2("Qty"))) * -1)
                     Loop
                     Reader2.Close()
 

@@ -91,10 +91,10 @@ Public Class ShippingTests
                  End With
              End Sub)
         Assert.Empty(Messages)
-        Assert.Equal("2", Sql(cs, "SELECT Revision FROM LoadCompleteLog WHERE Action = 'Update'").ToString())
+        Assert.Equal("3", Sql(cs, "SELECT Revision FROM LoadCompleteLog WHERE Action = 'Update'").ToString())
         ' 3 sofas at $50, tax 16 * 150/200, and the order's freight 25, misc 5, min fee 3, card fee 2.
         Dim shipment = Rows(cs, "SELECT * FROM Shipment").Rows.Cast(Of DataRow)().Single()
-        Assert.Equal({"150", "12", "197", "90", "300", "60", "9", "FedEx", "TRK9", "2", "2"},
+        Assert.Equal({"150", "12", "197", "90", "300", "60", "9", "FedEx", "TRK9", "3", "2"},
                      {"SubTotal", "Tax", "Total", "Cubes", "Weight", "TotalCost", "SMSeats", "ShipMethod", "TrackNumber", "Revision", "LocationID"}.Select(Function(c) shipment(c).ToString()))
         Assert.Equal("3", Sql(cs, "SELECT SUM(Qty) FROM ShipmentItems WHERE ShipmentID = 1").ToString())
         Assert.Equal("Sofa", Sql(cs, "SELECT ItemName FROM ShipmentItems").ToString())
@@ -103,7 +103,7 @@ Public Class ShippingTests
         Assert.Equal("1", Sql(cs, "SELECT ShipmentID FROM ItemSN").ToString())
         Assert.Equal("3", Sql(cs, "SELECT Shipped FROM OrderItems").ToString())
         Dim invoice = Rows(cs, "SELECT * FROM Invoice").Rows(0)
-        Assert.Equal({"197", "150", "12", "25", "Net 30", "30", "2", "True"},
+        Assert.Equal({"197", "150", "12", "25", "Net 30", "30", "3", "True"},
                      {"Total", "Subtotal", "Tax", "Freight", "TermsName", "TermDueDays", "Revision", "NeedsUpdated"}.Select(Function(c) invoice(c).ToString()))
         Assert.Equal(New Date(2026, 2, 5), CDate(invoice("DueDate")).Date)
         Assert.Equal("1|1", Rows(cs, "SELECT MasterBOL, BOLList FROM MasterBOL").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "|" & r(1).ToString()).Single())
@@ -111,6 +111,22 @@ Public Class ShippingTests
         Dim jobs = Directory.GetFiles(RawPrinterHelper.SpoolFolder, "*.prn", SearchOption.AllDirectories).OrderBy(Function(f) Path.GetFileName(f)).Select(AddressOf File.ReadAllText).ToList()
         Assert.Equal({"crptPackingSlipReport", "crptBOLReport", "crptInvoiceReport", "crptBOLReport"}, jobs.Select(Function(j) j.Substring(0, j.IndexOf(vbCr))))
         Assert.Equal(2, jobs(0).Split(vbFormFeed(0)).Length)
+    End Sub
+
+    <Fact>
+    Public Sub UpdateShipmentInvoiceAfterAChangeOfShipFromReturnsTheOldStockToItsOwnLocation()
+        Dim cs = SeedLoads("Load Navigator")
+        RawPrinterHelper.SpoolFolder = Path.Combine(WorkFolder, "spool-ship-" & Guid.NewGuid().ToString("N"))
+        OnUi(Sub()
+                 Forms.MDI.LoadNavigatorToolStripMenuItem.PerformClick()
+                 OpenLoad(1)
+                 With Screen(Of TimeSystem.ShipLoadBuilder)()
+                     .cmbShipFromLocation.SelectedIndex = .cmbShipFromLocation.FindStringExact("Main WH")
+                     .btnUpdateShipmentInvoice.PerformClick()
+                 End With
+             End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal({"2|2", "1|-3"}, Rows(cs, "SELECT LocationID, Qty FROM InventoryTransaction ORDER BY ID").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "|" & r(1).ToString()))
     End Sub
 
     <Fact>
