@@ -521,6 +521,8 @@ Public Class Reporting
 
 
 
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -569,6 +571,8 @@ Public Class Reporting
 
 
 
+                cr.Close()
+                cr.Dispose()
                 Return Nothing
             ElseIf ReturnObject = 1 Then
                 Return ds
@@ -631,6 +635,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -688,6 +694,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -731,6 +739,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -791,6 +801,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -850,6 +862,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -906,6 +920,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -960,6 +976,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -1012,6 +1030,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -1064,6 +1084,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -1100,6 +1122,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -1149,6 +1173,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -1204,6 +1230,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -1263,6 +1291,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
@@ -1317,6 +1347,8 @@ Public Class Reporting
         If ReturnObject = 0 And Preview = False Then
             'send report to printer
             cr.PrintToPrinter(1, True, 0, 0)
+            cr.Close()
+            cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
             Return ds
