@@ -335,7 +335,7 @@ Namespace dsKronosDataExportTableAdapters
         '''</summary>
         Public Property SelectCommandTimeout() As Integer
             Get
-                Return Me.Adapter.SelectCommand.CommandTimeout
+                Return Me.CommandCollection(0).CommandTimeout
             End Get
             Set
                 If (Me.CommandCollection(0) Is Nothing) Then
