@@ -48,6 +48,7 @@ Partial Public Class EDIProcessor
         Dim Sep As String = "|"
         Dim WriteLine As String = ""
         Dim EDIcode As String = "856"
+        Dim SentLoads As New List(Of Long)
 
         Try
             ' The main reader stays open on DBConn while the update and the EDI_DFX lookups run,
@@ -154,13 +155,10 @@ ORDER BY Loads.ID,Orders.ID,OrderItems.Row,EDI_HDR.ID,EDI_DET.POLineNumber"
                             ReferenceNumber = ""
                         End If
                         ' The totals and the load update belong to the stop just finished, so a
-                        ' load with several stops is updated once per stop.
+                        ' load with several stops is updated once per stop, after the file is
+                        ' written.
                         WriteLine = WriteLine & "SUM" & Sep & PartnerGroup & Sep & LoadStop & Sep & SumLineCount & Sep & SumQtyCount & Sep & SumWeightCount & Sep & SumCubesCount & "~" & vbCrLf
-                        cmdUpdate.Parameters("@LoadID").Value = LoadID
-                        ' 'S' takes the load out of the EDIASNCode='P' selection, so the next run
-                        ' does not pick it up again.
-                        cmdUpdate.Parameters("@EDIASNCode").Value = "S"
-                        cmdUpdate.ExecuteNonQuery()
+                        SentLoads.Add(LoadID)
                         SumLineCount = 0
                         SumQtyCount = 0
                         SumWeightCount = 0
@@ -307,22 +305,27 @@ ORDER BY Loads.ID,Orders.ID,OrderItems.Row,EDI_HDR.ID,EDI_DET.POLineNumber"
             ' LoadID stays 0 when no rows matched, so no SUM is written and no load is updated.
             If LoadID <> 0 Then
                 WriteLine = WriteLine & "SUM" & Sep & PartnerGroup & Sep & LoadStop & Sep & SumLineCount & Sep & SumQtyCount & Sep & SumWeightCount & Sep & SumCubesCount & "~" & vbCrLf
-                cmdUpdate.Parameters("@LoadID").Value = LoadID
-                cmdUpdate.Parameters("@EDIASNCode").Value = "S"
-                cmdUpdate.ExecuteNonQuery()
+                SentLoads.Add(LoadID)
             End If
 
             ' Nothing is written when no rows matched.
             If WriteLine <> "" Then
                 Dim enc As New UTF8Encoding(False)
 
-                ' The file is appended to rather than replaced, and it has no byte order mark. The
-                ' folder text is joined directly to the file name, so it must end with a path
-                ' separator.
-                Using sw As New StreamWriter(txtEDIAckFolder.Text & "856data.txt", True, enc)
+                ' The file is appended to rather than replaced, and it has no byte order mark.
+                ' Path.Combine adds a path separator between the folder and the name when needed.
+                Using sw As New StreamWriter(Path.Combine(txtEDIAckFolder.Text, "856data.txt"), True, enc)
                     sw.Write(WriteLine)
                 End Using
             End If
+
+            For Each SentLoadID As Long In SentLoads
+                ' 'S' takes the load out of the EDIASNCode='P' selection, so the next run does not
+                ' pick it up again.
+                cmdUpdate.Parameters("@LoadID").Value = SentLoadID
+                cmdUpdate.Parameters("@EDIASNCode").Value = "S"
+                cmdUpdate.ExecuteNonQuery()
+            Next
 
         Catch ex As Exception
             ' Errors are shown to the user and not rethrown. The Finally block still closes both

@@ -240,7 +240,21 @@ Public Class EdiTests
         Sql(cs, "UPDATE Orders SET EDIAckCode = 'P'")
         Press(Function(f) f.btnProcessEDIAck)
         Assert.StartsWith("HDR|TESTPG|PO1001|20250110|" & today & "|1|AC|04|", Outbound("855data.txt")(11))
+        ' A void order reports no open units, on its lines and in its totals.
+        Sql(cs, "UPDATE Orders SET EDIAckCode = 'P', Status = 'Void'")
+        Press(Function(f) f.btnProcessEDIAck)
+        Assert.Equal("SUM|TESTPG|PO1001|3|0|0", Outbound("855data.txt").Last())
         Assert.Empty(Messages)
+        UnwrittenFileLeavesItPending(cs, Function(f) f.btnProcessEDIAck, "Orders", "EDIAckCode")
+    End Sub
+
+    ''' <summary>Presses the button with the outbound folder missing: the error shows and the row stays 'P'.</summary>
+    Private Sub UnwrittenFileLeavesItPending(ByVal cs As String, ByVal button As Func(Of EDIProcessor, Button), ByVal table As String, ByVal code As String)
+        Sql(cs, "UPDATE " & table & " SET " & code & " = 'P'")
+        OnUi(Sub() Screen(Of EDIProcessor)().txtEDIAckFolder.Text = folder & "missing/")
+        Press(button)
+        Assert.Equal("P", Sql(cs, "SELECT " & code & " FROM " & table))
+        Assert.Contains("DirectoryNotFoundException", Messages.Single())
     End Sub
 
     ''' <summary>Ships rows 1 and 2 of order 1 on load 1 (stop 1) and invoices them.</summary>
@@ -275,6 +289,7 @@ Public Class EdiTests
         Press(Function(f) f.btnProcessEDIInvoice)
         Assert.Equal(records.Length, Outbound("810data.txt").Length)
         Assert.Empty(Messages)
+        UnwrittenFileLeavesItPending(cs, Function(f) f.btnProcessEDIInvoice, "Invoice", "EDI_Invoice_Code")
     End Sub
 
     <Fact>
@@ -294,6 +309,7 @@ Public Class EdiTests
         Assert.StartsWith("SUM|TESTPG|1-1|2|3|", records.Last())
         Assert.Equal("S", Sql(cs, "SELECT EDIASNCode FROM Loads"))
         Assert.Empty(Messages)
+        UnwrittenFileLeavesItPending(cs, Function(f) f.btnProcessEDIASN, "Loads", "EDIASNCode")
     End Sub
 
 End Class
