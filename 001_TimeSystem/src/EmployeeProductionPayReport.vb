@@ -95,9 +95,7 @@ Public Class EmployeeProductionPayReport
                     Exit Sub
                 End If
 
-                'reopened the pay data does the current queue for reporting
-                ' to get current calculations with added ins with 1.4.5.2
-                ' to fix problem 20140212_Payroll_BirthdayAwayPay the report 20140710
+                ' The pay data is rebuilt first, so the report uses current calculations.
                 BuildProductionPayData(Me.dtStart.Value.Date, Me.dtEnd.Value.Date)
 
                 ' Both branches run after the pay data rebuild above. The Kronos branch ignores
