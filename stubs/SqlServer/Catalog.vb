@@ -123,6 +123,53 @@ Friend Class Catalog
         result.Command = &HC1
     End Sub
 
+    ' ---- Transactions ----
+
+    ''' <summary>
+    ''' Begins a session's transaction. Its changes still go to the file at once, so that the other
+    ''' sessions go on writing; temporary triggers of its connection note in temp._Undo the
+    ''' statement that undoes each change.
+    ''' </summary>
+    Public Shared Sub BeginUndo(connection As SqliteConnection)
+        Run(connection, "CREATE TEMP TABLE IF NOT EXISTS _Undo (Statement TEXT); DELETE FROM _Undo")
+        For Each table In Column(connection, "SELECT name FROM main.sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite%'")
+            Dim columns = Column(connection, "SELECT '""' || name || '""' FROM pragma_table_info('" & table & "')")
+            Dim trigger = "CREATE TEMP TRIGGER IF NOT EXISTS ""_Undo{0}_" & table & """ AFTER {0} ON main.""" & table & """ BEGIN INSERT INTO _Undo VALUES ({1}); END"
+            Run(connection, String.Format(trigger, "INSERT", "'DELETE FROM """ & table & """ WHERE rowid = ' || new.rowid"))
+            Run(connection, String.Format(trigger, "UPDATE", "'UPDATE """ & table & """ SET ' || " & String.Join(" || ', ' || ", columns.Select(Function(c) "'" & c & " = ' || quote(old." & c & ")")) & " || ' WHERE rowid = ' || old.rowid"))
+            Run(connection, String.Format(trigger, "DELETE", "'INSERT INTO """ & table & """ (rowid, " & String.Join(", ", columns) & ") VALUES (' || old.rowid || ', ' || " & String.Join(" || ', ' || ", columns.Select(Function(c) "quote(old." & c & ")")) & " || ')'"))
+        Next
+    End Sub
+
+    ''' <summary>Ends a session's transaction: a rollback runs the noted statements, newest first.</summary>
+    Public Shared Sub EndUndo(connection As SqliteConnection, rollBack As Boolean)
+        Dim undo = Column(connection, "SELECT Statement FROM _Undo ORDER BY rowid DESC")
+        For Each trigger In Column(connection, "SELECT name FROM temp.sqlite_master WHERE type = 'trigger' AND name LIKE '\_Undo%' ESCAPE '\'")
+            Run(connection, "DROP TRIGGER temp.""" & trigger & """")
+        Next
+        If rollBack Then undo.ForEach(Sub(statement) Run(connection, statement))
+        Run(connection, "DELETE FROM _Undo")
+    End Sub
+
+    Private Shared Sub Run(connection As SqliteConnection, sql As String)
+        Using command As New SqliteCommand(sql, connection)
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>The first column of a query's rows, as text.</summary>
+    Private Shared Function Column(connection As SqliteConnection, sql As String) As List(Of String)
+        Dim values As New List(Of String)
+        Using command As New SqliteCommand(sql, connection)
+            Using reader = command.ExecuteReader()
+                While reader.Read()
+                    values.Add(reader.GetString(0))
+                End While
+            End Using
+        End Using
+        Return values
+    End Function
+
     ' ---- Stored procedures ----
 
     Private Shared Function SaveProcedure(connection As SqliteConnection, tokens As List(Of Token)) As StatementResult

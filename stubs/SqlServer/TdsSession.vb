@@ -156,6 +156,7 @@ Friend Class TdsSession
                         Case &H10 : Login(payload, reply)
                         Case &H1 : SqlBatch(payload, reply)
                         Case &H3 : Rpc(payload, reply)
+                        Case &HE : TransactionManager(payload, reply)
                         Case Else : Throw New NotSupportedException("TDS messages of type " & type & " are not supported")
                     End Select
                 Catch ex As Exception When Not TypeOf ex Is IOException
@@ -287,6 +288,26 @@ Friend Class TdsSession
         Dim parameters As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         Dim succeeded = WriteResults(reply, Locked(Function() Catalog.Execute(Connection, sql, parameters)), TokenDone)
         reply.Done(TokenDone, If(succeeded, 0, DoneError), 0, 0)
+    End Sub
+
+    ''' <summary>Begins (5), commits (7) or rolls back (8) the session's local transaction; the
+    ''' reply gives or ends its descriptor in an ENVCHANGE (8, 9 or 10).</summary>
+    Private Sub TransactionManager(payload As Byte(), reply As TokenWriter)
+        Dim r As New PayloadReader(payload)
+        r.Position = r.I32()
+        Dim request = r.U16()
+        If request <> 5 AndAlso request <> 7 AndAlso request <> 8 Then Throw New NotSupportedException("transaction requests of type " & request & " are not supported")
+        SyncLock Database.Gate
+            If request = 5 Then Catalog.BeginUndo(Connection) Else Catalog.EndUndo(Connection, request = 8)
+        End SyncLock
+        Dim change As New TokenWriter
+        change.U8(If(request = 5, 8, request + 2))
+        If request <> 5 Then change.U8(0)
+        change.U8(8)
+        change.I64(1)
+        If request = 5 Then change.U8(0)
+        reply.Token(&HE3, change)
+        reply.Done(TokenDone, 0, 0, 0)
     End Sub
 
     ''' <summary>sp_executesql (statement, declarations, then the values), or a procedure by name.</summary>
