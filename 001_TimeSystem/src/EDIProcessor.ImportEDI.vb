@@ -12,8 +12,8 @@ Partial Public Class EDIProcessor
     ''' <summary>
     ''' Reads one pipe-delimited EDI file line by line and inserts each record into the table named
     ''' by its first field. HDR starts a new order, and later lines attach to the most recent header
-    ''' and detail IDs. DocType picks the field layout for HDR and DET lines. Nothing is wrapped in
-    ''' a transaction, so rows inserted before a failure stay in the database.
+    ''' and detail IDs. DocType picks the field layout for HDR and DET lines. The inserts run in one
+    ''' transaction, so a failure leaves none of the file's rows and the file where it was.
     ''' </summary>
     Private Sub ImportEDI(ByVal FileName As String, ByVal DocType As String)
 
@@ -46,6 +46,7 @@ Partial Public Class EDIProcessor
         ' use this to skip child records that have no parent.
         Dim EDI_HDR_ID As Long = 0
         Dim EDI_DET_ID As Long = 0
+        Dim Transaction As SqlTransaction = Nothing
 
         ' Stops before any database or file work when no file has been chosen.
         If FileName = "" Then
@@ -77,6 +78,10 @@ Partial Public Class EDIProcessor
             cmdEDI_DTX.Connection = MDI.DBConn2
             cmdEDI_SUM.Connection = MDI.DBConn2
             OpenDBConnection2()
+            Transaction = MDI.DBConn2.BeginTransaction()
+            For Each cmdEDI As SqlCommand In {cmdEDI_HDR, cmdEDI_ADD, cmdEDI_CON, cmdEDI_HFX, cmdEDI_HTX, cmdEDI_DET, cmdEDI_DES, cmdEDI_DAD, cmdEDI_SDQ, cmdEDI_RFI, cmdEDI_SLN, cmdEDI_DFX, cmdEDI_DTX, cmdEDI_SUM}
+                cmdEDI.Transaction = Transaction
+            Next
 
             ' The trailing SELECT scope_identity() returns the new header's identity through
             ' ExecuteScalar. That value becomes the HDRID of every child row until the next HDR
@@ -612,9 +617,11 @@ Partial Public Class EDIProcessor
                 ' and leaves the original file in place.
                 ImportFile.Delete()
             End If
+            Transaction.Commit()
         Catch ex As Exception
-            ' Shows the full exception text. Rows inserted before the failure stay, and the reader
-            ' is disposed in Finally.
+            ' Rows inserted before the failure are rolled back, and the full exception text is
+            ' shown. The reader is disposed in Finally.
+            If Transaction IsNot Nothing AndAlso Transaction.Connection IsNot Nothing Then Transaction.Rollback()
             MessageBox.Show(ex.ToString)
         Finally
             If objStreamReader IsNot Nothing Then

@@ -40,6 +40,7 @@ Partial Public Class EDIProcessor
         Dim SubTotal As Double = 0
         Dim Miscellaneous As Double = 0
         Dim ItemPrice As Double = 0
+        Dim Transaction As SqlTransaction = Nothing
         Try
             ' The reader runs on DBConn and every write runs on DBConn2. An open SqlDataReader
             ' keeps its connection busy until it is closed, so commands sent on DBConn while the
@@ -258,6 +259,13 @@ Partial Public Class EDIProcessor
                         cmdOrderSubTotalUpdate.Parameters("@Total").Value = SubTotal + Miscellaneous
                         cmdOrderSubTotalUpdate.ExecuteNonQuery()
                     End If
+                    ' Each header's order, lines, totals and EDI updates are kept together: the
+                    ' previous header's are committed here and this header's start a transaction.
+                    If Transaction IsNot Nothing Then Transaction.Commit()
+                    Transaction = MDI.DBConn2.BeginTransaction()
+                    For Each cmdWrite As SqlCommand In {cmdOrderInsert, cmdOrderExist, cmdOrderItemsInsert, cmdOrderSubTotalUpdate, cmdUpdateEDI, cmdUpdateEDIRows, cmdOrderItemExist}
+                        cmdWrite.Transaction = Transaction
+                    Next
 
                     ' The query wraps CustomerID in ISNULL with 0, so this test never meets
                     ' DBNull.
@@ -565,11 +573,13 @@ Partial Public Class EDIProcessor
                 cmdOrderSubTotalUpdate.Parameters("@Total").Value = SubTotal + Miscellaneous
                 cmdOrderSubTotalUpdate.ExecuteNonQuery()
             End If
+            If Transaction IsNot Nothing Then Transaction.Commit()
 
         Catch ex As Exception
-            ' None of these commands run in a transaction. Orders, lines and EDI updates written
-            ' before an exception stay in the database, and the next run skips headers that
-            ' already have an OrderID.
+            ' The header being processed is rolled back, with its order and lines, so the next run
+            ' reads it again. Headers committed before it keep their orders, and the next run skips
+            ' them because they have an OrderID.
+            If Transaction IsNot Nothing AndAlso Transaction.Connection IsNot Nothing Then Transaction.Rollback()
             MessageBox.Show(ex.ToString)
         Finally
             ' Both connections are closed here whether or not the loop finished.

@@ -97,7 +97,7 @@ LEFT JOIN ShipMethod ON Shipment.ShipMethod=ShipMethod.Name
 LEFT JOIN CustomerSNLabel ON ItemSN.CustomerSNLabelID=CustomerSNLabel.ID
 WHERE 
 (Loads.EDIASNCode='P') AND NOT EDI_HDR.ID IS NULL AND NOT EDI_DET.ID IS NULL AND ISNULL(ShipmentItems.Qty,0)<>0 AND CHARINDEX('856',ISNULL(EDIPartners.DocsRequired,''),0)>0
-ORDER BY Loads.ID,Orders.ID,OrderItems.Row,EDI_HDR.ID,EDI_DET.POLineNumber"
+ORDER BY Loads.ID,LoadItems.StopNumber,Orders.ID,OrderItems.Row,EDI_HDR.ID,EDI_DET.POLineNumber"
 
             cmd.CommandText = mySQL
 

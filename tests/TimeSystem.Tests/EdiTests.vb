@@ -128,6 +128,12 @@ Public Class EdiTests
         Assert.StartsWith("po850_" & Now.Year & "-", Path.GetFileName(archived(0)))
         Assert.Equal(16, IO.File.ReadAllLines(archived(0)).Length)
         Assert.Empty(Messages)
+        ' A malformed line partway through leaves none of that file's rows, and the file stays to be imported again.
+        file = Import("850", Po850(0).Replace("PO1001", "PO1002"), Po850(1), "DET|TESTPG|PO1002")
+        Assert.Equal(0, CInt(Sql(cs, "SELECT COUNT(*) FROM EDI_HDR WHERE PONumber = 'PO1002'")))
+        Assert.Equal(1, CInt(Sql(cs, "SELECT COUNT(*) FROM EDI_ADD")))
+        Assert.True(IO.File.Exists(file))
+        Assert.Contains("IndexOutOfRangeException", Messages.Single())
     End Sub
 
     <Fact>
@@ -166,6 +172,13 @@ Public Class EdiTests
         Assert.Contains("Row Number: 3 UPC: 099999999990 NOT FOUND", log)
         Assert.Contains("Row Number: 2 Price Difference: EDI Price - 50 Fusion Price - 45", log)
         Assert.Empty(Messages)
+        ' A database error among an order's lines leaves none of that order, and its header stays for the next run.
+        Import("850", Po850(0).Replace("PO1001", "PO3003"), Po850(1).Replace("PO1001", "PO3003"), Po850(3).Replace("PO1001", "PO3003"))
+        Sql(cs, "ALTER TABLE EDI_DTX RENAME TO EDI_DTX_Moved")
+        Press(Function(f) f.btnProcessEDI850Data)
+        Assert.Contains("EDI_DTX", Messages.Single())
+        Assert.Equal(1, CInt(Sql(cs, "SELECT COUNT(*) FROM Orders")))
+        Assert.Equal({"0|False"}, Lines(cs, "SELECT OrderID, Completed FROM EDI_HDR WHERE PONumber = 'PO3003'"))
     End Sub
 
     <Fact>
@@ -309,6 +322,14 @@ Public Class EdiTests
         Assert.StartsWith("SUM|TESTPG|1-1|2|3|", records.Last())
         Assert.Equal("S", Sql(cs, "SELECT EDIASNCode FROM Loads"))
         Assert.Empty(Messages)
+        ' Order rows 1 and 3 on stop 1 and row 2 on stop 2 still give one group per stop.
+        Sql(cs, "UPDATE LoadItems SET StopNumber = '2' WHERE OrderRow = 2")
+        Sql(cs, "INSERT INTO LoadItems (LoadID, OrderID, OrderRow, LoadQty, StopNumber) VALUES (1, 1, 3, 4, '1')")
+        Sql(cs, "INSERT INTO ShipmentItems (ShipmentID, OrderID, Row, Qty, ItemID) VALUES (1, 1, 3, 4, 5288)")
+        Sql(cs, "UPDATE Loads SET EDIASNCode = 'P'")
+        Press(Function(f) f.btnProcessEDIASN)
+        Dim stops = Outbound("856data.txt").Skip(records.Length).Where(Function(r) r.StartsWith("HDR") OrElse r.StartsWith("SUM"))
+        Assert.Equal({"HDR|TESTPG|1-1", "SUM|TESTPG|1-1|2|6", "HDR|TESTPG|1-2", "SUM|TESTPG|1-2|1|1"}, stops.Select(Function(r) String.Join("|", r.Split("|"c).Take(If(r.StartsWith("HDR"), 3, 5)))))
         UnwrittenFileLeavesItPending(cs, Function(f) f.btnProcessEDIASN, "Loads", "EDIASNCode")
     End Sub
 
