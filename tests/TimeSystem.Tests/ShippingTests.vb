@@ -242,6 +242,19 @@ Public Class ShippingTests
         Assert.Equal({String.Concat(labels)}, Spooled("ZebraSerial"))
         Assert.Equal(labels, Rows(cs, "SELECT ZPLData FROM CustomerSNLabel ORDER BY ID").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()))
         Assert.Equal("tester|2", Rows(cs, "SELECT PrintedBy, CartonCount FROM CustomerSNLabel").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString() & "|" & r(1).ToString()).Distinct().Single())
+        ' An order with no location row still gets its ship label, with the location tags empty.
+        Sql(cs, "UPDATE Orders SET LocationID = NULL")
+        OnUi(Sub()
+                 With Screen(Of TimeSystem.PrintLabels)()
+                     .chkShippingLabels.Checked = True
+                     .chkSerialLabels.Checked = False
+                     .txtOrderID.Text = "1"
+                     .btnPrint.PerformClick()
+                 End With
+             End Sub)
+        Assert.Empty(Messages)
+        Dim noLocation = "^XA^FDSO2|Dest|75099-1234||Chair|Seating^XZ"
+        Assert.Equal({shipLabel & shipLabel, noLocation & noLocation}, Spooled("ZebraShip"))
     End Sub
 
     <Fact>
