@@ -191,9 +191,9 @@ Public Class WarehouseZoneEntryEdit
 
                     OpenDBConnection()
 
-                    'CHECK if item is used by any employees - prevent deletion of item if more than 1 records exist
+                    'CHECK if the zone is used by any loads - prevent deletion of the zone if 1 or more records exist
                     '------------------------
-                    SQLCmd.CommandText = "SELECT ISNULL(COUNT(ID),0) FROM LineEmployees WHERE LineID=@ID"
+                    SQLCmd.CommandText = "SELECT ISNULL(COUNT(ID),0) FROM LoadWarehouseZone WHERE WarehouseZoneID=@ID"
                     ' This one @ID parameter is bound here and reused by the DELETE below, so the
                     ' count and the delete always use the same ID.
                     SQLCmd.Parameters.Add(New SqlParameter("@ID", SqlDbType.BigInt)).Value = txtID.Text
@@ -201,7 +201,7 @@ Public Class WarehouseZoneEntryEdit
 
                     ' Any count above zero blocks the delete; only a count of 0 lets it run.
                     If NumRecords > 0 Then
-                        MessageBox.Show("This Item cannot be deleted because it is used by one or more Employee.", "Cannot Delete", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        MessageBox.Show("This Item cannot be deleted because it is used by one or more Load.", "Cannot Delete", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Else
                         'Execute delete statement
                         '-------------------------
