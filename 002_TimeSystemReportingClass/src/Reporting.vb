@@ -72,8 +72,10 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
-            ' Only the dataset leaves here. The header text set above stays on the report, so a
-            ' caller binding its own report must set the headers again.
+            ' Only the dataset leaves here, so the report is closed and disposed. The header text
+            ' set above is not in the dataset, so a caller binding its own report must set it again.
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             ' The caller receives the live report document and owns it from here, including Close
@@ -152,6 +154,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -200,6 +204,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -251,6 +257,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -302,6 +310,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -361,6 +371,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -427,6 +439,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -481,6 +495,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -525,6 +541,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -575,6 +593,8 @@ Public Class Reporting
                 cr.Dispose()
                 Return Nothing
             ElseIf ReturnObject = 1 Then
+                cr.Close()
+                cr.Dispose()
                 Return ds
             ElseIf ReturnObject = 2 Then
                 Return cr
@@ -639,6 +659,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -698,6 +720,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -743,6 +767,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -805,6 +831,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -866,6 +894,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -924,6 +954,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -980,6 +1012,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -1034,6 +1068,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -1088,6 +1124,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -1126,6 +1164,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -1177,6 +1217,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -1234,6 +1276,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -1295,6 +1339,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
@@ -1351,6 +1397,8 @@ Public Class Reporting
             cr.Dispose()
             Return Nothing
         ElseIf ReturnObject = 1 Then
+            cr.Close()
+            cr.Dispose()
             Return ds
         ElseIf ReturnObject = 2 Then
             Return cr
